@@ -1,0 +1,6 @@
+Namespace TorvoLor
+Partial Class rptGALRARO_BaoCaoNhanHocTheoKhoa
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
+End Namespace
