@@ -1,0 +1,28 @@
+Imports System.IO
+Imports System.Text
+Imports DevExpress.XtraReports.UI
+
+''' <summary>Helpers the tests share: a DataTable from rows, and the text a report prints.</summary>
+Public Module Printing
+    ''' <summary>A table whose columns are named by the first array and typed by the first row's values.</summary>
+    Public Function Table(columns As String(), ParamArray rows As Object()()) As DataTable
+        Dim dt As New DataTable()
+        For i = 0 To columns.Length - 1
+            Dim column = i
+            Dim sample = rows.Select(Function(r) r(column)).FirstOrDefault(Function(v) v IsNot Nothing AndAlso TypeOf v IsNot DBNull)
+            dt.Columns.Add(columns(i), If(sample Is Nothing, GetType(String), sample.GetType()))
+        Next
+        For Each r In rows
+            dt.Rows.Add(r.Select(Function(v) If(v, DBNull.Value)).ToArray())
+        Next
+        Return dt
+    End Function
+
+    ''' <summary>Prints the report through ExportToText and returns its lines.</summary>
+    Public Function Print(report As XtraReport) As String()
+        Using ms As New MemoryStream()
+            report.ExportToText(ms)
+            Return Encoding.UTF8.GetString(ms.ToArray()).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        End Using
+    End Function
+End Module
