@@ -12,9 +12,9 @@ Public Class rpThongKeBienDongSinhVien
 
     Me.Tieu_de_1.Text = Tieu_de_1
 
-    Me.Tieu_de_ten_bo.Text = ReportModel2.Tieu_de_ten_bo
-    Me.Tieu_de_ten_truong.Text = ReportModel2.Tieu_de_ten_truong
-        Me.Tieu_de_ngay.Text = ReportModel2.Tieu_de_noi_ki + ReportModel2.GetReportDate()
+    Me.Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo
+    Me.Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
+        Me.Tieu_de_ngay.Text = ReportModel.Tieu_de_noi_ki + ReportModel.GetReportDate()
         Draw_TieuDeKhoaHoc(Me.lbTieu_de_khoa_hoc, Tu_khoa, Den_khoa)
     Draw_TieuDeNamHoc(Me.lbTieu_de_nam_hoc, Tu_khoa, Den_khoa)
         ' Bindings here use Me.DataSource, so it must be set before this call.

@@ -10,16 +10,16 @@ Public Class rptBangDiemCaNhan_ThacSy_ENG
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        Ngay_ky.Text = (mdlCommon.ChuyenSangKhongDau(ReportModel.Tieu_de_noi_ki) & ", " & Thang() & " " & Ngay() & " " & Date.Now.Year)
+        Ngay_ky.Text = (ReportModel.ChuyenSangKhongDau(ReportModel.Tieu_de_noi_ki) & ", " & Thang() & " " & Ngay() & " " & Date.Now.Year)
         ' With no thesis row, the title and committee labels stay blank. Only the first row is
         ' read.
         If dtLuanAn.Rows.Count > 0 Then
             Ten_luan_an_EN.Text = dtLuanAn.Rows(0)("Ten_luan_an_EN").ToString()
-            Ho_ten_chu_tich.Text = mdlCommon.ChuyenSangKhongDau(dtLuanAn.Rows(0)("Ho_ten_chu_tich").ToString())
-            Ho_ten_thu_ky.Text = mdlCommon.ChuyenSangKhongDau(dtLuanAn.Rows(0)("Ho_ten_thu_ky").ToString())
-            Ho_ten_phan_bien1.Text = mdlCommon.ChuyenSangKhongDau(dtLuanAn.Rows(0)("Ho_ten_phan_bien1").ToString())
-            Ho_ten_phan_bien2.Text = mdlCommon.ChuyenSangKhongDau(dtLuanAn.Rows(0)("Ho_ten_phan_bien2").ToString())
-            Ho_ten_uy_vien1.Text = mdlCommon.ChuyenSangKhongDau(dtLuanAn.Rows(0)("Ho_ten_uy_vien1").ToString())
+            Ho_ten_chu_tich.Text = ReportModel.ChuyenSangKhongDau(dtLuanAn.Rows(0)("Ho_ten_chu_tich").ToString())
+            Ho_ten_thu_ky.Text = ReportModel.ChuyenSangKhongDau(dtLuanAn.Rows(0)("Ho_ten_thu_ky").ToString())
+            Ho_ten_phan_bien1.Text = ReportModel.ChuyenSangKhongDau(dtLuanAn.Rows(0)("Ho_ten_phan_bien1").ToString())
+            Ho_ten_phan_bien2.Text = ReportModel.ChuyenSangKhongDau(dtLuanAn.Rows(0)("Ho_ten_phan_bien2").ToString())
+            Ho_ten_uy_vien1.Text = ReportModel.ChuyenSangKhongDau(dtLuanAn.Rows(0)("Ho_ten_uy_vien1").ToString())
 
             Ten_luan_an_EN.Text = HocVan_Eng(Ten_luan_an_EN.Text)
             Ho_ten_chu_tich.Text = HocVan_Eng(Ho_ten_chu_tich.Text)
@@ -132,11 +132,11 @@ Public Class rptBangDiemCaNhan_ThacSy_ENG
     ''' Strips diacritics from the bound value at print time, after binding has filled Text.
     ''' </summary>
     Private Sub Noi_sinh_BeforePrint(sender As Object, e As Printing.PrintEventArgs) Handles Noi_sinh.BeforePrint
-        Noi_sinh.Text = mdlCommon.ChuyenSangKhongDau(Noi_sinh.Text)
+        Noi_sinh.Text = ReportModel.ChuyenSangKhongDau(Noi_sinh.Text)
     End Sub
 
     Private Sub Ho_ten_BeforePrint(sender As Object, e As Printing.PrintEventArgs) Handles Ho_ten.BeforePrint
-        Ho_ten.Text = mdlCommon.ChuyenSangKhongDau(Ho_ten.Text)
+        Ho_ten.Text = ReportModel.ChuyenSangKhongDau(Ho_ten.Text)
     End Sub
 End Class
 End Namespace

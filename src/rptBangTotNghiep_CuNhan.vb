@@ -103,46 +103,6 @@ Public Class rptBangTotNghiep_CuNhan
         So_vao_so_en.DataBindings.Add("Text", Me.DataSource, "So_vao_so")
 
     End Sub
-    ''' <summary>
-    ''' Replaces each Vietnamese accented letter with its base letter, e.g. "Đào" becomes "Dao".
-    ''' Characters not in the table pass through unchanged. An empty string returns "", and Nothing
-    ''' throws on Length.
-    ''' </summary>
-    Function ChuyenSangKhongDau(ByVal mystr As String) As String
-        Dim MangKyTu1(), MangKyTu2() As String
-        MangKyTu1 = {"aàáảãạăằắẳẵặâầấẩẫậ",
-          "AÀÁẢÃẠĂẰẮẲẴẶÂẦẤẨẪẬ",
-          "ÒÒÓỎÕỌÔỒỐỔỖỘƠỜỚỞỠỢ",
-          "EÈÉẺẼẸÊỀẾỂỄỆ",
-          "UÙÚỦŨỤƯỪỨỬỮỰ",
-          "IÌÍỈĨỊ",
-          "YỲÝỶỸỴ",
-          "Đ",
-          "oòóỏõọôồốổỗộơờớởỡợ",
-          "eèéẻẽẹêềếểễệ",
-          "uùúủũụưừứửữự",
-          "iìíỉĩị",
-          "yỳýỷỹỵ",
-          "đ"}
-
-        MangKyTu2 = {"a", "A", "O", "E", "U", "I", "Y", "D", "o", "e", "u", "i", "y", "d"}
-
-        Dim result As String = mystr
-        Dim stemp As String = ""
-        For i As Integer = 0 To result.Length - 1
-            Dim letter As String = result.Substring(i, 1)
-            Dim sRes As String = letter
-            For j As Integer = 0 To MangKyTu1.Length - 1
-                ' The first group containing the character decides the replacement.
-                If (MangKyTu1(j).IndexOf(letter) >= 0) Then
-                    sRes = MangKyTu2(j)
-                    Exit For
-                End If
-            Next
-            stemp = stemp & sRes
-        Next
-        Return stemp
-    End Function
 
 End Class
 End Namespace

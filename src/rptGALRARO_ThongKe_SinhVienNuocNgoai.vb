@@ -1,4 +1,4 @@
-Imports TorvoLor.mdlCommon
+Imports TorvoLor.ReportModel
 Imports DevExpress.XtraReports.UI
 
 Namespace TorvoLor

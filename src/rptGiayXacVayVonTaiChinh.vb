@@ -6,13 +6,13 @@ Public Class rptGiayXacVayVonTaiChinh
         InitializeComponent()
         Me.DataSource = dt
 
-        Tieu_de_ten_bo.Text = ReportModel2.Tieu_de_ten_bo
-        Tieu_de_ten_truong.Text = ReportModel2.Tieu_de_ten_truong
+        Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo
+        Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
         ' No separator is inserted, so the place text must carry its own spacing before the date.
-        Tieu_de_ngay.Text = ReportModel2.Tieu_de_noi_ki & ReportModel2.GetReportDate()
-        Tieu_de_nguoi_ky1.Text = ReportModel2.Tieu_de_nguoi_ki1
-        Tieu_de_chuc_danh1.Text = ReportModel2.Tieu_de_chuc_danh1
-        Tieu_de_chuc_danh2.Text = ReportModel2.Tieu_de_chuc_danh2
+        Tieu_de_ngay.Text = ReportModel.Tieu_de_noi_ki & ReportModel.GetReportDate()
+        Tieu_de_nguoi_ky1.Text = ReportModel.Tieu_de_nguoi_ki1
+        Tieu_de_chuc_danh1.Text = ReportModel.Tieu_de_chuc_danh1
+        Tieu_de_chuc_danh2.Text = ReportModel.Tieu_de_chuc_danh2
 
         ' Must run after DataSource is set, because each binding takes DataSource at the moment it
         ' is added.

@@ -27,7 +27,7 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_PCQ_MonMien
         ' name and ID, so every row should be one student.
         If dt.Rows.Count > 0 Then
             If isTieng_anh = True Then
-                lblThongTin.Text = mdlCommon.ChuyenSangKhongDau(dt.Rows(0)("Ho_ten").ToString) & " - Student ID: " & dt.Rows(0)("Ma_sv").ToString
+                lblThongTin.Text = ReportModel.ChuyenSangKhongDau(dt.Rows(0)("Ho_ten").ToString) & " - Student ID: " & dt.Rows(0)("Ma_sv").ToString
             Else
                 lblThongTin.Text = dt.Rows(0)("Ho_ten").ToString & " - Mã SV: " & dt.Rows(0)("Ma_sv").ToString
             End If

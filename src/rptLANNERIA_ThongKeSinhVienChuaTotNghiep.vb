@@ -15,14 +15,14 @@ Public Class rptLANNERIA_ThongKeSinhVienChuaTotNghiep
         Me.DataSource = dt
         Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo()
         Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong()
-        Tieu_de_ngay_ki.Text = mdlCommon.Tieu_de_ngay_ki(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_chuc_danh1.Text = mdlCommon.Tieu_de_chuc_danh1(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_nguoi_ki1.Text = mdlCommon.Tieu_de_nguoi_ki1(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_chuc_danh4.Text = mdlCommon.Tieu_de_chuc_danh4(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_chuc_danh3.Text = mdlCommon.Tieu_de_chuc_danh3(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_nguoi_ki3.Text = mdlCommon.Tieu_de_nguoi_ki3(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_ngay_ki(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_chuc_danh1.Text = ReportModel.Tieu_de_chuc_danh1(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_nguoi_ki1.Text = ReportModel.Tieu_de_nguoi_ki1(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_chuc_danh4.Text = ReportModel.Tieu_de_chuc_danh4(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_chuc_danh3.Text = ReportModel.Tieu_de_chuc_danh3(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_nguoi_ki3.Text = ReportModel.Tieu_de_nguoi_ki3(EnumNConst.ChucNang.XetTotNghiep)
         ' An empty configured title keeps the designer title.
-        If mdlCommon.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep) <> "" Then Tieu_de.Text = mdlCommon.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep)
+        If ReportModel.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep) <> "" Then Tieu_de.Text = ReportModel.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep)
         Bindings()
     End Sub
 

@@ -15,15 +15,15 @@ Public Class rptLANNERIA_ThongKeSinhVienTotNghiep
         Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
         Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_ngay_ki()
 
-        Tieu_de_chuc_danh1.Text = mdlCommon.Tieu_de_chuc_danh1(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_nguoi_ki1.Text = mdlCommon.Tieu_de_nguoi_ki1(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_chuc_danh4.Text = mdlCommon.Tieu_de_chuc_danh4(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_chuc_danh3.Text = mdlCommon.Tieu_de_chuc_danh3(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_nguoi_ki3.Text = mdlCommon.Tieu_de_nguoi_ki3(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_chuc_danh1.Text = ReportModel.Tieu_de_chuc_danh1(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_nguoi_ki1.Text = ReportModel.Tieu_de_nguoi_ki1(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_chuc_danh4.Text = ReportModel.Tieu_de_chuc_danh4(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_chuc_danh3.Text = ReportModel.Tieu_de_chuc_danh3(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_nguoi_ki3.Text = ReportModel.Tieu_de_nguoi_ki3(EnumNConst.ChucNang.XetTotNghiep)
 
         ' The designer title stays when the configured title is empty.
-        If mdlCommon.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep) <> "" Then
-            Tieu_de1.Text = mdlCommon.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep)
+        If ReportModel.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep) <> "" Then
+            Tieu_de1.Text = ReportModel.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep)
         End If
         Binding()
     End Sub

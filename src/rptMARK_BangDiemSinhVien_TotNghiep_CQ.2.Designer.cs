@@ -49,7 +49,7 @@ namespace TorvoLor
             this.Tieu_de_nguoi_ky4.Visible = false;
 
             this.Tieu_de_noi_ky.Text = Tieu_de_noi_ky;
-            this.Tieu_de_ngay_ky.Text = mdlCommon.GetReportDate();
+            this.Tieu_de_ngay_ky.Text = ReportModel.GetReportDate();
         }
         public void binding()
         {

@@ -85,7 +85,7 @@ namespace TorvoLor
                 this.Tieu_de_nguoi_ky4.Text = Tieu_de_nguoi_ky4;
                 this.Tieu_de_nguoi_ky4.Visible = false;
                 this.Tieu_de_noi_ky.Text = Tieu_de_noi_ky;
-                Tieu_de_ngay_ky.Text = mdlCommon.GetReportDate();
+                Tieu_de_ngay_ky.Text = ReportModel.GetReportDate();
             }
         }
 

@@ -7,15 +7,15 @@ Public Class rptMARK_BangDiemTongHopToanKhoa
         InitializeComponent()
         Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo
         Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
-        Tieu_de_chuc_danh1.Text = mdlCommon.Tieu_de_chuc_danh1(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_chuc_danh2.Text = mdlCommon.Tieu_de_chuc_danh2(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_chuc_danh3.Text = mdlCommon.Tieu_de_chuc_danh3(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_nguoi_ki1.Text = mdlCommon.Tieu_de_nguoi_ki1(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_nguoi_ki2.Text = mdlCommon.Tieu_de_nguoi_ki2(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_nguoi_ki3.Text = mdlCommon.Tieu_de_nguoi_ki3(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_chuc_danh1.Text = ReportModel.Tieu_de_chuc_danh1(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_chuc_danh2.Text = ReportModel.Tieu_de_chuc_danh2(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_chuc_danh3.Text = ReportModel.Tieu_de_chuc_danh3(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_nguoi_ki1.Text = ReportModel.Tieu_de_nguoi_ki1(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_nguoi_ki2.Text = ReportModel.Tieu_de_nguoi_ki2(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_nguoi_ki3.Text = ReportModel.Tieu_de_nguoi_ki3(EnumNConst.ChucNang.XetTotNghiep)
         dtMon = _dtMon
-        If mdlCommon.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep) <> "" Then
-            Tieu_de1.Text = mdlCommon.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep)
+        If ReportModel.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep) <> "" Then
+            Tieu_de1.Text = ReportModel.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep)
         End If
         Me.Tieu_de2.Text = Tieu_de2
         Me.DataSource = dt

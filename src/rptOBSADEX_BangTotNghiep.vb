@@ -30,9 +30,9 @@ Public Class rptOBSADEX_BangTotNghiep
             Nam.Text = d.Year
             Ngay_en.Text = d.ToString("dd MMMM yyyy")
         End If
-        Tieu_de_nguoi_ki4.Text = mdlCommon.Tieu_de_nguoi_ki4(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_chuc_danh4.Text = mdlCommon.Tieu_de_chuc_danh4(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_chuc_danh3.Text = mdlCommon.Tieu_de_chuc_danh3(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_nguoi_ki4.Text = ReportModel.Tieu_de_nguoi_ki4(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_chuc_danh4.Text = ReportModel.Tieu_de_chuc_danh4(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_chuc_danh3.Text = ReportModel.Tieu_de_chuc_danh3(EnumNConst.ChucNang.XetTotNghiep)
         If dtViTri.Rows.Count > 0 Then
             If dtViTri.Rows.Count > 0 Then
                 ' Positions come only from the first layout row, as "x,y" text. An empty value
@@ -72,7 +72,7 @@ Public Class rptOBSADEX_BangTotNghiep
     End Sub
 
     Private Sub Ho_ten_en_BeforePrint(sender As Object, e As PrintEventArgs) Handles Ho_ten_En.BeforePrint
-        Ho_ten_En.Text = mdlCommon.ChuyenSangKhongDau(Ho_ten_En.Text)
+        Ho_ten_En.Text = ReportModel.ChuyenSangKhongDau(Ho_ten_En.Text)
     End Sub
     Private Sub Ngay_sinh_BeforePrint(sender As Object, e As PrintEventArgs) Handles Ngay_sinh.BeforePrint
         ' When the value is not a date, the label keeps the text it already holds.

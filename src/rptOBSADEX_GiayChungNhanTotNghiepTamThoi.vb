@@ -11,16 +11,16 @@ Public Class rptOBSADEX_GiayChungNhanTotNghiepTamThoi
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        Tieu_de_ngay_ki.Text = mdlCommon.Tieu_de_ngay_ki(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_ngay_ki(EnumNConst.ChucNang.XetTotNghiep)
         ' Only the first row's decision date is used, and it sets the signing date on every
-        ' certificate. An empty table or a non-date value keeps the default from mdlCommon.
+        ' certificate. An empty table or a non-date value keeps the default from ReportModel.
         If dt.Rows.Count > 0 AndAlso IsDate(dt.Rows(0)("Ngay_QD")) Then
             Dim strngayqd As Date = CDate(dt.Rows(0)("Ngay_QD"))
             ' Day and month are not zero-padded: 5 May 2023 gives "ngày 5 tháng 5 năm 2023".
             Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_noi_ki & ", ngày " & strngayqd.Day & " tháng " & strngayqd.Month & " năm " & strngayqd.Year
         End If
-        Tieu_de_chuc_danh4.Text = mdlCommon.Tieu_de_chuc_danh4(EnumNConst.ChucNang.XetTotNghiep)
-        Tieu_de_nguoi_ki4.Text = mdlCommon.Tieu_de_nguoi_ki4(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_chuc_danh4.Text = ReportModel.Tieu_de_chuc_danh4(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_nguoi_ki4.Text = ReportModel.Tieu_de_nguoi_ki4(EnumNConst.ChucNang.XetTotNghiep)
         Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo
         Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
         DataSource = dt

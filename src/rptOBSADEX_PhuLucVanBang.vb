@@ -24,10 +24,10 @@ Public Class rptOBSADEX_PhuLucVanBang
             End If
         End If
 
-        Me.Tieu_de_chuc_danh1.Text = mdlCommon.Tieu_de_chuc_danh1(EnumNConst.ChucNang.XetTotNghiep)
-        Me.Tieu_de_nguoi_ki1.Text = mdlCommon.Tieu_de_nguoi_ki1(EnumNConst.ChucNang.XetTotNghiep)
-        Me.Tieu_de_chuc_danh4.Text = mdlCommon.Tieu_de_chuc_danh4(EnumNConst.ChucNang.XetTotNghiep)
-        Me.Tieu_de_nguoi_ki4.Text = mdlCommon.Tieu_de_nguoi_ki4(EnumNConst.ChucNang.XetTotNghiep)
+        Me.Tieu_de_chuc_danh1.Text = ReportModel.Tieu_de_chuc_danh1(EnumNConst.ChucNang.XetTotNghiep)
+        Me.Tieu_de_nguoi_ki1.Text = ReportModel.Tieu_de_nguoi_ki1(EnumNConst.ChucNang.XetTotNghiep)
+        Me.Tieu_de_chuc_danh4.Text = ReportModel.Tieu_de_chuc_danh4(EnumNConst.ChucNang.XetTotNghiep)
+        Me.Tieu_de_nguoi_ki4.Text = ReportModel.Tieu_de_nguoi_ki4(EnumNConst.ChucNang.XetTotNghiep)
 
         ' DataSource must be set before Binding(), which binds every label to Me.DataSource.
         Me.DataSource = dt

@@ -9,7 +9,7 @@ Public Class rptOBSADEX_SoGocCapBang
         ' Add any initialization after the InitializeComponent() call.
         Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
         Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo
-        Tieu_de_ngay_ki.Text = mdlCommon.Tieu_de_ngay_ki(EnumNConst.ChucNang.XetTotNghiep)
+        Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_ngay_ki(EnumNConst.ChucNang.XetTotNghiep)
         Tieu_de_chuc_danh4.Text = ReportModel.Tieu_de_chuc_danh4
         Tieu_de_nguoi_ki4.Text = ReportModel.Tieu_de_nguoi_ki4
 

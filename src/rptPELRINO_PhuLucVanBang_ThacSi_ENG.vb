@@ -49,7 +49,7 @@ Public Class rptPELRINO_PhuLucVanBang_ThacSi_ENG
             ' The prefix is removed before the ChuyenSangKhongDau call, while the text is still as
             ' bound.
             Noi_sinh.Text = Noi_sinh.Text.Replace("Tỉnh ", "")
-            Noi_sinh.Text = mdlCommon.ChuyenSangKhongDau(Noi_sinh.Text)
+            Noi_sinh.Text = ReportModel.ChuyenSangKhongDau(Noi_sinh.Text)
         Else : Noi_sinh.Text = ""
         End If
     End Sub

@@ -59,7 +59,7 @@ Partial Public Class rptPRIRIZA_PhuLucVanBang
         ''''''''''''''''''''''''''''''''''''''''''''''''''''
         '---- Khai báo các giá trị của Report ----- ''
         ''''''''''''''''''''''''''''''''''''''''''''''''''''
-        Me.Tieu_de_noi_ky.Text = gTieu_de_noi_ki & mdlCommon.GetReportDate()
+        Me.Tieu_de_noi_ky.Text = ReportModel.Tieu_de_noi_ki & ReportModel.GetReportDate()
 
         Me.subdata = subdata
 
@@ -136,11 +136,11 @@ Partial Public Class rptPRIRIZA_PhuLucVanBang
             Me.Ten_de_tai.Visible = False
         End If
 
-        Me.Tieu_de_chuc_danh4.Text = gTieu_de_chuc_danh4
-        Me.Tieu_de_chuc_danh3.Text = gTieu_de_chuc_danh3
+        Me.Tieu_de_chuc_danh4.Text = ReportModel.Tieu_de_chuc_danh4
+        Me.Tieu_de_chuc_danh3.Text = ReportModel.Tieu_de_chuc_danh3
 
-        Me.Tieu_de_nguoi_ky3.Text = gTieu_de_nguoi_ki3
-        Me.Tieu_de_nguoi_ky4.Text = gTieu_de_nguoi_ki4
+        Me.Tieu_de_nguoi_ky3.Text = ReportModel.Tieu_de_nguoi_ki3
+        Me.Tieu_de_nguoi_ky4.Text = ReportModel.Tieu_de_nguoi_ki4
 
         binding()
     End Sub

@@ -12,15 +12,15 @@ Public Class rptThongKeHocBong_DanhSach_MauTruong
             QuyetDinh.Text = "(Kèm theo Quyết định số: " & dt.Rows(0)("So_qd") & " / QĐ - HVM, ngày " & CDate(dt.Rows(0)("Ngay_qd")).ToString("dd") & " tháng " & CDate(dt.Rows(0)("Ngay_qd")).ToString("MM") & " năm " & CDate(dt.Rows(0)("Ngay_qd")).ToString("yyyy") & ")"
         End If
 
-        Dim _Ngay_report As String = ReportModel2.GetReportDate()
+        Dim _Ngay_report As String = ReportModel.GetReportDate()
 
         'Tạo tiêu đề báo cáo
         Tieu_de1.Text = _Tieu_de1
         Tieu_de2.Text = _Tieu_de2
 
         'Tạo nội dung báo cáo
-        Tieu_de_ten_truong.Text = ReportModel2.Tieu_de_ten_truong
-        Tieu_de_phong_ban.Text = ReportModel2.Tieu_de_phong_ban
+        Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
+        Tieu_de_phong_ban.Text = ReportModel.Tieu_de_phong_ban
 
         'DATATABLE
         Ma_sv.DataBindings.Add("Text", DataSource, "Ma_sv")

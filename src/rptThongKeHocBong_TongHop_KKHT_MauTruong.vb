@@ -10,8 +10,8 @@ Public Class rptThongKeHocBong_TongHop_KKHT_MauTruong
         Me.DataSource = dt
         Tieu_de1.Text = _Tieu_de
         Tieu_de2.Text = _Tieu_de2
-        Tieu_de_ten_truong.Text = ReportModel2.Tieu_de_ten_truong
-        Tieu_de_phong_ban.Text = ReportModel2.Tieu_de_phong_ban
+        Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
+        Tieu_de_phong_ban.Text = ReportModel.Tieu_de_phong_ban
         Ten_khoa.DataBindings.Add("Text", Me.DataSource, "Ten_khoa")
         Ten_he.DataBindings.Add("Text", Me.DataSource, "Ten_he")
         ' The column is named So_xuat, unlike the cell; the view must supply that name.

@@ -11,8 +11,8 @@ Public Class rptThongKeHocBong_TongHop_TaiNang_MauTruong
         Me.Tieu_de1.Text = _Tieu_de
         Me.Tieu_de2.Text = _Tieu_de2
         ' School and department headings replace the designer text with ReportModel2 values.
-        Me.Tieu_de_ten_truong.Text = ReportModel2.Tieu_de_ten_truong
-        Me.Tieu_de_phong_ban.Text = ReportModel2.Tieu_de_phong_ban
+        Me.Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
+        Me.Tieu_de_phong_ban.Text = ReportModel.Tieu_de_phong_ban
 
         Me.Ten_lop.DataBindings.Add("Text", Me.DataSource, "Ten_lop")
         Me.Si_so.DataBindings.Add("Text", Me.DataSource, "Si_so")

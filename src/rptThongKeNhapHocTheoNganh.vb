@@ -6,12 +6,12 @@ Public Class rptThongKeNhapHocTheoNganh
     Public Sub New(ByVal dt As System.Data.DataView)
         InitializeComponent()
         DataSource = dt
-        Tieu_de_ten_bo.Text = TorvoLor.ReportModel2.Tieu_de_ten_bo
-        Tieu_de_ten_truong.Text = TorvoLor.ReportModel2.Tieu_de_ten_truong
+        Tieu_de_ten_bo.Text = TorvoLor.ReportModel.Tieu_de_ten_bo
+        Tieu_de_ten_truong.Text = TorvoLor.ReportModel.Tieu_de_ten_truong
         Ngay.Text = "Tính đến: " & DateTime.Now.ToString("h:mm:ss tt") & " ngày " & DateTime.Now.ToString("dd") & " tháng " & DateTime.Now.ToString("MM") & " năm " & DateTime.Now.Year
 
-        Tieu_de_chuc_danh.Text = TorvoLor.ReportModel2.Tieu_de_chuc_danh1
-        Tieu_de_nguoi_ky1.Text = TorvoLor.ReportModel2.Tieu_de_nguoi_ki1
+        Tieu_de_chuc_danh.Text = TorvoLor.ReportModel.Tieu_de_chuc_danh1
+        Tieu_de_nguoi_ky1.Text = TorvoLor.ReportModel.Tieu_de_nguoi_ki1
 
         ' Must run after DataSource is assigned, since every binding takes the report's DataSource
         ' as it stands at that moment.

@@ -16,7 +16,7 @@ Public Class rptThongKeSoLuongSVhocKy
 
         Me.Tieu_de_1.Text = Tieu_de_1
 
-        Me.Tieu_de_ten_truong.Text = ReportModel2.Tieu_de_ten_truong
+        Me.Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
         Me.XrLabel3.Text = "Bình Minh, ngày " + DateTime.Now.Day.ToString + " tháng " + DateTime.Now.Month.ToString + " năm " & DateTime.Now.Year
 
         dtKhoaHoc = _dtKhoaHoc

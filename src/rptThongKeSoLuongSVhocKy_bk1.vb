@@ -10,8 +10,8 @@ Public Class rptThongKeSoLuongSVhocKy_bk1
         ' Add any initialization after the InitializeComponent() call.
         Me.DataSource = dt
         Me.Tieu_de_1.Text = Tieu_de_1
-        Me.Tieu_de_ten_bo.Text = ReportModel2.Tieu_de_ten_bo
-        Me.Tieu_de_ten_truong.Text = ReportModel2.Tieu_de_ten_truong
+        Me.Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo
+        Me.Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
         ' The signing date is taken when the report is constructed, not when it is printed.
         Me.Tieu_de_noi_ky.Text = "Hưng Yên, ngày " & Date.Now.Day.ToString & " tháng " & Date.Now.Month.ToString & " năm " & Date.Now.Year
         dtKhoaHoc = _dtKhoaHoc

@@ -7,9 +7,9 @@ Public Class rptTongHopKetQuaHocTapRenLuyen
         Me.DataSource = dt
 
         Me.Tieu_de_1.Text = Tieu_de_1
-        Me.Tieu_de_ten_bo.Text = TorvoLor.ReportModel2.Tieu_de_ten_bo
-        Me.Tieu_de_ten_truong.Text = TorvoLor.ReportModel2.Tieu_de_ten_truong
-        Me.Tieu_de_ngay.Text = TorvoLor.ReportModel2.Tieu_de_noi_ki + TorvoLor.ReportModel2.GetReportDate()
+        Me.Tieu_de_ten_bo.Text = TorvoLor.ReportModel.Tieu_de_ten_bo
+        Me.Tieu_de_ten_truong.Text = TorvoLor.ReportModel.Tieu_de_ten_truong
+        Me.Tieu_de_ngay.Text = TorvoLor.ReportModel.Tieu_de_noi_ki + TorvoLor.ReportModel.GetReportDate()
 
         ' Add any initialization after the InitializeComponent() call.
         Binding()

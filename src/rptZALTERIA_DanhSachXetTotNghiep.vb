@@ -11,8 +11,8 @@ Public Class rptZALTERIA_DanhSachXetTotNghiep
         Me.DataSource = dt
         ' A configured title wins; otherwise the year comes from the first row's Ngay_xet, and
         ' with no rows or a blank date the designer's title stays.
-        If mdlCommon.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep) <> "" Then
-            Me.Tieu_de1.Text = mdlCommon.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep)
+        If ReportModel.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep) <> "" Then
+            Me.Tieu_de1.Text = ReportModel.Tieu_de1(EnumNConst.ChucNang.XetTotNghiep)
         Else
             If dt.Rows.Count > 0 Then
                 If dt.Rows(0)("Ngay_xet").ToString() <> "" Then
@@ -23,12 +23,12 @@ Public Class rptZALTERIA_DanhSachXetTotNghiep
 
         Me.Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo
         Me.Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
-        Me.Tieu_de_chuc_danh1.Text = mdlCommon.Tieu_de_chuc_danh1(EnumNConst.ChucNang.XetTotNghiep)
-        Me.Tieu_de_chuc_danh2.Text = mdlCommon.Tieu_de_chuc_danh2(EnumNConst.ChucNang.XetTotNghiep)
-        Me.Tieu_de_chuc_danh3.Text = mdlCommon.Tieu_de_chuc_danh3(EnumNConst.ChucNang.XetTotNghiep)
-        Me.Tieu_de_nguoi_ki1.Text = mdlCommon.Tieu_de_nguoi_ki1(EnumNConst.ChucNang.XetTotNghiep)
-        Me.Tieu_de_nguoi_ki2.Text = mdlCommon.Tieu_de_nguoi_ki2(EnumNConst.ChucNang.XetTotNghiep)
-        Me.Tieu_de_nguoi_ki3.Text = mdlCommon.Tieu_de_nguoi_ki3(EnumNConst.ChucNang.XetTotNghiep)
+        Me.Tieu_de_chuc_danh1.Text = ReportModel.Tieu_de_chuc_danh1(EnumNConst.ChucNang.XetTotNghiep)
+        Me.Tieu_de_chuc_danh2.Text = ReportModel.Tieu_de_chuc_danh2(EnumNConst.ChucNang.XetTotNghiep)
+        Me.Tieu_de_chuc_danh3.Text = ReportModel.Tieu_de_chuc_danh3(EnumNConst.ChucNang.XetTotNghiep)
+        Me.Tieu_de_nguoi_ki1.Text = ReportModel.Tieu_de_nguoi_ki1(EnumNConst.ChucNang.XetTotNghiep)
+        Me.Tieu_de_nguoi_ki2.Text = ReportModel.Tieu_de_nguoi_ki2(EnumNConst.ChucNang.XetTotNghiep)
+        Me.Tieu_de_nguoi_ki3.Text = ReportModel.Tieu_de_nguoi_ki3(EnumNConst.ChucNang.XetTotNghiep)
 
         ' Only rows whose Ket_qua is exactly 'Đạt' count as eligible; Rows.Count ignores the
         ' filter, so every other value, blank included, counts as ineligible. Example: 40 rows, 35

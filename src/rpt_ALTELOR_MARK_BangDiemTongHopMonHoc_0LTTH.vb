@@ -1,6 +1,6 @@
 Imports System.Drawing.Printing
 Imports DevExpress.XtraPrinting
-Imports TorvoLor.mdlCommon
+Imports TorvoLor.ReportModel
 
 Namespace TorvoLor
 ''' <summary>

@@ -15,7 +15,7 @@ Public Class rpt_GALRARO_GiayChungNhanTaiChuc_ZALNEREL
 
         Noi_ky.Text = Tieu_de_noi_ky
         ' The signing date is fixed when the report is constructed, not when it is printed.
-        ngay_thang_nam.Text = mdlCommon.GetReportDate()
+        ngay_thang_nam.Text = ReportModel.GetReportDate()
     End Sub
     ''' <summary>
     ''' Call only after DataSource is set: each binding takes the DataSource value at the time of

@@ -16,7 +16,7 @@ Public Class rpt_MarkTongHopKLTN
 
         Tieu_de_chuc_danh1.Text = TorvoLor.ReportModel.Tieu_de_chuc_danh3.ToUpper
         Tieu_de_nguoi_ky1.Text = TorvoLor.ReportModel.Tieu_de_nguoi_ki1
-        Tieu_de_ngay_ky.Text = TorvoLor.ReportModel.Tieu_de_noi_ki & mdlCommon.GetReportDate
+        Tieu_de_ngay_ky.Text = TorvoLor.ReportModel.Tieu_de_noi_ki & ReportModel.GetReportDate
 
         binding()
 

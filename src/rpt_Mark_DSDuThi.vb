@@ -7,8 +7,8 @@ Public Class rpt_Mark_DSDuThi
         count = 0
         InitializeComponent()
         ' An empty global keeps the designer text.
-        If gTieu_de_ten_bo <> "" Then Tieu_de_ten_bo.Text = gTieu_de_ten_bo
-        If gTieu_de_ten_truong <> "" Then Tieu_de_ten_truong.Text = gTieu_de_ten_truong
+        If ReportModel.Tieu_de_ten_bo <> "" Then Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo
+        If ReportModel.Tieu_de_ten_truong <> "" Then Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
         Tieu_de1.Text = "DANH SÁCH THÍ SINH DỰ THI"
         ' Add any initialization after the InitializeComponent() call.
         Me.DataSource = dt

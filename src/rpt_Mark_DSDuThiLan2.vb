@@ -10,12 +10,12 @@ Public Class rpt_Mark_DSDuThiLan2
 
 
         ' Add any initialization after the InitializeComponent() call.
-        If gTieu_de_ten_bo <> "" Then
+        If ReportModel.Tieu_de_ten_bo <> "" Then
             ' An empty global keeps the designer's default heading.
-            Tieu_de_ten_bo.Text = gTieu_de_ten_bo
+            Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo
         End If
-        If gTieu_de_ten_truong <> "" Then
-            Tieu_de_ten_truong.Text = gTieu_de_ten_truong
+        If ReportModel.Tieu_de_ten_truong <> "" Then
+            Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
         End If
         Tieu_de1.Text = "DANH SÁCH THÍ SINH DỰ THI LẦN 2"
         Me.DataSource = dt

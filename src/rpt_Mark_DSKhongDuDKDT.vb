@@ -8,16 +8,16 @@ Public Class rpt_Mark_DSKhongDuDKDT
         ' This call is required by the designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
-        If gTieu_de_ten_bo <> "" Then
-            Me.Tieu_de_ten_bo.Text = gTieu_de_ten_bo
+        If ReportModel.Tieu_de_ten_bo <> "" Then
+            Me.Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo
         End If
-        If gTieu_de_ten_truong <> "" Then
-            Me.Tieu_de_ten_truong.Text = gTieu_de_ten_truong
+        If ReportModel.Tieu_de_ten_truong <> "" Then
+            Me.Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
         End If
         Tieu_de1.Text = "DANH SÁCH THÍ SINH KHÔNG ĐỦ ĐIỀU KIỆN DỰ THI KẾT THÚC MÔN HỌC/MÔ-ĐUN"
         Me.DataSource = dt
-        If gTieu_de_noi_ki = "" Then gTieu_de_noi_ki = "Hà Nội"
-        Tieu_de_ngay_ky.Text = gTieu_de_noi_ki & ", ngày    tháng     năm  "
+        If ReportModel.Tieu_de_noi_ki = "" Then ReportModel.Tieu_de_noi_ki = "Hà Nội"
+        Tieu_de_ngay_ky.Text = ReportModel.Tieu_de_noi_ki & ", ngày    tháng     năm  "
     End Sub
 
     Public Sub binding(ByVal tieu_de2 As String, ten_mon As String, so_tc As String)

@@ -5,7 +5,7 @@ Public Class rpt_NCS_GiayMoiHopHoiDongDanhGia_QUABETRO
         ' This call is required by the designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
-        Ngay_ky.Text = gTieu_de_noi_ki + ReportModel.GetReportDate()
+        Ngay_ky.Text = ReportModel.Tieu_de_noi_ki + ReportModel.GetReportDate()
         Tieu_de_chuc_danh_4.Text = ReportModel.Tieu_de_chuc_danh4
         ' Tieu_de_chuc_danh_3 and Tieu_de_nguoi_ki4 are hidden in the designer, so these texts
         ' stay unprinted unless made visible.

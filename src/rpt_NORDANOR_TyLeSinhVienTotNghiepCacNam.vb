@@ -47,7 +47,7 @@ Public Class rpt_NORDANOR_TyLeSinhVienTotNghiepCacNam
         ' Nothing resets this counter, so rendering the same instance again continues from the
         ' last number.
         _stt += 1
-        Me.sttNganh.Text = mdlCommon.ToRoman(_stt) & ".NGÀNH:"
+        Me.sttNganh.Text = ReportModel.ToRoman(_stt) & ".NGÀNH:"
     End Sub
 End Class
 End Namespace

@@ -121,15 +121,15 @@ Public Class rpt_ThongKePhanLoaiTotNghiep
         ' Bindings added above received Me.DataSource while it was still Nothing. Binding() runs
         ' after this line, so its bindings receive dt.
         Me.DataSource = dt
-        Me.Tieu_de_ten_truong.Text = Model.ReportModel.Tieu_de_ten_truong
-        Me.Tieu_de_phong_ban.Text = Model.ReportModel.Tieu_de_phong_ban
+        Me.Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
+        Me.Tieu_de_phong_ban.Text = ReportModel.Tieu_de_phong_ban
         Me.Tieu_de1.Text = _Tieu_de1
         Me.Tieu_de2.Text = _Tieu_de2
         ' The print date is taken from the local clock, with day and month not zero-padded.
         Me.Ngay_in.Text = "In ngày " & Date.Now.Day.ToString & " tháng " & Date.Now.Month.ToString & " năm " & Date.Now.Year
-        Me.Ngay_ky.Text = Model.ReportModel.Tieu_de_noi_ki & Model.ReportModel.GetReportDate
-        Me.Tieu_de_chuc_danh1.Text = Model.ReportModel.Tieu_de_chuc_danh1
-        Me.Tieu_de_nguoi_ky1.Text = Model.ReportModel.Tieu_de_nguoi_ki1
+        Me.Ngay_ky.Text = ReportModel.Tieu_de_noi_ki & ReportModel.GetReportDate
+        Me.Tieu_de_chuc_danh1.Text = ReportModel.Tieu_de_chuc_danh1
+        Me.Tieu_de_nguoi_ky1.Text = ReportModel.Tieu_de_nguoi_ki1
         Call Binding()
     End Sub
     Private Sub Binding()
