@@ -97,6 +97,15 @@ Namespace DevExpress.XtraReports.UI
         End Sub
     End Class
 
+    Public Class XRControlStyleSheet
+        Inherits Collection(Of XRControlStyle)
+        Public Sub AddRange(items As XRControlStyle())
+            For Each i In items
+                Add(i)
+            Next
+        End Sub
+    End Class
+
     Public Class DesignerOptions
         Public Property ShowPrintingWarnings As Boolean = True
         Public Property ShowExportWarnings As Boolean = True
@@ -130,7 +139,7 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property DesignerOptions As New DesignerOptions()
         Public ReadOnly Property ExportOptions As New ExportOptions()
         Public ReadOnly Property PrintingSystem As New PrintingSystem()
-        Public ReadOnly Property StyleSheet As New Collection(Of XRControlStyle)
+        Public ReadOnly Property StyleSheet As New XRControlStyleSheet()
         Public ReadOnly Property FormattingRuleSheet As New FormattingRuleCollection()
         Public ReadOnly Property Parameters As New Collection(Of Global.DevExpress.XtraReports.Parameters.Parameter)
 
@@ -347,6 +356,11 @@ Namespace DevExpress.XtraReports.UI
         Private Sub PrintBand(band As Band, lines As List(Of String))
             Dim texts As New List(Of String)
             Dim after As New List(Of String)
+            ' Every control of the band takes its row's values before any BeforePrint runs, so a
+            ' handler may read a sibling's bound text.
+            For Each c In {CType(band, XRControl)}.Concat(AllControls(band)).Concat(band.SubBands.SelectMany(Function(b) {CType(b, XRControl)}.Concat(AllControls(b))))
+                ApplyBindings(c)
+            Next
             If Not PrintControl(band, texts, after) Then Return
             For Each s In band.SubBands.ToList()
                 PrintControl(s, texts, after)
@@ -355,10 +369,9 @@ Namespace DevExpress.XtraReports.UI
             lines.AddRange(after)
         End Sub
 
-        ''' <summary>Applies a control's bindings and summary, raises its BeforePrint, then prints its children.
+        ''' <summary>Applies a control's summary, raises its BeforePrint, then prints its children.
         ''' Returns False where the control is cancelled or hidden.</summary>
         Private Function PrintControl(c As XRControl, texts As List(Of String), after As List(Of String)) As Boolean
-            ApplyBindings(c)
             ApplySummary(c)
             Dim e As New DevExpress.XtraPrinting.Drawing.Printing.PrintEventArgs()
             c.OnBeforePrint(e)
@@ -366,7 +379,10 @@ Namespace DevExpress.XtraReports.UI
             If c.PrintsText Then texts.Add(PrintedText(c))
             Dim sub1 = TryCast(c, XRSubreport)
             If sub1 IsNot Nothing AndAlso sub1.ReportSource IsNot Nothing Then sub1.ReportSource.PrintInto(after)
-            For Each child In c.PrintedChildren.ToList()
+            ' A band's or panel's controls print top to bottom, then left to right; rows and cells in order.
+            Dim children = c.PrintedChildren.ToList()
+            If TypeOf c IsNot XRTable AndAlso TypeOf c IsNot XRTableRow Then children = children.OrderBy(Function(x) x.LocationFloat.Y).ThenBy(Function(x) x.LocationFloat.X).ToList()
+            For Each child In children
                 PrintControl(child, texts, after)
             Next
             c.OnAfterPrint(EventArgs.Empty)
