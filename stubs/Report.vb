@@ -117,7 +117,21 @@ Namespace DevExpress.XtraReports.UI
         Public Property Margins As New Margins(100, 100, 100, 100)
         Public Property PageWidth As Integer = 827
         Public Property PageHeight As Integer = 1169
+        Private _landscape As Boolean
+        ''' <summary>As in XtraReports, turning the page swaps its width and height.</summary>
         Public Property Landscape As Boolean
+            Get
+                Return _landscape
+            End Get
+            Set(value As Boolean)
+                If value <> _landscape Then
+                    Dim w = PageWidth
+                    PageWidth = PageHeight
+                    PageHeight = w
+                End If
+                _landscape = value
+            End Set
+        End Property
         Public Property ScriptLanguage As ScriptLanguage
         Public Property Version As String
         Public Property ReportUnit As ReportUnit
