@@ -102,6 +102,7 @@ Public Class GarviLin_Report_Complex
                 End If
                 _RowValue.Cells.Add(cellValue)
             Else
+                For Each Dict In ReportModel.ListHeaderDynamicTable
                 Dim cell = New XRTableCell()
                 ' Fixed columns keep their own widths and the groups share what is left equally.
                 ' For example, a printable width of 1000, fixed columns of 400 and 3 groups give
@@ -110,7 +111,6 @@ Public Class GarviLin_Report_Complex
                               ReportModel.ListHeaderDynamicTable.Count
                 cell.Angle = kv.Value.Angle
                 cell.HeightF = tableHeight
-                For Each Dict In ReportModel.ListHeaderDynamicTable
                     ' Empty groups get neither a header nor value cells.
                     If Dict.Count > 0 Then
                         ' In complex mode, a "_dynamic" entry only takes the groups whose keys

@@ -92,4 +92,14 @@ Public Class GarviLinTests
         Assert.Equal(3, lines.Length)
         Assert.DoesNotContain(lines, Function(l) l.Contains("Ghi chú"))
     End Sub
+    <Fact>
+    Public Sub SimpleMode_OneDynamicColumnTakesEveryGroupOnce()
+        SetColumns()
+        ReportModel.HeaderTable.Remove("_dynamic2")
+        Dim report As New GarviLin_Report_Complex(Complex:=False)
+        report.DataSource = Marks({"SV01", "Nguyễn Văn An", 8.0, "B+", 3.5, 8.0})
+        Dim lines = Print(report)
+        Assert.Equal("STT | Mã SV | Họ và tên |  | Học kỳ 1 | Điểm 10 | Điểm chữ |  | Học kỳ 1 | Điểm 4 | TBC", lines(1))
+        Assert.Equal("1 | SV01 | Nguyễn Văn An | 8 | B+ | 3,5 | 8,00", lines(2))
+    End Sub
 End Class
