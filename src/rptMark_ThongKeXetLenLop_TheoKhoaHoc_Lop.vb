@@ -56,6 +56,7 @@ Partial Public Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
     Friend WithEvents KSo_HT As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents KSo_CB As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents KSo_TH As DevExpress.XtraReports.UI.XRTableCell
+    Private count As Integer
 
     Public Sub New(Tieu_de1 As String, Tieu_de2 As String)
         ' count is set before InitializeComponent, so it already holds 0 while the designer code
