@@ -153,9 +153,10 @@ Namespace DevExpress.XtraReports.UI
             Add(b)
             Return b
         End Function
+        ''' <summary>The binding of a property: where it was bound twice, the last one, whose value the control shows.</summary>
         Default Public Overloads ReadOnly Property Item(propertyName As String) As XRBinding
             Get
-                Return Me.FirstOrDefault(Function(b) String.Equals(b.PropertyName, propertyName, StringComparison.OrdinalIgnoreCase))
+                Return Me.LastOrDefault(Function(b) String.Equals(b.PropertyName, propertyName, StringComparison.OrdinalIgnoreCase))
             End Get
         End Property
     End Class
