@@ -393,10 +393,7 @@ Namespace DevExpress.XtraReports.UI
             If c.PrintsText Then texts.Add(PrintedText(c))
             Dim sub1 = TryCast(c, XRSubreport)
             If sub1 IsNot Nothing AndAlso sub1.ReportSource IsNot Nothing Then sub1.ReportSource.PrintInto(after)
-            ' A band's or panel's controls print top to bottom, then left to right; rows and cells in order.
-            Dim children = c.PrintedChildren.ToList()
-            If TypeOf c IsNot XRTable AndAlso TypeOf c IsNot XRTableRow Then children = children.OrderBy(Function(x) x.LocationFloat.Y).ThenBy(Function(x) x.LocationFloat.X).ToList()
-            For Each child In children
+            For Each child In c.PrintedChildren.ToList()
                 PrintControl(child, texts, after)
             Next
             c.OnAfterPrint(EventArgs.Empty)
