@@ -21,15 +21,16 @@ Public Class rptThongKe_BangDiemHocPhan_sub
             ' Header
             Dim clHeader As New XRTableCell()
             clHeader.Text = CStr(dtDiemQuyDoi.Rows(i).Item("Diem_chu"))
-            XrTableRow3.InsertCell(clHeader, CInt(da))
+            XrTableRow3.InsertCell(clHeader, H_ky_hieu)
             clHeader.Width = CInt(da)
 
             ' Detail
             Dim cl As New XRTableCell()
             ' dt needs a column named after each Diem_chu value.
             cl.DataBindings.Add("Text", Me.DataSource, CStr(dtDiemQuyDoi.Rows(i).Item("Diem_chu")))
-            XrTableRow1.InsertCell(cl, CInt(da))
+            XrTableRow1.InsertCell(cl, H_ky_hieu)
             cl.Width = CInt(da)
+            H_ky_hieu += 1
         Next
     End Sub
 

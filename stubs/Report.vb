@@ -385,7 +385,16 @@ Namespace DevExpress.XtraReports.UI
                 c.LastDuplicateKey = key
                 If same Then text = ""
             End If
+            If c.DataBindings("Text") Is Nothing AndAlso text IsNot Nothing Then text = MailMerge(text)
             Return If(text, "").Replace(vbCrLf, " ").Replace(vbLf, " ").Replace(vbCr, " ")
+        End Function
+
+        ''' <summary>Fills each [Column] of a static text with the current row's value; a name that is no column stays as written.</summary>
+        Private Function MailMerge(text As String) As String
+            Return Regex.Replace(text, "\[([^\[\]]+)\]", Function(m)
+                                                             Dim v = GetCurrentColumnValue(m.Groups(1).Value)
+                                                             Return If(v Is Nothing, m.Value, FormatValue(v, Nothing))
+                                                         End Function)
         End Function
 
         Private Sub ApplyBindings(c As XRControl)
