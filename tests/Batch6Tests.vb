@@ -3,6 +3,9 @@ Imports TorvoLor
 Public Class Batch6Tests
     ' ---- shared rows ----
 
+    ' ChucNang.XetTotNghiep of EnumNConst, the function code of the graduation review.
+    Private Const XetTotNghiep As Integer = 123526
+
     Private Shared Function Has(lines As String(), ParamArray parts As String()) As Boolean
         Return lines.Any(Function(l) parts.All(Function(p) l.Contains(p)))
     End Function
@@ -372,5 +375,87 @@ Public Class Batch6Tests
         Assert.Contains("Cộng Khoa | 18 | 9 | 9 | 1 | 3 | 9 | 5 | 1 | ", lines)
         Assert.Contains("Cộng Khoa | 5 | 1 | 4 | 2 | 1 | 3 | 1 | 0 | ", lines)
         Assert.Contains(lines, Function(l) l.EndsWith("Tổng số | 23 | 10 | 13 | 3 | 4 | 12 | 6 | 1"))
+    End Sub
+    ' ---- rules and branches ----
+
+    <Fact>
+    Public Sub WarningLists_SavedSettingsOverrideOnlyWhenFilled()
+        ' No settings row: the caller's title stays.
+        Dim lines = Print(New rptZALTERIA_DanhSachSinhVien_CanhBao_TheoKhoaHoc(Warnings(), "TIÊU ĐỀ GỌI", Settings()))
+        Assert.True(Has(lines, "TIÊU ĐỀ GỌI"))
+        ' A row with zero height and blank titles changes nothing: no saved name prints without its title.
+        Dim report As New rptZALTERIA_DanhSachSinhVien_CanhBao_TheoLop(Warnings(), "TIÊU ĐỀ GỌI", Settings({0, 40, "", "", "Tên lẻ", "", "", "", "", Nothing}))
+        lines = Print(report)
+        Assert.True(Has(lines, "TIÊU ĐỀ GỌI"))
+        Assert.DoesNotContain(lines, Function(l) l.Contains("Tên lẻ"))
+        Assert.NotEqual(40.0F, report.Bands.OfType(Of DevExpress.XtraReports.UI.DetailBand)().Single().HeightF)
+        ' A saved title replaces the caller's.
+        lines = Print(New rptZALTERIA_DanhSachSinhVien_CanhBao_TheoKhoaHoc(Warnings(), "TIÊU ĐỀ GỌI", Settings({0, 40, "TIÊU ĐỀ LƯU", "", "", "", "", "", "", Nothing})))
+        Assert.True(Has(lines, "TIÊU ĐỀ LƯU"))
+        Assert.DoesNotContain(lines, Function(l) l.Contains("TIÊU ĐỀ GỌI"))
+    End Sub
+
+    <Fact>
+    Public Sub ThongKeBangDiemHocPhan_ExamPartsReplaceTheExamColumn()
+        Dim report As New rptThongKe_BangDiemHocPhan(Scores(), Table({"Ky_hieu"}, {"CC"}), Table({"Ky_hieu"}, {"GK"}), Grades())
+        Dim lines = Print(report)
+        Assert.Contains(lines, Function(l) l.StartsWith("Mã sinh viên | Họ và tên | CC | GK | TBCHP"))
+        ' GK 7, 8 and 9: one A and two B of three.
+        Assert.Contains("3 | 33.33 | 66.67 | 0 | GK", lines)
+        Assert.DoesNotContain(lines, Function(l) l.Contains("Điểm thi"))
+    End Sub
+
+    <Fact>
+    Public Sub ThongKePhanLoaiTotNghiep_OneGroupRowOnlyNamesTheClassColumn()
+        Dim dt = Table({"Ten_khoa", "Ten_lop", "Tong_so", "Nam", "Nu", "Dan_toc", "Trung_binh", "Kha", "Gioi", "Xuat_sac"},
+                       {"CNTT", "L1", 10, 6, 4, 1, 2, 5, 2, 1}, {"Kinh tế", "L3", 5, 1, 4, 2, 1, 3, 1, 0})
+        Dim lines = Print(New rpt_ThongKePhanLoaiTotNghiep(dt, "T1", "T2", Table({"Ten_truong", "Ten_hien_thi"}, {"Ten_lop", "Lớp"})))
+        Assert.Contains("1 | L1 | 10 | 6 | 4 | 1 | 2 | 5 | 2 | 1", lines)
+        Assert.Contains("2 | L3 | 5 | 1 | 4 | 2 | 1 | 3 | 1 | 0", lines)
+        Assert.DoesNotContain(lines, Function(l) l.StartsWith("Cộng "))
+        ' No group rows at all: the class cell keeps its own text.
+        lines = Print(New rpt_ThongKePhanLoaiTotNghiep(dt, "T1", "T2", Table({"Ten_truong", "Ten_hien_thi"})))
+        Assert.Contains("1 | Toàn trường | 10 | 6 | 4 | 1 | 2 | 5 | 2 | 1", lines)
+    End Sub
+
+    <Fact>
+    Public Sub ZalteriaDanhSachXetTotNghiep_TitleFromSettingOrReviewYear()
+        Dim cols = {"Ngay_xet", "Khoa_hoc", "Nien_khoa", "Ten_nganh", "Ma_sv", "Ket_qua"}
+        ' A blank review date keeps the designer's title.
+        Dim lines = Print(New rptZALTERIA_DanhSachXetTotNghiep(Table(cols, {"", "60", "2019-2023", "Kế toán", "SV1", "Đạt"})))
+        Assert.True(Has(lines, "BẢNG XÉT ĐIỀU KIỆN TỐT NGHIỆP NĂM 2022"))
+        ' A title set for the function wins over the review year.
+        ReportModel.Tieu_de1(XetTotNghiep) = "XÉT TỐT NGHIỆP ĐỢT 2"
+        Try
+            lines = Print(New rptZALTERIA_DanhSachXetTotNghiep(Table(cols, {#6/1/2023#, "60", "2019-2023", "Kế toán", "SV1", "Đạt"})))
+        Finally
+            ReportModel.Tieu_de1(XetTotNghiep) = ""
+        End Try
+        Assert.True(Has(lines, "XÉT TỐT NGHIỆP ĐỢT 2"))
+        Assert.DoesNotContain(lines, Function(l) l.Contains("NĂM 2023"))
+    End Sub
+
+    <Fact>
+    Public Sub TallaTo_MoreThanFortyColumnsTurnsToA3()
+        Dim dt = Table({"Ma_sv", "Ho_ten"}, {"SV1", "An"})
+        Assert.Equal(Drawing.Printing.PaperKind.A4, New rpt_TallaTo_MARK_BangDiemTongHopToanKhoa(dt, Subjects(39), "X", "t").PaperKind)
+        Assert.Equal(Drawing.Printing.PaperKind.A3Rotated, New rpt_TallaTo_MARK_BangDiemTongHopToanKhoa(dt, Subjects(40), "X", "t").PaperKind)
+    End Sub
+
+    <Fact>
+    Public Sub FirstRowOverrides_KeepDesignerOrArgumentsWhenMissing()
+        ' No invitation row: the designer's place and major stay.
+        Dim lines = Print(New rpt_NCS_GiayMoiHopHoiDongDanhGia_QUABETRO(Table({"Ten_luan_van_VN", "Ho_ten", "Chuyen_nganh", "Ma_chuyen_nganh", "Ho_ten_can_bo", "Thoi_gian", "Dia_diem"})))
+        Assert.True(Has(lines, "Địa điểm: Phòng họp, tầng 4", "| Quản lý kinh tế |"))
+        ' No reviewer name in the row: both arguments stay, even with a workplace in the row.
+        Dim row = Table({"Ho_ten", "Co_quan_cong_tac"}, {Nothing, "ĐH X"}).Rows(0)
+        lines = Print(New rpt_NCS_PhieuDanhGiaDeCuongLuanVan(row, "Lê Học", "Đề tài X", "Kinh tế", "Cơ quan cũ", "TS. Hướng", "TS. Cũ"))
+        Assert.True(Has(lines, "| TS. Cũ |", "| Cơ quan cũ |"))
+        Assert.DoesNotContain(lines, Function(l) l.Contains("ĐH X"))
+        ' No print date in the settings: the Vietnamese date is the configured one; any gender but "Nam" reads Ms./Bà.
+        Dim dt = Table({"Ten_nganh", "Ten_nganh_en", "Chuyen_nganh", "Chuyen_nganh_en", "Ho_ten", "Gioi_Tinh", "Ngay_sinh", "Xep_hang", "Xep_hang_en", "So_vao_so"},
+                       {"Luật", "Law", "", "", "Lê Hà", Nothing, #1/3/2001#, "Khá", "Good", "S03"})
+        lines = Print(New rptZALTERIA_BangTotNghiep(dt, Table({"Ngay_in"}, {"chưa in"})))
+        Assert.True(Has(lines, "Ms. Le Ha", "Bà Lê Hà", "| " & ReportModel.Tieu_de_ngay_ki() & " |"))
     End Sub
 End Class
