@@ -368,7 +368,7 @@ Namespace DevExpress.XtraReports.UI
         End Function
 
         Private Function PrintedText(c As XRControl) As String
-            Dim text = c.Text
+            Dim text = MergeFields(c.Text)
             Dim pageInfo = TryCast(c, XRPageInfo)
             If pageInfo IsNot Nothing Then
                 Dim value As Object = Nothing
@@ -386,6 +386,14 @@ Namespace DevExpress.XtraReports.UI
                 If same Then text = ""
             End If
             Return If(text, "").Replace(vbCrLf, " ").Replace(vbLf, " ").Replace(vbCr, " ")
+        End Function
+
+        ''' <summary>Mail merge: each [Column] in a printed text takes the current row's value; names the row lacks stay as written.</summary>
+        Private Function MergeFields(text As String) As String
+            If String.IsNullOrEmpty(text) OrElse Not text.Contains("[") Then Return text
+            Dim row = CurrentRow()
+            Dim dr = If(TypeOf row Is DataRowView, CType(row, DataRowView).Row, TryCast(row, DataRow))
+            Return Regex.Replace(text, "\[([^\[\]]+)\]", Function(m) If(If(dr IsNot Nothing, dr.Table.Columns.Contains(m.Groups(1).Value), row IsNot Nothing AndAlso row.GetType().GetProperty(m.Groups(1).Value) IsNot Nothing), FormatValue(ValueOf(row, m.Groups(1).Value), Nothing), m.Value))
         End Function
 
         Private Sub ApplyBindings(c As XRControl)
