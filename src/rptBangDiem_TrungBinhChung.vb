@@ -73,9 +73,9 @@ Public Class rptBangDiem_TrungBinhChung
         End If
     End Sub
 
-    Private Sub TBCHT10_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles TBCHT10.BeforePrint
-        ' Only TBCHT10's BeforePrint is handled, so all four grade cells get their "." turned into
-        ' "," here. For example, a cell formatted as "7.25" prints as "7,25".
+    Private Sub TBCHT10_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles TBCHT10.BeforePrint, TBCHT.BeforePrint, TBCTL10.BeforePrint, TBCTL.BeforePrint
+        ' Each of the four grade cells runs this once its own value is bound, so all four get their
+        ' "." turned into ",". For example, a cell formatted as "7.25" prints as "7,25".
         TBCHT10.Text = TBCHT10.Text.Replace(".", ",")
         TBCHT.Text = TBCHT.Text.Replace(".", ",")
         TBCTL10.Text = TBCTL10.Text.Replace(".", ",")

@@ -1,4 +1,5 @@
 Namespace TorvoLor
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class rptGALRARO_SinhVienToanTruong_SvNamCu
     Inherits DevExpress.XtraReports.UI.XtraReport
 

@@ -377,7 +377,11 @@ Namespace DevExpress.XtraReports.UI
                     Case DevExpress.XtraPrinting.PageInfo.NumberOfTotal : value = pageInfo.StartPageNumber & " / " & pageInfo.StartPageNumber
                     Case DevExpress.XtraPrinting.PageInfo.DateTime : value = Date.Now
                 End Select
-                If value IsNot Nothing Then text = FormatValue(value, If(String.IsNullOrEmpty(pageInfo.Format), Nothing, pageInfo.Format))
+                If pageInfo.PageInfo = DevExpress.XtraPrinting.PageInfo.NumberOfTotal AndAlso If(pageInfo.Format, "").Contains("{") Then
+                    text = String.Format(CultureInfo.CurrentCulture, pageInfo.Format, pageInfo.StartPageNumber, pageInfo.StartPageNumber)
+                ElseIf value IsNot Nothing Then
+                    text = FormatValue(value, If(String.IsNullOrEmpty(pageInfo.Format), Nothing, pageInfo.Format))
+                End If
             End If
             If c.ProcessDuplicatesMode <> ProcessDuplicatesMode.Leave AndAlso TypeOf c.Band Is DetailBand Then
                 Dim key = If(c.ProcessDuplicatesTarget = ProcessDuplicatesTarget.Tag, c.Tag, CObj(text))
