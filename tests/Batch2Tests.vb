@@ -358,4 +358,67 @@ Public Class Batch2Tests
         Assert.True(Has(lines, "| T10 | Chữ | Số | T10 | Chữ | Số |", "Số thứ tự | (1) | (2) | Số tín chỉ | 3 | 2"))
         Assert.Contains("1 | SV1 | Nguyễn | An | 05/03/2001 | 8,5 | B+ | 3.5 |  |  |  | 5 | 5 | 7.5 | 3.1 | 7.5 | 3.1 | Khá", lines)
     End Sub
+    ' ---- rules and branches ----
+
+    <Fact>
+    Public Sub TrungBinhChung_ScanScreenFirstAttemptReadsLan1ColumnsUnformatted()
+        Dim lines = Print(New rptBangDiem_TrungBinhChung(TrungBinhChungRows(), "BẢNG ĐIỂM", 1, False))
+        Assert.Contains(lines, Function(l) l.Contains("| L1 | 14 | 28 | 6,5 | 2,75 | 6,25 | 2,5 |"))
+    End Sub
+
+    <Fact>
+    Public Sub BangDiemHocTapToanKhoa_BranchesOnTermYearAndCourse()
+        ' A term of a year: no term column, no conduct rank, study (not cumulative) averages in two decimals.
+        Dim term = Print(New rptIXLAVIO_BangDiemHocTap_ToanKhoa(ScoreSheetRows("", 0), 1, "2020-2021", "BẢNG ĐIỂM", "0", False, PrintedDate()))
+        Assert.Contains("1 | Toán | 3 | 8,5 | B+ | 3,5", term)
+        Assert.True(Has(term, "Tổng số tín chỉ học tập: | 15 | Điểm học tập thang điểm 10: | 7,50 | 3,00"))
+        Assert.False(Has(term, "Xếp loại rèn luyện"))
+        Assert.False(Has(term, "miễn học"))
+        ' A whole year: the term column shows each row's Hoc_ky in Roman numerals.
+        Dim year = Print(New rptIXLAVIO_BangDiemHocTap_ToanKhoa(ScoreSheetRows("", 0), 0, "2020-2021", "BẢNG ĐIỂM", "0", False, PrintedDate()))
+        Assert.Contains("2 | II | Lý | 2 | 6,0 | C | 2", year)
+        ' One course: the title row of the score table goes as well.
+        Dim course = Print(New rptIXLAVIO_BangDiemHocTap_ToanKhoa(ScoreSheetRows("", 0), 0, "", "BẢNG ĐIỂM", "5", False, PrintedDate()))
+        Assert.False(Has(course, "BẢNG ĐIỂM | STT"))
+        Assert.Contains("1 | Toán | 3 | 8,5 | B+ | 3,5", course)
+    End Sub
+
+    <Fact>
+    Public Sub DuKienXet_TermArithmeticAroundTheYear()
+        ' Term 2 looks back to term 1 of the same year and ahead to term 1 of the next.
+        Dim warn = Print(New rptDanhSachDuKienXetCanhBaoHocTap(WarningRows(), "DS", 2, "2020-2021", ""))
+        Assert.True(Has(warn, "Số TCĐK 1/20-21 | Điểm TBC 1/20-21 | Số TCĐK 2/20-21 | Điểm TBC 2/20-21 | Số TC nợ | Số TCĐK 1/21-22"))
+        ' Term 1 looks back to term 2 of the year before.
+        Dim dismiss = Print(New rptDanhSachDuKienXetThoiHoc(WarningRows(), "DS", 1, "2020-2021", ""))
+        Assert.True(Has(dismiss, "Số tín chỉ đăng kí học kì 2 năm học 2019-2020", "Số tín chỉ đăng kí học kì 2 năm học 2020-2021"))
+    End Sub
+
+    <Fact>
+    Public Sub BangTotNghiepCuNhan_WithoutDecisionDateUsesToday()
+        Dim today = Date.Today
+        Dim lines = Print(New rptBangTotNghiep_CuNhan(DiplomaRows(Nothing)))
+        Dim month = New Globalization.CultureInfo("en-US").DateTimeFormat.GetMonthName(today.Month)
+        Assert.True(Has(lines, today.Day.ToString("00") & " | " & month & " " & today.Year, "| " & today.Month.ToString("00") & " | "))
+    End Sub
+
+    <Fact>
+    Public Sub TotNghiepTheoKhoaHoc_DecisionLineFollowsSchoolAndNumber()
+        Dim second = Print(New rptDanhSachTotNghiepTheoKhoaHoc(GraduatesByCohort("12"), 2))
+        Assert.True(Has(second, "(Kèm theo Quyết định số: 12/QĐ-VB, ngày 7 tháng 9 năm 2014 của Hiệu trưởng Viện Beta - VA)"))
+        Dim blank = Print(New rptDanhSachTotNghiepTheoKhoaHoc(GraduatesByCohort(""), 1))
+        Assert.True(Has(blank, "(Kèm theo Quyết định số   /QĐ-VB ngày  tháng   năm  của Hiệu trưởng Viện Beta)"))
+    End Sub
+
+    <Fact>
+    Public Sub PhuLucAndKetQuaToanKhoa_OptionalValues()
+        ' A diploma number replaces the blank; a non-date enrolment leaves the date empty.
+        Dim appendix = Print(New rptBangDiem_PhuLucBangCuNhan_QUABETRO(AppendixMain("B-0042", "chưa rõ"), AppendixCourses(), "PHỤ LỤC", Nothing))
+        Assert.True(Has(appendix, "Số hiệu Bằng cử nhân: | B-0042"))
+        Assert.True(Has(appendix, "Ngày nhập học: |  | Ngành đào tạo:"))
+        ' No report settings row and ranks shown: the caller's title stays and both ranks print.
+        Dim baoCao = Table({"Tieu_de", "Nguoi_lap_tpm", "Ho_ten_nguoi_lap_tmp", "Chieu_cao_dong_diem_PLVB"})
+        Dim transcript = Print(New rptBangKetQuaHocTap_ToanKhoa_QUABETRO("KẾT QUẢ HỌC TẬP", TranscriptMain(), True, baoCao, TranscriptCourses(), False))
+        Assert.True(Has(transcript, "| KẾT QUẢ HỌC TẬP |"))
+        Assert.True(Has(transcript, "Khá", "Tốt"))
+    End Sub
 End Class
