@@ -15,7 +15,7 @@ Public Class AcademicYearResultReport
         Tieu_de_chuc_danh1.Text = ReportModel.Tieu_de_chuc_danh1
         Tieu_de_nguoi_ki1.Text = ReportModel.Tieu_de_nguoi_ki1
         Tieu_de_chuc_danh2.Text = ReportModel.Tieu_de_chuc_danh2
-        Tieu_de_chuc_danh2.Text = ReportModel.Tieu_de_chuc_danh2
+        Tieu_de_nguoi_ki2.Text = ReportModel.Tieu_de_nguoi_ki2
 
         Dim intCol As Integer = 3
         Dim intRowSTT As Integer = 1

@@ -24,8 +24,8 @@ Public Class rptBELTAREX_BangDiemTongHopToanKhoa_TrangCuoi
     End Sub
 
     Private Sub Bindings()
-        Dim iColumn As Integer = 9
-        Dim iColumnCurrent As Integer = 9
+        Dim iColumn As Integer = 4
+        Dim iColumnCurrent As Integer = 4
         Dim widthColumnData As Double = cellKy.WidthF / mSo_mon_1_trang
         Dim Ky_thu As Integer = 0
         Dim iKyCount As Integer = 0

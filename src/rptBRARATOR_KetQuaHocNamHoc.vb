@@ -20,7 +20,7 @@ Public Class rptBRARATOR_KetQuaHocNamHoc
         Me.Tieu_de_chuc_danh1.Text = ReportModel.Tieu_de_chuc_danh1
         Me.Tieu_de_nguoi_ki1.Text = ReportModel.Tieu_de_nguoi_ki1
         Me.Tieu_de_chuc_danh2.Text = ReportModel.Tieu_de_chuc_danh2
-        Me.Tieu_de_chuc_danh2.Text = ReportModel.Tieu_de_chuc_danh2
+        Me.Tieu_de_nguoi_ki2.Text = ReportModel.Tieu_de_nguoi_ki2
 
 
         ' Insert positions: rows 1 and 4 start after the seven fixed student columns, while rows 2

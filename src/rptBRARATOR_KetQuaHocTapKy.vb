@@ -14,7 +14,7 @@ Public Class rptBRARATOR_KetQuaHocTapKy
         Tieu_de_nguoi_ki1.Text = ReportModel.Tieu_de_nguoi_ki1
         Tieu_de_chuc_danh2.Text = ReportModel.Tieu_de_chuc_danh2
 
-        Tieu_de_chuc_danh2.Text = ReportModel.Tieu_de_chuc_danh2
+        Tieu_de_nguoi_ki2.Text = ReportModel.Tieu_de_nguoi_ki2
 
         '*******************Them cot mon hoc************************
         Dim indexOfTenMon = 7

@@ -17,7 +17,7 @@ Public Class rptBRARATOR_KetQuaHocToanKhoa
         Me.Tieu_de_chuc_danh1.Text = ReportModel.Tieu_de_chuc_danh1
         Me.Tieu_de_nguoi_ki1.Text = ReportModel.Tieu_de_nguoi_ki1
         Me.Tieu_de_chuc_danh2.Text = ReportModel.Tieu_de_chuc_danh2
-        Me.Tieu_de_chuc_danh2.Text = ReportModel.Tieu_de_chuc_danh2
+        Me.Tieu_de_nguoi_ki2.Text = ReportModel.Tieu_de_nguoi_ki2
 
         ' Rows 2 and 3 start at index 1 because their cell 0 spans the seven fixed student
         ' columns; those weights add up to its 3.279.

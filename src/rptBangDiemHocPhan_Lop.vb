@@ -64,8 +64,8 @@ Public Class rptBangDiemHocPhan_Lop
         TB4.DataBindings.Add("Text", Me.DataSource, "TBCHT")
         TBTL4.DataBindings.Add("Text", Me.DataSource, "TBCTL")
 
-        TCTL.DataBindings.Add("Text", Me.DataSource, "So_hoc_trinh")
-        TCHK.DataBindings.Add("Text", Me.DataSource, "So_hoc_trinh_tl")
+        TCTL.DataBindings.Add("Text", Me.DataSource, "So_hoc_trinh_tl")
+        TCHK.DataBindings.Add("Text", Me.DataSource, "So_hoc_trinh")
         DTBHB.DataBindings.Add("Text", Me.DataSource, "TBCHB")
         Phan_loai.DataBindings.Add("Text", Me.DataSource, "Xep_loai")
 

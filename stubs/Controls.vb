@@ -371,10 +371,10 @@ Namespace DevExpress.XtraReports.UI
             End Get
         End Property
 
-        ''' <summary>The controls printed after this one, in order.</summary>
+        ''' <summary>The controls printed after this one, in order: top to bottom, then left to right, as XtraReports raises their BeforePrint.</summary>
         Friend Overridable ReadOnly Property PrintedChildren As IEnumerable(Of XRControl)
             Get
-                Return Controls
+                Return Controls.OrderBy(Function(x) x.LocationFloat.Y).ThenBy(Function(x) x.LocationFloat.X)
             End Get
         End Property
 

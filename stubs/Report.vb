@@ -309,6 +309,13 @@ Namespace DevExpress.XtraReports.UI
             Return If(p Is Nothing, Nothing, p.GetValue(row, Nothing))
         End Function
 
+        Private Shared Function HasColumn(row As Object, columnName As String) As Boolean
+            Dim drv = TryCast(row, DataRowView)
+            Dim dr = If(drv IsNot Nothing, drv.Row, TryCast(row, DataRow))
+            If dr IsNot Nothing Then Return dr.Table.Columns.Contains(columnName)
+            Return row IsNot Nothing AndAlso row.GetType().GetProperty(columnName) IsNot Nothing
+        End Function
+
         Private Shared Function IsNull(v As Object) As Boolean
             Return v Is Nothing OrElse TypeOf v Is DBNull
         End Function
@@ -378,6 +385,10 @@ Namespace DevExpress.XtraReports.UI
                     Case DevExpress.XtraPrinting.PageInfo.DateTime : value = Date.Now
                 End Select
                 If value IsNot Nothing Then text = FormatValue(value, If(String.IsNullOrEmpty(pageInfo.Format), Nothing, pageInfo.Format))
+            End If
+            ' Mail merge: "[Column]" in a printed text takes the current row's value of that column.
+            If text IsNot Nothing AndAlso text.Contains("[") Then
+                text = Regex.Replace(text, "\[([^\[\]]+)\]", Function(m) If(HasColumn(CurrentRow(), m.Groups(1).Value), FormatValue(ValueOf(CurrentRow(), m.Groups(1).Value), Nothing), m.Value))
             End If
             If c.ProcessDuplicatesMode <> ProcessDuplicatesMode.Leave AndAlso TypeOf c.Band Is DetailBand Then
                 Dim key = If(c.ProcessDuplicatesTarget = ProcessDuplicatesTarget.Tag, c.Tag, CObj(text))
