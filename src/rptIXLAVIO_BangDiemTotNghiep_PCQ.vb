@@ -20,7 +20,7 @@ Public Class rptIXLAVIO_BangDiemTotNghiep_PCQ
             If IsDate(dtBaoCao.Rows(0)("Ngay_in").ToString) Then
                 Dim vDate As Date = CDate(dtBaoCao.Rows(0)("Ngay_in").ToString)
                 ' The day is always two digits, e.g. 5 becomes "05".
-                Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_noi_ki & ", ngày " & vDate.ToString("dd") & " tháng " & vDate.Month.ToString(IIf(Now.Month <= 2, "D2", "")) & " năm " & vDate.ToString("yyyy")
+                Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_noi_ki & ", ngày " & vDate.ToString("dd") & " tháng " & vDate.Month.ToString(IIf(vDate.Month <= 2, "D2", "")) & " năm " & vDate.ToString("yyyy")
 
             End If
 
@@ -127,7 +127,7 @@ Public Class rptIXLAVIO_BangDiemTotNghiep_PCQ
 
     End Sub
 
-    Private Sub ReportFooter_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles ReportFooter.BeforePrint
+    Private Sub ReportFooter_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles So_tin_chi_tl.BeforePrint
         ' Exempt credits are added to the printed total, so 130 + 5 shows "135" and "(Số tín chỉ
         ' miễn học: 05)". With zero or fewer, the bound value and the designer text stay.
         Dim So_tin_chi_mien_hoc As Integer = GetCurrentColumnValue("So_tin_chi_mien_hoc")

@@ -130,7 +130,7 @@ Public Class rptIXLAVIO_KetQuaXetTN
         Kha_group.Text = sum_kha.ToString
         Xs_group.Text = sum_xs.ToString
         TB_group.Text = sum_tb.ToString
-        So_luong_sv_k_du_dk_group.Text = sum_so_sv_TN.ToString
+        So_luong_sv_k_du_dk_group.Text = sum_so_sv_k_du_dk.ToString
         ' The division is floating point, so when the group has no graduates the text shows NaN or
         ' Infinity rather than throwing.
         Ty_le_xs_group.Text = Math.Round((sum_xs * 100) / sum_so_sv_TN, 2).ToString

@@ -164,7 +164,7 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan
         Me.Nien_khoa.Text = Me.Nien_khoa.Text.Substring(0, 4) & " - " & Me.Nien_khoa.Text.Substring(5, 4)
     End Sub
 
-    Private Sub ReportFooter_BeforePrint(sender As Object, e As PrintEventArgs) Handles ReportFooter.BeforePrint
+    Private Sub ReportFooter_BeforePrint(sender As Object, e As PrintEventArgs) Handles So_tin_chi_tl.BeforePrint
         ' Exempt credits are added to the accumulated total, so 140 accumulated and 5 exempt print
         ' "145" followed by "(Số tín chỉ miễn học: 05)". The cell widths shrink to make room for
         ' that note and stay at their designer weights otherwise.

@@ -137,7 +137,7 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_ENG
         Nien_khoa.Text = Nien_khoa.Text.Substring(0, 4) & " - " & Nien_khoa.Text.Substring(5, 4)
     End Sub
 
-    Private Sub ReportFooter_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles ReportFooter.BeforePrint
+    Private Sub ReportFooter_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles So_tin_chi_tl.BeforePrint
         ' CInt throws if the column is DBNull.
         Dim So_tin_chi_mien_hoc As Integer = CInt(Me.Report.GetCurrentColumnValue("So_tin_chi_mien_hoc"))
         Dim So_tin_chi_tl As Double = CDbl(Me.Report.GetCurrentColumnValue("So_tin_chi_tl"))

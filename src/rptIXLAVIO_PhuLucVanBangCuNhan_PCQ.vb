@@ -165,7 +165,7 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_PCQ
         Nien_khoa.Text = Nien_khoa.Text.Substring(0, 4) & " - " & Nien_khoa.Text.Substring(5, 4)
     End Sub
 
-    Private Sub ReportFooter_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles ReportFooter.BeforePrint
+    Private Sub ReportFooter_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles So_tin_chi_tl.BeforePrint
         ' When exempted credits exist, the printed total includes them. For example, 120 + 10
         ' prints 130 with "(Số tín chỉ miễn học: 10)". The cells are also resized to fit the note.
         Dim mSo_tin_chi_mien_hoc As Integer = Report.GetCurrentColumnValue("So_tin_chi_mien_hoc")

@@ -140,7 +140,7 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_PCQ_ENG
         Nien_khoa.Text = Nien_khoa.Text.Substring(0, 4) & " - " & Nien_khoa.Text.Substring(5, 4)
     End Sub
 
-    Private Sub ReportFooter_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles ReportFooter.BeforePrint
+    Private Sub ReportFooter_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles So_tin_chi_tl.BeforePrint
         ' isTotNghiep holds the exempted-credit count and soTCMH the accumulated credits. Example:
         ' 120 accumulated and 10 exempted prints "130" and "(Number of exempted credits: 10)".
         Dim isTotNghiep As Integer = CInt(Me.Report.GetCurrentColumnValue("So_tin_chi_mien_hoc"))

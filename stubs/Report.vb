@@ -221,13 +221,13 @@ Namespace DevExpress.XtraReports.UI
                 If detail IsNot Nothing Then PrintBand(detail, lines)
                 Dim closing = If(i = _rows.Count - 1, 0, FirstChangedGroup(i + 1))
                 For g = _groups.Count - 1 To closing Step -1
-                    Dim level = _groups(g).Level
+                    Dim level = _groups.Count - 1 - g ' levels run 0 (innermost) upwards without gaps, as DevExpress renumbers them
                     For Each f In footers.Where(Function(x) x.Level = level)
                         PrintBand(f, lines)
                     Next
                 Next
             Next
-            For Each f In footers.Where(Function(x) Not _groups.Any(Function(g) g.Level = x.Level))
+            For Each f In footers.Where(Function(x) x.Level >= _groups.Count)
                 PrintBand(f, lines)
             Next
             PrintBands(Of ReportFooterBand)(lines)
@@ -385,6 +385,8 @@ Namespace DevExpress.XtraReports.UI
                 c.LastDuplicateKey = key
                 If same Then text = ""
             End If
+            ' Fields embedded in the text, "[Column]", print the current row's value.
+            text = Regex.Replace(If(text, ""), "\[([^\[\]]+)\]", Function(m) If(GetCurrentColumnValue(m.Groups(1).Value) Is Nothing, m.Value, FormatValue(GetCurrentColumnValue(m.Groups(1).Value), Nothing)))
             Return If(text, "").Replace(vbCrLf, " ").Replace(vbLf, " ").Replace(vbCr, " ")
         End Function
 
@@ -428,7 +430,7 @@ Namespace DevExpress.XtraReports.UI
                 Dim g As GroupHeaderBand = TryCast(band, GroupHeaderBand)
                 If g Is Nothing AndAlso TypeOf band Is GroupFooterBand Then
                     Dim level = CType(band, GroupFooterBand).Level
-                    g = _groups.FirstOrDefault(Function(x) x.Level = level)
+                    If level < _groups.Count Then g = _groups(_groups.Count - 1 - level)
                 End If
                 If g Is Nothing Then g = _groups(_groups.Count - 1)
                 Dim gi = _groups.IndexOf(g)
