@@ -20,7 +20,7 @@ Public Class rptIXLAVIO_BangDiemTotNghiep_PCQ
             If IsDate(dtBaoCao.Rows(0)("Ngay_in").ToString) Then
                 Dim vDate As Date = CDate(dtBaoCao.Rows(0)("Ngay_in").ToString)
                 ' The day is always two digits, e.g. 5 becomes "05".
-                Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_noi_ki & ", ngày " & vDate.ToString("dd") & " tháng " & vDate.Month.ToString(IIf(Now.Month <= 2, "D2", "")) & " năm " & vDate.ToString("yyyy")
+                Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_noi_ki & ", ngày " & vDate.ToString("dd") & " tháng " & vDate.Month.ToString(IIf(vDate.Month <= 2, "D2", "")) & " năm " & vDate.ToString("yyyy")
 
             End If
 
