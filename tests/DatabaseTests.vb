@@ -59,7 +59,7 @@ Public Class DatabaseTests
         report.Binding("5", "5", "7.5", "7.5", "3.2", "Khá")
         Dim lines = Print(report)
         ' The birth date comes through CONVERT(VARCHAR(10), Ngay_sinh, 103); rows are numbered as they print.
-        Assert.StartsWith("05/03/2001 | Kế toán | Ngành: | Ngày sinh: | 2020-2024 | SV001 | Nguyễn Văn An", lines(0))
+        Assert.EndsWith("Họ và tên sinh viên:  | Nguyễn Văn An | Mã SV:  | SV001 | Ngày sinh: | 05/03/2001 | Khóa:  | 2020-2024 | Ngành: | Kế toán", lines(0))
         Assert.Contains("1 | M1 | Toán | 3 | 8.5 | A | 4 | ", lines)
         Assert.Contains("2 | M2 | Lý | 2 | 6 | C | 2 | ", lines)
     End Sub
@@ -70,7 +70,7 @@ Public Class DatabaseTests
         Dim years = Table({"Nam_hoc", "XepLoaiHTHK1", "TBCRLHK1", "XepLoaiRLHK1", "TBCH4HK1", "XepLoaiHTHK2", "TBCRLHK2", "XepLoaiRLHK2", "TBCH4HK2", "XepLoaiHTNam", "TBCRLNam", "XepLoaiRLNam", "TBCH4Nam"},
                           {"2022-2023", "Khá", 80, "Tốt", 3.1, "Giỏi", 85, "Tốt", 3.4, "Khá", 82.5, "Tốt", 3.25})
         Dim lines = Print(New rptPELRINO_BangDiemKetNapDang_NEW(years, "1"))
-        Assert.Contains("Chính quy | Khóa học: | 2020-2024 | Mã SV: | SV001 | Kế toán doanh nghiệp | Kinh tế | Khoa: | Chuyên ngành: | Kế toán | K65A | Nguyễn Văn An", lines(0))
+        Assert.EndsWith("Họ và tên:  | Nguyễn Văn An | Mã SV: | SV001 | Lớp: | K65A | Chuyên ngành: | Kế toán doanh nghiệp | Ngành: | Kế toán | Khoa: | Kinh tế | Khóa học: | 2020-2024 | Hệ đào tạo: | Chính quy", lines(0))
         Assert.Contains("2022-2023 | 3.1 | Khá | 80 | Tốt | 3.4 | Giỏi | 85 | Tốt | 3.25 | Khá | 82.5 | Tốt | ", lines)
     End Sub
 
@@ -84,7 +84,7 @@ Public Class DatabaseTests
                                   {"K65", "K65B", 20, 2, 0.1, 0.04, 0.02, 18, 0.9})
         report.binding()
         Dim lines = Print(report)
-        Assert.StartsWith("TRƯỜNG ĐẠI HỌC MẪU | ", lines(0))
+        Assert.StartsWith(" | CỘNG HÒA XÃ HỘI CHỦ NGHĨA VIỆT NAM | TRƯỜNG ĐẠI HỌC MẪU | ", lines(0))
         Assert.Contains(lines, Function(l) l.StartsWith("K65A | 40 | 5 | 12.50% | "))
         ' The course footer sums the classes: 60 students, 7 excellent.
         Assert.Contains(lines, Function(l) l.StartsWith("Tổng khóa | 60 | 7 | "))
@@ -113,7 +113,7 @@ Public Class DatabaseTests
         Assert.Contains("1 | Toán | 3 | 8.5 | 4 | A", lines)
         Assert.Contains("2 | Triết học | 2 | 6 | 2 | C", lines)
         ' The stored titles win over ReportModel's.
-        Assert.Contains(lines, Function(l) l.Contains(" | Nguyễn Văn Ký | HIỆU TRƯỞNG | Khá | 130 | "))
+        Assert.Contains(lines, Function(l) l.EndsWith(" | 130 | - Điểm trung bình chung toàn khóa (Thang điểm 4) | : | 3.2 | - Xếp hạng tốt nghiệp | : | Khá | HIỆU TRƯỞNG | Nguyễn Văn Ký"))
         Assert.Contains("Tốt nghiệp theo Quyết định số: 12/QĐ, ngày 04 tháng 7 năm 2023 của Viện Minh Họa", lines)
     End Sub
 
@@ -124,7 +124,8 @@ Public Class DatabaseTests
         report.SetupDatasource(Courses())
         Dim lines = Print(report)
         Assert.Contains("1 | Toán | 3 | 8.5 | 4 | A", lines)
-        Assert.Contains(lines, Function(l) l.Contains(" | Tốt | - Xếp loại rèn luyện | - Điểm rèn luyện | 85 | ") AndAlso l.Contains(" | KT. HIỆU TRƯỞNG | "))
+        ' Texts print by position: the label "- Điểm rèn luyện" sits 0.00001 lower than the others of its row.
+        Assert.Contains(lines, Function(l) l.StartsWith(": | 85 | - Xếp loại rèn luyện | Tốt | - Điểm rèn luyện | ") AndAlso l.Contains(" | KT. HIỆU TRƯỞNG | "))
     End Sub
 
     <Fact>

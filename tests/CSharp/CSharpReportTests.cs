@@ -40,12 +40,12 @@ public class CSharpReportTests
         return Print(report);
     }
 
-    // Each year prints its semester II and semester I subreports (in the designer's order), each numbered from 1.
+    // Each year prints its semester I subreport (left) before its semester II one (right), each numbered from 1.
     static void AssertYearsHoldTheirOwnCourses(string[] lines)
     {
         var courseRows = lines.Where(l => System.Text.RegularExpressions.Regex.IsMatch(l, @"^\d+ \| ")).ToArray();
-        Assert.Equal(new[] { "1 | Tin học | 2 | 9.0 | 0.0", "1 | Toán cao cấp | 3 | 4.0 | 6.5", "2 | Triết học | 2 | 7.0 | 0.0",
-                             "1 | Kế toán | 3 | 5.5 | 0.0", "1 | Kinh tế vi mô | 3 | 8.0 | 0.0" }, courseRows);
+        Assert.Equal(new[] { "1 | Toán cao cấp | 3 | 4.0 | 6.5", "2 | Triết học | 2 | 7.0 | 0.0", "1 | Tin học | 2 | 9.0 | 0.0",
+                             "1 | Kinh tế vi mô | 3 | 8.0 | 0.0", "1 | Kế toán | 3 | 5.5 | 0.0" }, courseRows);
     }
 
     [Fact]
