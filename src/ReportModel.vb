@@ -140,6 +140,16 @@ Public Module ReportModel
     ''' <summary>The signed-in user, which the calling program sets.</summary>
     Public Property gobjUser As New NguoiDung()
 
+    ''' <summary>The print settings of each function code, which the calling program sets.</summary>
+    Public ReadOnly Property ThietLapIn As New Dictionary(Of Integer, LordeLix)
+
+    ''' <summary>The print settings of a function code; Nothing where the program set none.</summary>
+    Public Function GetReportTheoChucNang(chucNang As Integer) As LordeLix
+        Dim value As LordeLix = Nothing
+        ThietLapIn.TryGetValue(chucNang, value)
+        Return value
+    End Function
+
     ''' <summary>", ngày 16 tháng 9 năm 2022" for today: the text that follows the place of signing.</summary>
     Public Function GetReportDate() As String
         Return GetReportDate(Date.Today)
@@ -237,5 +247,13 @@ End Module
 Public Class NguoiDung
     Public Property ID_dv As Integer
     Public Property UserID As Integer
+End Class
+
+''' <summary>The print settings of one function code (ChucNang): signers' titles and names, row height.</summary>
+Public Class LordeLix
+    Public Property Tieu_de_chuc_danh3 As String = ""
+    Public Property Tieu_de_chuc_danh4 As String = ""
+    Public Property Tieu_de_nguoi_ki4 As String = ""
+    Public Property Chieu_cao_dong As Double
 End Class
 End Namespace
