@@ -74,7 +74,7 @@ Public Class rptLANNERIA_DanhSachSinhVienNoChungChi_TongHop
 
     Private Sub Detail_BeforePrint(sender As Object, e As PrintEventArgs) Handles Detail.BeforePrint
         Dim sThieu As String = ""
-        If CInt(Report.GetCurrentColumnValue("So_tin_chi_yeu_cau_CTrDT")) < CInt(Report.GetCurrentColumnValue("So_tin_chi_yeu_cau_CTrDT")) Then
+        If CInt(Report.GetCurrentColumnValue("So_tin_chi_tl")) < CInt(Report.GetCurrentColumnValue("So_tin_chi_yeu_cau_CTrDT")) Then
             sThieu = "Tín chỉ tl"
         End If
         ' Only an exact "X" counts as missing. A DBNull value converts to an empty string and is
@@ -96,7 +96,7 @@ Public Class rptLANNERIA_DanhSachSinhVienNoChungChi_TongHop
         If Report.GetCurrentColumnValue("Thieu_chung_chi_ngoai_ngu2").ToString = "X" Then
             sThieu = IIf(sThieu <> "", sThieu & "; ", "") & "NN2"
         End If
-        If sThieu <> "" Then Ghi_chu.Text = "Thiếu " & sThieu
+        Ghi_chu.Text = IIf(sThieu <> "", "Thiếu " & sThieu, "")
 
     End Sub
 

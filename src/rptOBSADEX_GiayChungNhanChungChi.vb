@@ -32,7 +32,7 @@ Public Class rptOBSADEX_GiayChungNhanChungChi
         Me.Ho_ten.Text = Me.Ho_ten.Text.ToUpper
     End Sub
 
-    Private Sub Ngay_to_chuc_BeforePrint(sender As Object, e As PrintEventArgs)
+    Private Sub Ngay_to_chuc_BeforePrint(sender As Object, e As PrintEventArgs) Handles Ngay_to_chuc.BeforePrint
         If (IsDate(Me.Report.GetCurrentColumnValue("Tu_ngay"))) And (IsDate(Me.Report.GetCurrentColumnValue("Den_ngay"))) Then
             Dim Tu_ngay As Date = Me.Report.GetCurrentColumnValue("Tu_ngay")
             Dim Den_ngay As Date = Me.Report.GetCurrentColumnValue("Den_ngay")

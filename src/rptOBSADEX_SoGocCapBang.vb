@@ -44,7 +44,7 @@ Public Class rptOBSADEX_SoGocCapBang
         So_hieu.DataBindings.Add("Text", DataSource, "So_hieu")
         So_vao_so.DataBindings.Add("Text", DataSource, "So_vao_so")
     End Sub
-    Private Sub Huyen_Tinh_NS_BeforePrint(sender As Object, e As Printing.PrintEventArgs)
+    Private Sub Huyen_Tinh_NS_BeforePrint(sender As Object, e As Printing.PrintEventArgs) Handles Huyen_Tinh_NS.BeforePrint
         Huyen_Tinh_NS.Text = Huyen_Tinh_NS.Text.Replace("Tỉnh ", "")
         Huyen_Tinh_NS.Text = Huyen_Tinh_NS.Text.Replace("Thành phố ", "")
     End Sub

@@ -388,6 +388,9 @@ Namespace DevExpress.XtraReports.UI
         ''' <summary>The last value a duplicate check saw, for ProcessDuplicatesMode.</summary>
         Friend LastDuplicateKey As Object
 
+        ''' <summary>The text with "[Column]" fields that mail merge fills at each print.</summary>
+        Friend MergeTemplate As String
+
         Protected Friend Overridable Sub OnBeforePrint(e As PrintEventArgs)
             RaiseEvent BeforePrint(Me, e)
         End Sub

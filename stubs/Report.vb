@@ -397,6 +397,14 @@ Namespace DevExpress.XtraReports.UI
                 Dim m = Regex.Match(x.Expression.Trim(), "^\[([^\]]+)\]$")
                 If m.Success Then SetBound(c, x.PropertyName, GetCurrentColumnValue(m.Groups(1).Value), Nothing)
             Next
+            ' Mail merge: "[Column]" in an unbound text takes the current row's value of that column.
+            If c.PrintsText AndAlso c.DataBindings("Text") Is Nothing Then
+                If c.MergeTemplate Is Nothing AndAlso Regex.IsMatch(If(c.Text, ""), "\[[^\]]+\]") Then c.MergeTemplate = c.Text
+                If c.MergeTemplate IsNot Nothing Then
+                    Dim dr = TryCast(CurrentRow(), DataRowView)
+                    c.Text = Regex.Replace(c.MergeTemplate, "\[([^\]]+)\]", Function(f) If(dr IsNot Nothing AndAlso dr.Row.Table.Columns.Contains(f.Groups(1).Value), FormatValue(dr(f.Groups(1).Value), Nothing), f.Value))
+                End If
+            End If
         End Sub
 
         Private Shared Sub SetBound(c As XRControl, propertyName As String, value As Object, format As String)
