@@ -112,7 +112,7 @@ Public Class Batch2Tests
         Dim baoCao = Table({"Tieu_de", "Nguoi_lap_tpm", "Ho_ten_nguoi_lap_tmp", "Chieu_cao_dong_diem_PLVB"}, {"", "NGƯỜI LẬP BIỂU", "", 30})
         Dim lines = Print(New rptBangKetQuaHocTap_ToanKhoa_QUABETRO("KẾT QUẢ HỌC TẬP", TranscriptMain(), True, baoCao, TranscriptCourses(), True))
         Assert.Contains("1 | Toán | 3 | 8.5 | 3.5 | B+ |  | 2 | Lý | 2 | 6.0 | 2.0 | C", lines)
-        Assert.True(Has(lines, "NGƯỜI LẬP BIỂU", "| 3.2 | 7.9 |"))
+        Assert.True(Has(lines, "NGƯỜI LẬP BIỂU", "thang điểm 10: | 7.9 | Trung bình chung tích lũy theo thang điểm 4: | 3.2"))
         Assert.False(Has(lines, "Khá"))
     End Sub
 
@@ -132,7 +132,7 @@ Public Class Batch2Tests
     <Fact>
     Public Sub BangTotNghiepCuNhan_DatesTheDiplomaFromTheDecision()
         Dim lines = Print(New rptBangTotNghiep_CuNhan(DiplomaRows(#9/7/2014#)))
-        Assert.True(Has(lines, "07 | September 2014", "| 09 | 07 |", "Nguyen Van An", "V123"))
+        Assert.True(Has(lines, "07 | September 2014", "| 07 | 09 | 2014 |", "Nguyen Van An", "V123"))
     End Sub
 
     <Fact>
@@ -179,8 +179,8 @@ Public Class Batch2Tests
         Assert.Contains("Xuất sắc | 1 | 2 | Giỏi | 1 | 3 | Khá | 1 | 4 | Trung bình | 0 | 5 | Tổng số sinh viên TN | 3", tallies(0))
         ' "Trung bình khá" matches no tally.
         Assert.Contains("Xuất sắc | 0 | 2 | Giỏi | 0 | 3 | Khá | 0 | 4 | Trung bình | 0 | 5 | Tổng số sinh viên TN | 1", tallies(1))
-        Assert.True(Has(lines, "NGÀNH: KT K10 | 2/"))
-        Assert.True(Has(lines, "NGÀNH: KT K11 | 1/"))
+        Assert.True(Has(lines, "2/ | NGÀNH: KT K10"))
+        Assert.True(Has(lines, "1/ | NGÀNH: KT K11"))
     End Sub
 
     <Fact>
@@ -198,7 +198,7 @@ Public Class Batch2Tests
         Dim lines = Bound(report, Table({"Ten_giay_to", "Ngay_tra", "Da_tra1", "Ghi_chu_tra", "Ho_ten", "Ngay_sinh", "Ten_lop"},
                                         {"Học bạ", #1/2/2022#, "x", "", "An", #3/5/2001#, "L1"},
                                         {"Bằng THPT", Nothing, "", "chưa trả", "An", #3/5/2001#, "L1"}))
-        Assert.True(Has(lines, "05/03/2001 | An | L1", "DANH SÁCH GIẤY TỜ TRẢ"))
+        Assert.True(Has(lines, "DANH SÁCH GIẤY TỜ TRẢ | Họ và tên: | An | Ngày sinh: | 05/03/2001 | Tên lớp: | L1"))
         Assert.Contains("1 | Học bạ | 02/01/2022 | x | ", lines)
         Assert.Contains("2 | Bằng THPT |  |  | chưa trả", lines)
     End Sub
@@ -323,8 +323,7 @@ Public Class Batch2Tests
         Dim lines = Print(New rptGiayXacVayVonTaiChinh(Table({"Ho_ten", "Ngay_sinh", "Gioi_tinh", "CMND", "Ngay_cap", "Ten_nganh", "Nien_khoa", "Ma_sv", "So_tien_hoc_phi"},
                                                              {"Nguyễn Văn An", #3/5/2001#, "Nam", "0123", Nothing, "CNTT", "2019-2023", "SV1", 1200000})))
         Dim text = String.Join(vbLf, lines)
-        Assert.Contains("CMND: | 0123 | Giới tính: | Nam", text)
-        Assert.Contains("05/03/2001", text)
+        Assert.Contains("Ngày sinh: | 05/03/2001 | Giới tính: | Nam | CMND: | 0123", text)
         Assert.Equal(2, text.Split({"Nguyễn Văn An"}, StringSplitOptions.None).Length - 1)
     End Sub
 
@@ -332,7 +331,8 @@ Public Class Batch2Tests
     Public Sub BanSaoBangTN_FillsTheCopyFromTheRegister()
         Dim lines = Print(New rptIXLAVIO_BanSaoBangTN(Table({"Ho_ten", "Ngay_sinh", "Ten_nganh", "Nien_khoa", "So_hieu", "So_vao_so"},
                                                             {"Nguyễn Văn An", #3/5/2001#, "CNTT", "2019-2023", "A1", "V1"})))
-        Assert.True(Has(lines, "| Nguyễn Văn An | 05/03/2001 |  | CNTT | 2019-2023 |", "| A1 |", "Số vào sổ cấp bản sao: | V1"))
+        Assert.True(Has(lines, "Cấp cho: | Nguyễn Văn An | Giới tính: |  | Ngày, tháng, năm sinh: | 05/03/2001 | Nơi sinh: |  | Ngành đào tạo: | CNTT | Khóa học: | 2019-2023",
+                         "Số hiệu văn bằng: | A1", "Số vào sổ gốc cấp văn bằng: | V1 | Số vào sổ cấp bản sao: | "))
     End Sub
 
     <Fact>
@@ -341,7 +341,7 @@ Public Class Batch2Tests
         Assert.Contains("1 | I | Toán | 3 | 8,5 | B+ | 3,5", lines)
         Assert.Contains("2 | III | Lý | 2 | 6,0 | C | 2", lines)
         Assert.True(Has(lines, "Nguyễn Văn An", "| Nam Định |", "2019 - 2023"))
-        Assert.True(Has(lines, "Số tín chỉ được miễn học:      07", "Điểm tích lũy thang điểm 10: | 8,1 | 3,5 | , ngày 08 tháng 02 năm 2023", "Xếp loại rèn luyện: | Tốt"))
+        Assert.True(Has(lines, "Số tín chỉ được miễn học:      07", "Xếp loại rèn luyện: | Tốt | Điểm tích lũy thang điểm 10: | 8,1 | 3,5 | Điểm tích lũy thang điểm 4: | , ngày 08 tháng 02 năm 2023"))
     End Sub
 
     <Fact>
@@ -349,7 +349,7 @@ Public Class Batch2Tests
         Dim lines = Print(New rptIXLAVIO_BangDiemTongKetHocTap_HocKy(TermSummaryRows(), Subjects(), RankCounts(), "TIÊU ĐỀ 1", "TIÊU ĐỀ 2", 2))
         Assert.True(Has(lines, "| Ngày sinh | Toán | Lý | Số tín chỉ |", "| T10 | Chữ | T4 | T10 | Chữ | T4 |", "Số thứ tự | (1) | (2) | Số tín chỉ | 3 | 2"))
         Assert.Contains("1 | SV1 | Nguyễn | An | 05/03/2001 | 8,5 | B+ | 3.5 |  |  |  | 5 | 5 | 7,46 | 3,10 | 7,46 | 3,10 | Khá", lines)
-        Assert.True(Has(lines, "Xuất sắc: | Giỏi: | 0 | 2 | 0 | 1"))
+        Assert.True(Has(lines, "Xuất sắc: | 0 | Khá: | Yếu: | 1 | 0 | Giỏi: | 2 | Trung bình: | Kém: | 0 | 0"))
     End Sub
 
     <Fact>
@@ -371,7 +371,7 @@ Public Class Batch2Tests
         ' A term of a year: no term column, no conduct rank, study (not cumulative) averages in two decimals.
         Dim term = Print(New rptIXLAVIO_BangDiemHocTap_ToanKhoa(ScoreSheetRows("", 0), 1, "2020-2021", "BẢNG ĐIỂM", "0", False, PrintedDate()))
         Assert.Contains("1 | Toán | 3 | 8,5 | B+ | 3,5", term)
-        Assert.True(Has(term, "Tổng số tín chỉ học tập: | 15 | Điểm học tập thang điểm 10: | 7,50 | 3,00"))
+        Assert.True(Has(term, "Tổng số tín chỉ học tập: | 15 | Xếp loại học tập: | Giỏi | Điểm học tập thang điểm 10: | 7,50 | 3,00"))
         Assert.False(Has(term, "Xếp loại rèn luyện"))
         Assert.False(Has(term, "miễn học"))
         ' A whole year: the term column shows each row's Hoc_ky in Roman numerals.
@@ -414,7 +414,7 @@ Public Class Batch2Tests
         ' A diploma number replaces the blank; a non-date enrolment leaves the date empty.
         Dim appendix = Print(New rptBangDiem_PhuLucBangCuNhan_QUABETRO(AppendixMain("B-0042", "chưa rõ"), AppendixCourses(), "PHỤ LỤC", Nothing))
         Assert.True(Has(appendix, "Số hiệu Bằng cử nhân: | B-0042"))
-        Assert.True(Has(appendix, "Ngày nhập học: |  | Ngành đào tạo:"))
+        Assert.True(Has(appendix, "Ngày nhập học: |  | 05/03/2001"))
         ' No report settings row and ranks shown: the caller's title stays and both ranks print.
         Dim baoCao = Table({"Tieu_de", "Nguoi_lap_tpm", "Ho_ten_nguoi_lap_tmp", "Chieu_cao_dong_diem_PLVB"})
         Dim transcript = Print(New rptBangKetQuaHocTap_ToanKhoa_QUABETRO("KẾT QUẢ HỌC TẬP", TranscriptMain(), True, baoCao, TranscriptCourses(), False))
