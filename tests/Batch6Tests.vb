@@ -111,7 +111,8 @@ Public Class Batch6Tests
         Dim report As New rptZALTERIA_DanhSachSinhVien_CanhBao_TheoLop(Warnings(), "TIÊU ĐỀ", settingsRow, "Tổng hợp")
         Dim lines = Print(report)
         Assert.True(Has(lines, "TIÊU ĐỀ ĐÃ LƯU", ReportModel.Tieu_de_noi_ki & ReportModel.GetReportDate(#5/6/2023#), "Tổng hợp"))
-        Assert.True(Has(lines, "NGƯỜI LẬP | Lê Lập", "HIỆU TRƯỞNG"))
+        ' Signers print top to bottom, then left to right: the titles, then the names; title 4's name is blanked.
+        Assert.Contains(String.Join(" | ", "HIỆU TRƯỞNG", ReportModel.Tieu_de_chuc_danh2, "NGƯỜI LẬP", ReportModel.Tieu_de_nguoi_ki2, "", "Lê Lập"), lines)
         Assert.DoesNotContain(lines, Function(l) l.Contains("Bỏ qua"))
         Assert.Equal(30.0F, report.Bands.OfType(Of DevExpress.XtraReports.UI.DetailBand)().Single().HeightF)
     End Sub
@@ -196,7 +197,7 @@ Public Class Batch6Tests
         Dim lines = Print(report)
         Assert.True(Has(lines, "Hà Nam", "05.03.2001", "Nguyễn An", "Hà Nội"))
         Assert.Contains("[text of the certificate: the course completed and its result]", lines)
-        Assert.True(Has(lines, "Lê Ký | KT. GIÁM ĐỐC"))
+        Assert.True(Has(lines, "KT. GIÁM ĐỐC | Lê Ký"))
     End Sub
 
     <Fact>
@@ -250,10 +251,10 @@ Public Class Batch6Tests
         Dim report As New rpt_Mark_DSKhongDuDKDT(ExamList())
         report.binding("HỌC KỲ 1", "Toán cao cấp|MATH1", "3")
         Dim lines = Print(report)
-        Assert.True(Has(lines, "| 3 | Toán cao cấp |"))
+        Assert.True(Has(lines, "| Mô đun/ Môn học:  | Toán cao cấp | Số tín chỉ: | 3 |"))
         Assert.DoesNotContain(lines, Function(l) l.Contains("MATH1"))
         Assert.Contains("2 | SV2 | Bình |  | Nợ học phí | ", lines)
-        Assert.Contains(lines, Function(l) l.Contains("| 2 | Lập danh sách"))
+        Assert.Contains(lines, Function(l) l.StartsWith("Tổng số thí sinh :  | 2 | "))
     End Sub
 
     <Fact>
@@ -273,13 +274,13 @@ Public Class Batch6Tests
     <Fact>
     Public Sub NcsBienBanBLVACapHocVien_FillsHeaderFromArguments()
         Dim lines = Print(New rpt_NCS_BienBanBLVACapHocVien(Committee(), "Lê Học", "Đề tài X", "Kinh tế", "8310110", "TS. Hướng"))
-        Assert.True(Has(lines, "Đề tài X", "| Lê Học | Do NCS |", "8310110", "Kinh tế", "[members of the evaluation committee]"))
+        Assert.True(Has(lines, "Đề tài X", "| Do NCS | Khóa: | thực hiện | Lê Học |", "8310110", "Kinh tế", "[members of the evaluation committee]"))
     End Sub
 
     <Fact>
     Public Sub NcsBienBanHopHoiDongLuanAnTienSiCapCoSo_FillsHeaderFromArguments()
         Dim lines = Print(New rpt_NCS_BienBanHopHoiDongLuanAnTienSiCapCoSo(Committee(), "Lê Học", "Đề tài X", "Kinh tế", "8310110", "TS. Hướng"))
-        Assert.True(Has(lines, "Đề tài X", "| Lê Học | Của nghiên cứu sinh |", "8310110", "Kinh tế", "[questions raised]"))
+        Assert.True(Has(lines, "Đề tài X", "| Của nghiên cứu sinh | Lê Học | Khóa |", "8310110", "Kinh tế", "[questions raised]"))
     End Sub
 
     <Fact>
@@ -293,7 +294,7 @@ Public Class Batch6Tests
         Dim dt = Table({"Ten_luan_van_VN", "Ho_ten", "Chuyen_nganh", "Ma_chuyen_nganh", "Ho_ten_can_bo", "Thoi_gian", "Dia_diem"},
                        {"Luận văn X", "Lê Học", "Kinh tế", "8310110", "Trân trọng kính mời TS. Ánh", "8h ngày 1/6", "Phòng 1"})
         Dim lines = Print(New rpt_NCS_GiayMoiHopHoiDongDanhGia_QUABETRO(dt))
-        Assert.True(Has(lines, "Phòng 1 | 8h ngày 1/6", "Trân trọng kính mời TS. Ánh", "về đề tài ""Luận văn X"" cho học viên Lê Học.", "| 8310110 | Kinh tế |"))
+        Assert.True(Has(lines, "về đề tài ""Luận văn X"" cho học viên Lê Học. | Kinh tế | Ngành:  | Mã số: | 8310110 | Trân trọng kính mời TS. Ánh | 8h ngày 1/6 | Phòng 1 |"))
     End Sub
 
     <Fact>
@@ -374,7 +375,7 @@ Public Class Batch6Tests
         Assert.Equal(2, lines.Count(Function(l) l.StartsWith("Khoa: ")))
         Assert.Contains("Cộng Khoa | 18 | 9 | 9 | 1 | 3 | 9 | 5 | 1 | ", lines)
         Assert.Contains("Cộng Khoa | 5 | 1 | 4 | 2 | 1 | 3 | 1 | 0 | ", lines)
-        Assert.Contains(lines, Function(l) l.EndsWith("Tổng số | 23 | 10 | 13 | 3 | 4 | 12 | 6 | 1"))
+        Assert.Contains(lines, Function(l) l.StartsWith("Tổng số | 23 | 10 | 13 | 3 | 4 | 12 | 6 | 1 | In ngày "))
     End Sub
     ' ---- rules and branches ----
 
