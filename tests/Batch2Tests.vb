@@ -341,7 +341,7 @@ Public Class Batch2Tests
         Assert.Contains("1 | I | Toán | 3 | 8,5 | B+ | 3,5", lines)
         Assert.Contains("2 | III | Lý | 2 | 6,0 | C | 2", lines)
         Assert.True(Has(lines, "Nguyễn Văn An", "| Nam Định |", "2019 - 2023"))
-        Assert.True(Has(lines, "Số tín chỉ được miễn học:      07", "Xếp loại rèn luyện: | Tốt | Điểm tích lũy thang điểm 10: | 8,1 | 3,5 | Điểm tích lũy thang điểm 4: | , ngày 08 tháng 02 năm 2023"))
+        Assert.True(Has(lines, "Số tín chỉ được miễn học:      07", "Xếp loại rèn luyện: | Tốt | Điểm tích lũy thang điểm 10: | 8,1 | 3,5 | Điểm tích lũy thang điểm 4: | " & ReportModel.Tieu_de_noi_ki & ", ngày 08 tháng 02 năm 2023"))
     End Sub
 
     <Fact>
