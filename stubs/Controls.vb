@@ -389,6 +389,10 @@ Namespace DevExpress.XtraReports.UI
         ''' <summary>The last value a duplicate check saw, for ProcessDuplicatesMode.</summary>
         Friend LastDuplicateKey As Object
 
+        ''' <summary>A text's "[Column]" template, and what mail merge last made of it.</summary>
+        Friend MergeTemplate As String
+        Friend MergedText As String
+
         Protected Friend Overridable Sub OnBeforePrint(e As PrintEventArgs)
             RaiseEvent BeforePrint(Me, e)
         End Sub
