@@ -155,7 +155,7 @@ Partial Public Class rptPRIRIZA_PhuLucVanBang
     ''' Runs for each printed year. It builds a new subreport instance every time, so no filter or
     ''' data carries over from the previous year.
     ''' </summary>
-    Private Sub XrSubreport1_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs)
+    Private Sub XrSubreport1_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles XrSubreport1.BeforePrint
         subdata.DefaultView.RowFilter = ""
         ' Single quotes are doubled because the year is placed inside a quoted literal in the
         ' RowFilter expression. For example, a year of 2019-2020 gives the filter Nam_hoc =

@@ -16,9 +16,9 @@ Partial Public Class rptPriteLix_BangTongHopKQHTLopHe
     ''' their numerators.
     ''' </summary>
     Dim Tong3, Tong2, Tong1 As Int32
-    Dim Tong1Trung_binh_kha, Tong1Trung_binh, Tong1Yeu, Tong1Kem As Int32
-    Dim Tong2Trung_binh_kha, Tong2Trung_binh, Tong2Yeu, Tong2Kem As Int32
-    Dim Tong3Kha, Tong3Trung_binh_kha, Tong3Trung_binh, Tong3Yeu, Tong3Kem As Int32
+    Dim Tong1Xuat_sac, Tong1Gioi, Tong1Kha, Tong1Trung_binh_kha, Tong1Trung_binh, Tong1Yeu, Tong1Kem As Int32
+    Dim Tong2Xuat_sac, Tong2Gioi, Tong2Kha, Tong2Trung_binh_kha, Tong2Trung_binh, Tong2Yeu, Tong2Kem As Int32
+    Dim Tong3Xuat_sac, Tong3Gioi, Tong3Kha, Tong3Trung_binh_kha, Tong3Trung_binh, Tong3Yeu, Tong3Kem As Int32
     Dim STTLop As Int32
     Dim STT_Detail As Int32
 

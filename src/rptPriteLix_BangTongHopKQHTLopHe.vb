@@ -4,6 +4,22 @@ Namespace TorvoLor
 Partial Public Class rptPriteLix_BangTongHopKQHTLopHe
     Inherits DevExpress.XtraReports.UI.XtraReport
 
+    Private Nam As Integer = 0
+
+    Public Sub New(ByVal dt As DataTable, ByVal Tieu_de As String, ByVal Nam As String)
+        InitializeComponent()
+        Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo
+        Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
+        Tieu_de_ten_he.Text = Tieu_de
+        Tieu_de_ngay_ky.Text = ReportModel.Tieu_de_ngay_ki()
+        Tieu_de_chuc_danh4.Text = ReportModel.Tieu_de_chuc_danh4
+        Tieu_de_chuc_danh3.Text = ReportModel.Tieu_de_chuc_danh3
+        Tieu_de_nguoi_ki3.Text = ReportModel.Tieu_de_nguoi_ki3
+        Me.Nam = CInt(Nam)
+        Me.DataSource = dt
+        Call Binding()
+    End Sub
+
     Private Sub Binding()
         ' A new group starts when either ID_he or Ten_he_va_nam changes. Ten_he_va_nam is sorted
         ' descending inside each ascending ID_he.
