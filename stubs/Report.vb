@@ -309,6 +309,12 @@ Namespace DevExpress.XtraReports.UI
             Return If(p Is Nothing, Nothing, p.GetValue(row, Nothing))
         End Function
 
+        Private Function HasColumn(name As String) As Boolean
+            Dim drv = TryCast(CurrentRow(), DataRowView)
+            If drv IsNot Nothing Then Return drv.Row.Table.Columns.Contains(name)
+            Return CurrentRow() IsNot Nothing AndAlso CurrentRow().GetType().GetProperty(name) IsNot Nothing
+        End Function
+
         Private Shared Function IsNull(v As Object) As Boolean
             Return v Is Nothing OrElse TypeOf v Is DBNull
         End Function
@@ -368,7 +374,8 @@ Namespace DevExpress.XtraReports.UI
         End Function
 
         Private Function PrintedText(c As XRControl) As String
-            Dim text = c.Text
+            ' Mail merge: a [Column] in the text prints that column of the current row.
+            Dim text = Regex.Replace(If(c.Text, ""), "\[([^\[\]]+)\]", Function(m) If(HasColumn(m.Groups(1).Value), FormatValue(GetCurrentColumnValue(m.Groups(1).Value), Nothing), m.Value))
             Dim pageInfo = TryCast(c, XRPageInfo)
             If pageInfo IsNot Nothing Then
                 Dim value As Object = Nothing

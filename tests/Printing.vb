@@ -2,6 +2,9 @@ Imports System.IO
 Imports System.Text
 Imports DevExpress.XtraReports.UI
 
+' The report titles live in one module that the tests set: the tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Helpers the tests share: a DataTable from rows, and the text a report prints.</summary>
 Public Module Printing
     ''' <summary>A table whose columns are named by the first array and typed by the first row's values.</summary>
