@@ -62,12 +62,14 @@ Public Class rptPriteLix_ThongKe_SoLuotHoc_TheoNganh
 
     ''' <summary>
     ''' The rate is retakes per 100 enrolments, rounded to 2 places. For example, 37 of 450 gives
-    ''' 3700 / 450 = 8.2222, shown as 8.22. With no enrolments, the cell keeps its designer text
-    ''' "0".
+    ''' 3700 / 450 = 8.2222, shown as 8.22. With no enrolments, the cell prints 0 (not the rate of
+    ''' the previous major).
     ''' </summary>
     Private Sub TTy_le_thi_lai_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles TTy_le_thi_lai.BeforePrint
         If Group_So_luot_hoc > 0 Then
             TTy_le_thi_lai.Text = Math.Round((Group_So_luot_thi_lai * 100) / Group_So_luot_hoc, 2)
+        Else
+            TTy_le_thi_lai.Text = 0
         End If
     End Sub
 
@@ -76,12 +78,14 @@ Public Class rptPriteLix_ThongKe_SoLuotHoc_TheoNganh
     End Sub
 
     ''' <summary>
-    ''' The rate is repeats per 100 enrolments, rounded to 2 places. It is left unchanged when the
-    ''' major has no enrolments.
+    ''' The rate is repeats per 100 enrolments, rounded to 2 places. It is 0 when the major has no
+    ''' enrolments.
     ''' </summary>
     Private Sub TTy_le_hoc_lai_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles TTy_le_hoc_lai.BeforePrint
         If Group_So_luot_hoc > 0 Then
             TTy_le_hoc_lai.Text = Math.Round((Group_So_luot_hoc_lai * 100) / Group_So_luot_hoc, 2)
+        Else
+            TTy_le_hoc_lai.Text = 0
         End If
     End Sub
 
