@@ -22,6 +22,18 @@ Partial Public Class rptQUADEDEX_PhuLucVanBangCuNhan
     Friend WithEvents Ngay_nhap_hoc As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents Chuyen_nganh As DevExpress.XtraReports.UI.XRLabel
 
+    Public Sub New(ByVal dt As DataTable)
+        InitializeComponent()
+        Tieu_de_ten_bo.Text = ReportModel.Tieu_de_ten_bo
+        Tieu_de_ten_truong.Text = ReportModel.Tieu_de_ten_truong
+        Tieu_de_chuc_danh3.Text = ReportModel.Tieu_de_chuc_danh3
+        Tieu_de_chuc_danh4.Text = ReportModel.Tieu_de_chuc_danh4
+        Tieu_de_nguoi_ki3.Text = ReportModel.Tieu_de_nguoi_ki3
+        Ngay_in.Text = ReportModel.Ngay_in()
+        Me.DataSource = dt
+        Binding()
+    End Sub
+
     ''' <summary>
     ''' Binds each control to a field of the same name in DataSource. Each call passes the
     ''' DataSource value current at that moment, so DataSource should be set before this runs.
