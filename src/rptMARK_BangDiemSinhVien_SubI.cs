@@ -3,7 +3,7 @@ using DevExpress.XtraReports.UI;
 namespace TorvoLor
 {
     /// <summary>
-    /// The marks of one year's semester I in the graduation transcripts
+    /// The marks of one year's semester in the graduation transcripts
     /// (rptMARK_BangDiemSinhVien_TotNghiep_CQ, _VLVH): one row a course, with its number,
     /// name, units and the marks of the first and second attempts. The parent sets DataSource
     /// to the semester's rows of the year it prints, then calls binding().
