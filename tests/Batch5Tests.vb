@@ -63,6 +63,14 @@ Public Class Batch5Tests
                      {1, "CQ", "Y", "7720101", "Y khoa", 3, 100, 50, 30, 20, 150, "", 250, 60, 40}, {2, "CQ", "Y", "7720201", "Dược", 2, 50, 20, 20, 10, 150, "", 250, 30, 20})
     End Function
 
+    ''' <summary>The totals row of the intake-year reports: the years, the sums, then Sl_All of the last row and the blank note.</summary>
+    Private Const SoLuongFooter As String = "Tổng | 90 | 60 | 5 | 150 | 70 | 50 | 30 | 250 | "
+
+    ''' <summary>The unpadded signing date those reports write from today's date.</summary>
+    Private Shared Function NgayKi() As String
+        Return "ngày " & Date.Now.Day & " tháng " & Date.Now.Month & " năm " & Date.Now.Year
+    End Function
+
     Private Shared Function SoGocRows() As DataTable
         Return Table({"Ten_he", "Nien_khoa", "Ho_ten", "Ngay_sinh", "Gioi_tinh", "Noi_sinh", "Dan_toc", "Quoc_tich", "Ngay_bao_ve", "Chuyen_nganh", "So_hieu", "So_vao_so", "Nam_hoc", "Xep_hang", "TBCHT"},
                      {"Thạc sĩ", "2021-2023", "Lê An", #3/5/2001#, "Nam", "Hà Nội", "Kinh", "VN", #6/30/2023#, "Y", "B1", "S1", "2023", "Khá", "7.5"},
@@ -93,7 +101,7 @@ Public Class Batch5Tests
     Public Sub PelrinoPhuLucThacSiEng_PrintsPlaceOfBirthWithoutDiacritics()
         Dim lines = Print(New rptPELRINO_PhuLucVanBang_ThacSi_ENG(ThacSiRows()))
         Assert.Contains(lines, Function(l) l.Contains("Place of Birth: | Bac Ninh") AndAlso l.Contains("(Research)"))
-        Assert.Contains(lines, Function(l) l.Contains("B2  (equal to 5 credits)") AndAlso l.Contains("| 60 | Total credits:") AndAlso l.Contains("Title of Master thesis: Thesis"))
+        Assert.Contains(lines, Function(l) l.Contains("B2  (equal to 5 credits)") AndAlso l.Contains("Total credits: | 60 |") AndAlso l.Contains("Title of Master thesis: Thesis"))
     End Sub
 
     <Fact>
@@ -147,7 +155,7 @@ Public Class Batch5Tests
     <Fact>
     Public Sub PriteLixPhuLucVanBangThacSi_AddsYearsUnitAndNumbersAllCourses()
         Dim lines = Print(New rptPriteLix_PhuLucVanBang_ThacSi(PhuLucRows({0, "Toán", "CD"}, {1, "Luận văn", "X"}), Nothing))
-        Assert.Contains(lines, Function(l) l.Contains("| 2 năm | Thời gian đào tạo:"))
+        Assert.Contains(lines, Function(l) l.Contains("| Thời gian đào tạo: | 2 năm |"))
         Assert.Contains(lines, Function(l) l.StartsWith("2 | Luận văn | 3 |") AndAlso l.EndsWith("| B+ | "))
     End Sub
 
@@ -165,7 +173,7 @@ Public Class Batch5Tests
         Dim lines = Print(New rptQUADEDEX_DanhSachNoMonThiDenCuoiKy(dt, mon, "T1", "T2"))
         Assert.Contains("STT | HỌ VÀ TÊN | LỚP | TOAN | LY | HOA", lines)
         Assert.Contains(lines, Function(l) l.StartsWith("2 | Bình | L1 |  | "))
-        Assert.Contains(lines, Function(l) l.EndsWith("TỔNG SỐ |  | 4 | 4 | 6"))
+        Assert.Contains(lines, Function(l) l.StartsWith(" | TỔNG SỐ |  | 4 | 4 | 6 | " & ReportModel.Tieu_de_ngay_ki() & " | "))
     End Sub
 
     <Fact>
@@ -174,7 +182,7 @@ Public Class Batch5Tests
                        {"Lê An", "Nam", #3/5/2001#, "L1", "SV1", "GDTC", #9/1/2019#, "Tiếng Việt", "4 năm", "Chính quy", "B1", "Toán", 3, 7.0, 3.0, "B", 3.0, "Giỏi", 120},
                        {"Lê An", "Nam", #3/5/2001#, "L1", "SV1", "GDTC", #9/1/2019#, "Tiếng Việt", "4 năm", "Chính quy", "B1", "Lý", 2, Nothing, Nothing, Nothing, 3.0, "Giỏi", 120})
         Dim lines = Print(New rptQUADEDEX_PhuLucVanBangCuNhan(dt))
-        Assert.Contains(lines, Function(l) l.StartsWith("B1 | Chính quy | 4 năm | Tiếng Việt | 01/09/2019 | GDTC"))
+        Assert.Contains(lines, Function(l) l.Contains("| GDTC | 3- Ngày nhập học: | 01/09/2019 | 4- Ngôn ngữ đào tạo: | Tiếng Việt | 5- Thời gian đào tạo: | 4 năm |") AndAlso l.Contains("| Chính quy | B1 |"))
         Assert.Contains(lines, Function(l) l.StartsWith("1 | Toán | 3 | ") AndAlso l.EndsWith(" | B"))
         Assert.Contains("2 | Lý | 2 |  |  | ", lines)
     End Sub
@@ -233,13 +241,13 @@ Public Class Batch5Tests
     <Fact>
     Public Sub ThacSyKetLuanHoiDong_FillsStudentFieldsFromItsRow()
         Dim lines = Print(New rptThacSy_KetLuanHoiDongChamLuanVan(Table({"Ho_ten", "Ten_lop", "Khoa_hoc", "Ten_de_tai"}, {"Lê An", "CH1", "K30", "Đề tài A"})))
-        Assert.Contains(lines, Function(l) l.Contains("Do học viên: Lê An, Lớp: CH1 Khóa: K30 thực hiện. | Đề tài A"))
+        Assert.Contains(lines, Function(l) l.Contains("| Đề tài A | Do học viên: Lê An, Lớp: CH1 Khóa: K30 thực hiện. |"))
     End Sub
 
     <Fact>
     Public Sub ThacSyKetQuaRaSoat_PrintsTitleDatesAndPassedConclusion()
         Dim lines = Print(New rptThacSy_KetQuaRaSoatLuanVan(RaSoatRow(True)))
-        Assert.Contains(lines, Function(l) l.Contains("Tên đề tài luận văn, luận án: Đề tài | 10/05/2023 | 01/05/2023") AndAlso l.Contains("| Đạt |"))
+        Assert.Contains(lines, Function(l) l.Contains("| 01/05/2023 | Ngày thông báo kết quả rà soát: | 10/05/2023 | Tên đề tài luận văn, luận án: Đề tài |") AndAlso l.Contains("| Luận văn của học viên | Đạt |"))
     End Sub
 
     <Fact>
@@ -247,8 +255,8 @@ Public Class Batch5Tests
         Dim dt = Table({"Ho_ten", "Ngay_sinh", "Ten_lop", "Khoa_hoc", "Nien_khoa", "Co_quan_cong_tac", "Chuc_vu_can_bo", "Cap_bac", "Dienthoai_canhan", "Dia_chi_bao_tin", "Email"},
                        {"Lê An", #9/5/1990#, "CH1", "K30", "2021-2023", "BV", "BS", "Đại úy", "09", "HN", "a@b"}, {"Lê Bình", Nothing, "CH1", "K30", "2021-2023", "BV", "BS", "Đại úy", "09", "HN", "a@b"})
         Dim lines = Print(New rptThacSy_PhieuDangKyDeTai(dt))
-        Assert.Contains(lines, Function(l) l.Contains("| 05/09/1990 | Ngày sinh: | Lê An | Họ và tên:"))
-        Assert.Contains(lines, Function(l) l.Contains("| ..................... | Ngày sinh: | Lê Bình | Họ và tên:"))
+        Assert.Contains(lines, Function(l) l.Contains("| Họ và tên: | Lê An | Ngày sinh: | 05/09/1990 |"))
+        Assert.Contains(lines, Function(l) l.Contains("| Họ và tên: | Lê Bình | Ngày sinh: | ..................... |"))
     End Sub
 
     <Fact>
@@ -266,7 +274,7 @@ Public Class Batch5Tests
                        {"15", #3/2/2023#, "SV1", "An", #3/5/2001#, "L1", "3.6", 90, "Xuất sắc", 5000, "TK1", "CN1", 8000, "Tám nghìn", 2},
                        {"15", #3/2/2023#, "SV2", "Bình", #3/5/2001#, "L1", "3.2", 80, "Giỏi", 3000, "TK2", "CN1", 8000, "Tám nghìn", 2})
         Dim lines = Print(New rptThongKeHocBong_DanhSach_MauTruong(dt, "T1", "T2"))
-        Assert.Contains(lines, Function(l) l.StartsWith("(Kèm theo Quyết định số: 15 / QĐ - HVM, ngày 02 tháng 03 năm 2023)"))
+        Assert.Contains(lines, Function(l) l.StartsWith(ReportModel.Tieu_de_ten_truong & " | " & ReportModel.Tieu_de_phong_ban & " | T1 | T2 | (Kèm theo Quyết định số: 15 / QĐ - HVM, ngày 02 tháng 03 năm 2023) | TT |"))
         Assert.Contains(lines, Function(l) l.StartsWith("2 | SV2 | Bình | 05/03/2001 | L1 | 3.2 | 80 | Giỏi |"))
         Assert.Contains(lines, Function(l) l.StartsWith("Tổng tiền: |") AndAlso l.Contains("Tám nghìn") AndAlso l.EndsWith("| 2"))
     End Sub
@@ -310,7 +318,7 @@ Public Class Batch5Tests
         Dim dt = Table({"Ma_nganh", "Ten_nganh", "Tong_so", "Da_nhap_hoc", "Nhap_hoc_online", "Nhap_hoc_offline", "Nhap_hoc_cs1", "Nhap_hoc_cs2", "Nhap_hoc_cs3"}, {"N1", "Y", 100, 80, 50, 30, 40, 30, 10}, {"N2", "Dược", 50, 20, 5, 15, 10, 5, 5})
         Dim lines = Print(New rptThongKeNhapHocTheoNganh(dt.DefaultView))
         Assert.Contains("2 | N2 | Dược | 50 | 20 | 5 | 15 | 10 | 5 | 5", lines)
-        Assert.Contains(lines, Function(l) l.EndsWith("Tổng số | 150 | 100 | 55 | 45 | 50 | 35 | 15"))
+        Assert.Contains(" |  | Tổng số | 150 | 100 | 55 | 45 | 50 | 35 | 15 | " & ReportModel.Tieu_de_chuc_danh1 & " | " & ReportModel.Tieu_de_nguoi_ki1, lines)
     End Sub
 
     <Fact>
@@ -326,14 +334,14 @@ Public Class Batch5Tests
         Dim lines = Print(New rptThongKeSoLuongSVhocKy(SoLuongRows(), "T1", Table({"Khoa_hoc"}, {2021}, {2022})))
         Assert.Contains(lines, Function(l) l.Contains("| 2021 | 2022 |"))
         Assert.Contains("1 | Y | CQ | 7720101 | Y khoa | 60 | 40 | 3 | 100 | 50 | 30 | 20 | 150 | ", lines)
-        Assert.Contains(lines, Function(l) l.EndsWith("Tổng | 90 | 60 | 5 | 150 | 70 | 50 | 30 | 250 | "))
+        Assert.Contains(SoLuongFooter & " | Bình Minh, " & NgayKi() & " | Người lập", lines)
     End Sub
 
     <Fact>
     Public Sub ThongKeSoLuongSVhocKyBk1_AddsAColumnPerIntakeYear()
         Dim lines = Print(New rptThongKeSoLuongSVhocKy_bk1(SoLuongRows(), "T1", Table({"Khoa_hoc"}, {2021}, {2022})))
         Assert.Contains("CQ | 7720201 | Dược | 30 | 20 | 2 | 50 | 20 | 20 | 10 | 150 | ", lines)
-        Assert.Contains(lines, Function(l) l.EndsWith("Tổng | 90 | 60 | 5 | 150 | 70 | 50 | 30 | 250 | "))
+        Assert.Contains(SoLuongFooter & " | Hưng Yên, " & NgayKi() & " | Người lập", lines)
     End Sub
 
     <Fact>
