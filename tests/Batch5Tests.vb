@@ -182,7 +182,7 @@ Public Class Batch5Tests
                        {"Lê An", "Nam", #3/5/2001#, "L1", "SV1", "GDTC", #9/1/2019#, "Tiếng Việt", "4 năm", "Chính quy", "B1", "Toán", 3, 7.0, 3.0, "B", 3.0, "Giỏi", 120},
                        {"Lê An", "Nam", #3/5/2001#, "L1", "SV1", "GDTC", #9/1/2019#, "Tiếng Việt", "4 năm", "Chính quy", "B1", "Lý", 2, Nothing, Nothing, Nothing, 3.0, "Giỏi", 120})
         Dim lines = Print(New rptQUADEDEX_PhuLucVanBangCuNhan(dt))
-        Assert.Contains(lines, Function(l) l.Contains("| GDTC | 3- Ngày nhập học: | 01/09/2019 | 4- Ngôn ngữ đào tạo: | Tiếng Việt | 5- Thời gian đào tạo: | 4 năm |") AndAlso l.Contains("| Chính quy | B1 |"))
+        Assert.Contains(lines, Function(l) l.Contains("| GDTC | 3- Ngày nhập học: | 01/09/2019 | 4- Ngôn ngữ đào tạo: | Tiếng Việt | 5- Thời gian đào tạo: | 4 năm |") AndAlso l.Contains("| 7- Hình thức đào tạo: | Chính quy |") AndAlso l.Contains("| B1 |"))
         Assert.Contains(lines, Function(l) l.StartsWith("1 | Toán | 3 | ") AndAlso l.EndsWith(" | B"))
         Assert.Contains("2 | Lý | 2 |  |  | ", lines)
     End Sub
