@@ -422,10 +422,11 @@ Namespace DevExpress.XtraReports.UI
 
         ''' <summary>Fills each [Column] of a static text with the current row's value; a name that is no column stays as written.</summary>
         Private Function MailMerge(text As String) As String
-            Return Regex.Replace(text, "\[([^\[\]]+)\]", Function(m)
-                                                             Dim v = GetCurrentColumnValue(m.Groups(1).Value)
-                                                             Return If(v Is Nothing, m.Value, FormatValue(v, Nothing))
-                                                         End Function)
+            ' A field may carry its format after "!", as in [Ngay_qd!dd/MM/yyyy].
+            Return Regex.Replace(text, "\[([^\[\]!]+)(?:!([^\[\]]*))?\]", Function(m)
+                                                                         Dim v = GetCurrentColumnValue(m.Groups(1).Value)
+                                                                         Return If(v Is Nothing, m.Value, FormatValue(v, If(m.Groups(2).Success, m.Groups(2).Value, Nothing)))
+                                                                     End Function)
         End Function
 
         Private Sub ApplyBindings(c As XRControl)
