@@ -184,18 +184,12 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class FormattingValues
         Public Property TextAlignment As TextAlignment
-        Public Property Visible As Boolean = True
-        Public Property BackColor As Color
-        Public Property ForeColor As Color
     End Class
 
-    ''' <summary>A formatting rule. The reports set no condition, so a rule never changes what prints.</summary>
+    ''' <summary>A formatting rule. The reports give it no condition, so a rule never changes what prints.</summary>
     Public Class FormattingRule
         Inherits Component
         Public Property Name As String
-        Public Property Condition As String = ""
-        Public Property DataMember As String
-        Public Property DataSource As Object
         Public ReadOnly Property Formatting As New FormattingValues()
     End Class
 
@@ -211,13 +205,7 @@ Namespace DevExpress.XtraReports.UI
     Public Class XRControlStyle
         Inherits Component
         Public Property Name As String
-        Public Property Font As Font
-        Public Property BackColor As Color
-        Public Property ForeColor As Color
-        Public Property BorderColor As Color
-        Public Property Borders As BorderSide
         Public Property Padding As PaddingInfo
-        Public Property TextAlignment As TextAlignment
     End Class
 
     ''' <summary>The children of a control; adding one sets its Parent.</summary>
@@ -271,12 +259,10 @@ Namespace DevExpress.XtraReports.UI
         Public Property ForeColor As Color
         Public Property BackColor As Color
         Public Property Borders As BorderSide
-        Public Property BorderColor As Color
         Public Property BorderWidth As Single = 1
         Public Property BorderDashStyle As BorderDashStyle
         Public Property TextAlignment As TextAlignment = TextAlignment.TopLeft
         Public Property Multiline As Boolean
-        Public Property WordWrap As Boolean = True
         Public Property CanShrink As Boolean
         Public Property CanGrow As Boolean = True
         Public Property KeepTogether As Boolean
@@ -298,7 +284,6 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property Scripts As New XRControlScripts()
         Public ReadOnly Property DataBindings As New XRBindingCollection()
         Public ReadOnly Property ExpressionBindings As New ExpressionBindingCollection()
-        Public ReadOnly Property FormattingRules As New FormattingRuleCollection()
         Public ReadOnly Property Controls As XRControlCollection
 
         Public Sub New()
@@ -341,14 +326,6 @@ Namespace DevExpress.XtraReports.UI
             End Set
         End Property
 
-        Public Property Height As Integer
-            Get
-                Return CInt(HeightF)
-            End Get
-            Set(value As Integer)
-                HeightF = value
-            End Set
-        End Property
 
         ''' <summary>The band that holds this control (a band is its own band).</summary>
         Public Overridable ReadOnly Property Band As Band
@@ -417,19 +394,16 @@ Namespace DevExpress.XtraReports.UI
         Inherits XRLabel
         Public Property PageInfo As PageInfo = PageInfo.NumberOfTotal
         Public Property Format As String
-        Public Property StartPageNumber As Integer = 1
     End Class
 
     Public Class XRCheckBox
         Inherits XRLabel
-        Public Property Checked As Boolean
     End Class
 
     Public Class XRLine
         Inherits XRControl
         Public Property LineStyle As Drawing2D.DashStyle
         Public Property LineWidth As Single = 1
-        Public Property LineDirection As Integer
     End Class
 
     Public Class XRPanel
@@ -443,7 +417,6 @@ Namespace DevExpress.XtraReports.UI
     Public Class XRPictureBox
         Inherits XRControl
         Public Property Image As Image
-        Public Property ImageUrl As String
         Public Property Sizing As ImageSizeMode
     End Class
 
@@ -564,12 +537,6 @@ Namespace DevExpress.XtraReports.UI
             End Get
         End Property
 
-        Public ReadOnly Property NextCell As XRTableCell
-            Get
-                Dim i = Index
-                Return If(i >= 0 AndAlso i < Row.Cells.Count - 1, Row.Cells(i + 1), Nothing)
-            End Get
-        End Property
     End Class
 
     Public Class XRTableRow

@@ -16,10 +16,8 @@ Namespace DevExpress.XtraReports.UI
     Public MustInherit Class Band
         Inherits XRControl
         Public ReadOnly Property SubBands As New XRControlCollectionOf(Of SubBand)(Me)
-        Public Property PageBreak As Integer
         Public Property KeepTogetherWithDetailReports As Boolean
         Public Property PrintAtBottom As Boolean
-        Public Property RepeatEveryPage As Boolean
     End Class
 
     Public Class DetailBand
@@ -81,13 +79,11 @@ Namespace DevExpress.XtraReports.UI
         Inherits Band
         Public Property Level As Integer
         Public ReadOnly Property GroupFields As New GroupFieldCollection()
-        Public Property GroupUnion As Integer
     End Class
 
     Public Class GroupFooterBand
         Inherits Band
         Public Property Level As Integer
-        Public Property GroupUnion As Integer
     End Class
 
     Public Class BandCollection
@@ -108,8 +104,6 @@ Namespace DevExpress.XtraReports.UI
 
     Public Class DesignerOptions
         Public Property ShowPrintingWarnings As Boolean = True
-        Public Property ShowExportWarnings As Boolean = True
-        Public Property ShowDesignerHints As Boolean = True
     End Class
 
     Public Class XtraReport
@@ -121,7 +115,6 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property Bands As BandCollection
         Public Property DataSource As Object
         Public Property DataMember As String = ""
-        Public Property FilterString As String
         Public Property PaperKind As PaperKind = PaperKind.A4
         Public Property Margins As New Margins(100, 100, 100, 100)
         Public Property PageWidth As Integer = 827
@@ -145,7 +138,6 @@ Namespace DevExpress.XtraReports.UI
         Public Property Version As String
         Public Property ReportUnit As ReportUnit
         Public Property ShowPrintingWarnings As Boolean = True
-        Public Property ShowPrintMarginsWarning As Boolean = True
         Public Property ShowPreviewMarginLines As Boolean = True
         Public Property SnapGridSize As Single
         Public Property Bookmark As String
@@ -155,7 +147,6 @@ Namespace DevExpress.XtraReports.UI
         Public ReadOnly Property PrintingSystem As New PrintingSystem()
         Public ReadOnly Property StyleSheet As New XRControlStyleSheet()
         Public ReadOnly Property FormattingRuleSheet As New FormattingRuleCollection()
-        Public ReadOnly Property Parameters As New Collection(Of Global.DevExpress.XtraReports.Parameters.Parameter)
 
         Private _rows As New List(Of Object)
         Private _current As Integer = -1
@@ -188,18 +179,11 @@ Namespace DevExpress.XtraReports.UI
             Return CurrentRow()
         End Function
 
-        ''' <summary>What the last CreateDocument printed, a line a band.</summary>
-        Public ReadOnly Property PrintedLines As IList(Of String)
-            Get
-                Return _lines.AsReadOnly()
-            End Get
-        End Property
-
         Public Sub CreateDocument()
             _lines = New List(Of String)
             PrintInto(_lines)
             PrintingSystem.PageCount = 1
-            RaiseEvent PrintProgress(Me, New PrintProgressEventArgs(0))
+            RaiseEvent PrintProgress(Me, New PrintProgressEventArgs())
             PrintingSystem.RaiseSheetCreated(New XlSheetCreatedEventArgs() With {.Index = 0, .SheetName = ""})
         End Sub
 
@@ -400,12 +384,12 @@ Namespace DevExpress.XtraReports.UI
             If pageInfo IsNot Nothing Then
                 Dim value As Object = Nothing
                 Select Case pageInfo.PageInfo
-                    Case DevExpress.XtraPrinting.PageInfo.Number, DevExpress.XtraPrinting.PageInfo.Total : value = pageInfo.StartPageNumber
-                    Case DevExpress.XtraPrinting.PageInfo.NumberOfTotal : value = pageInfo.StartPageNumber & " / " & pageInfo.StartPageNumber
+                    Case DevExpress.XtraPrinting.PageInfo.Number, DevExpress.XtraPrinting.PageInfo.Total : value = 1
+                    Case DevExpress.XtraPrinting.PageInfo.NumberOfTotal : value = "1 / 1"
                     Case DevExpress.XtraPrinting.PageInfo.DateTime : value = Date.Now
                 End Select
                 If pageInfo.PageInfo = DevExpress.XtraPrinting.PageInfo.NumberOfTotal AndAlso If(pageInfo.Format, "").Contains("{") Then
-                    text = String.Format(CultureInfo.CurrentCulture, pageInfo.Format, pageInfo.StartPageNumber, pageInfo.StartPageNumber)
+                    text = String.Format(CultureInfo.CurrentCulture, pageInfo.Format, 1, 1)
                 ElseIf value IsNot Nothing Then
                     text = FormatValue(value, If(String.IsNullOrEmpty(pageInfo.Format), Nothing, pageInfo.Format))
                 End If
