@@ -13,25 +13,25 @@ Namespace DevExpress.XtraReports.UI
     Public Enum SummaryFunc
         Avg
         Count
-        Custom
+        Sum
+        RunningSum
+        Percentage
+        Max
+        Min
+        Median
+        Var
+        VarP
+        StdDev
+        StdDevP
         DAvg
         DCount
-        DStdDev
-        DStdDevP
         DSum
         DVar
         DVarP
-        Max
-        Median
-        Min
-        Percentage
+        DStdDev
+        DStdDevP
         RecordNumber
-        RunningSum
-        StdDev
-        StdDevP
-        Sum
-        Var
-        VarP
+        Custom
     End Enum
 
     Public Enum SummaryRunning

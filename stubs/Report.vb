@@ -423,11 +423,10 @@ Namespace DevExpress.XtraReports.UI
                 If m.Success Then SetBound(c, x.PropertyName, GetCurrentColumnValue(m.Groups(1).Value), Nothing)
             Next
             ' Mail merge: an unbound text's "[Column]" fields take the row's values before BeforePrint,
-            ' so a handler reads the merged text. The template is kept for the next row until a
-            ' handler puts a text of its own in place of the merged one.
+            ' so a handler reads the merged text. The template is kept for every row, however a
+            ' handler reworks the merged text; a text with fields of its own becomes the template.
             If c.PrintsText AndAlso c.DataBindings("Text") Is Nothing Then
-                If c.MergeTemplate IsNot Nothing AndAlso c.Text <> c.MergedText Then c.MergeTemplate = Nothing
-                If c.MergeTemplate Is Nothing AndAlso c.Text IsNot Nothing AndAlso c.Text.Contains("[") Then c.MergeTemplate = c.Text
+                If c.Text IsNot Nothing AndAlso c.Text.Contains("[") AndAlso c.Text <> c.MergedText Then c.MergeTemplate = c.Text
                 If c.MergeTemplate IsNot Nothing Then
                     c.Text = MailMerge(c.MergeTemplate)
                     c.MergedText = c.Text
