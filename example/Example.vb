@@ -16,9 +16,10 @@ Module Example
         dt.Columns.Add("Dan_toc", GetType(String))
         dt.Columns.Add("Xep_hang", GetType(String))
         dt.Columns.Add("TBCHT", GetType(Double))
+        dt.Columns.Add("So_hieu", GetType(String))
         dt.Columns.Add("So_vao_so", GetType(String))
-        dt.Rows.Add("Nguyễn Văn An", New Date(2001, 3, 14), "Nam", "Hà Nội", "Kinh", "Giỏi", 8.4, "CC-0001")
-        dt.Rows.Add("Trần Thị Bình", New Date(2002, 11, 2), "Nữ", "Nam Định", "Kinh", "Khá", 7.2, "CC-0002")
+        dt.Rows.Add("Nguyễn Văn An", New Date(2001, 3, 14), "Nam", "Hà Nội", "Kinh", "Giỏi", 8.4, "CC 012345", "CC-0001")
+        dt.Rows.Add("Trần Thị Bình", New Date(2002, 11, 2), "Nữ", "Nam Định", "Kinh", "Khá", 7.2, "CC 012346", "CC-0002")
 
         Dim report As New rptSoGocCapChungChi(dt, "SỔ GỐC CẤP CHỨNG CHỈ", "Khóa 2023")
         Using output = Console.OpenStandardOutput()

@@ -943,7 +943,7 @@ Partial Class rptPriteLix_PhuLucVanBang_ThacSi
         Me.CQ_Congtac_Uy_vien.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.CQ_Congtac_Uy_vien.SizeF = New System.Drawing.SizeF(283.3894!, 22.99992!)
         Me.CQ_Congtac_Uy_vien.StylePriority.UseFont = False
-        Me.CQ_Congtac_Uy_vien.Text = "[CQ_Congtac_Phan_bien2]"
+        Me.CQ_Congtac_Uy_vien.Text = "[CQ_Congtac_Uy_vien]"
         '
         'CQ_Congtac_Phan_bien2
         '
@@ -954,7 +954,7 @@ Partial Class rptPriteLix_PhuLucVanBang_ThacSi
         Me.CQ_Congtac_Phan_bien2.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.CQ_Congtac_Phan_bien2.SizeF = New System.Drawing.SizeF(283.3894!, 22.99995!)
         Me.CQ_Congtac_Phan_bien2.StylePriority.UseFont = False
-        Me.CQ_Congtac_Phan_bien2.Text = "[CQ_Congtac_Phan_bien1]"
+        Me.CQ_Congtac_Phan_bien2.Text = "[CQ_Congtac_Phan_bien2]"
         '
         'CQ_Congtac_Phan_bien1
         '
@@ -965,7 +965,7 @@ Partial Class rptPriteLix_PhuLucVanBang_ThacSi
         Me.CQ_Congtac_Phan_bien1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.CQ_Congtac_Phan_bien1.SizeF = New System.Drawing.SizeF(285.1057!, 23.00001!)
         Me.CQ_Congtac_Phan_bien1.StylePriority.UseFont = False
-        Me.CQ_Congtac_Phan_bien1.Text = "[CQ_Congtac_Thu_ky_hoi_dong]"
+        Me.CQ_Congtac_Phan_bien1.Text = "[CQ_Congtac_Phan_bien1]"
         '
         'CQ_Congtac_Thu_ky_hoi_dong
         '
@@ -976,7 +976,7 @@ Partial Class rptPriteLix_PhuLucVanBang_ThacSi
         Me.CQ_Congtac_Thu_ky_hoi_dong.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.CQ_Congtac_Thu_ky_hoi_dong.SizeF = New System.Drawing.SizeF(285.1057!, 23.00003!)
         Me.CQ_Congtac_Thu_ky_hoi_dong.StylePriority.UseFont = False
-        Me.CQ_Congtac_Thu_ky_hoi_dong.Text = "[CQ_Congtac_Uy_vien]"
+        Me.CQ_Congtac_Thu_ky_hoi_dong.Text = "[CQ_Congtac_Thu_ky_hoi_dong]"
         '
         'CQ_Congtac_Chu_tich_hoi_dong
         '
@@ -998,7 +998,7 @@ Partial Class rptPriteLix_PhuLucVanBang_ThacSi
         Me.Uy_vien.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.Uy_vien.SizeF = New System.Drawing.SizeF(263.6927!, 22.99994!)
         Me.Uy_vien.StylePriority.UseFont = False
-        Me.Uy_vien.Text = "[Phan_bien2]"
+        Me.Uy_vien.Text = "[Uy_vien]"
         '
         'XrLabel19
         '
@@ -1020,7 +1020,7 @@ Partial Class rptPriteLix_PhuLucVanBang_ThacSi
         Me.Phan_bien2.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.Phan_bien2.SizeF = New System.Drawing.SizeF(263.6927!, 22.99995!)
         Me.Phan_bien2.StylePriority.UseFont = False
-        Me.Phan_bien2.Text = "[Phan_bien1]"
+        Me.Phan_bien2.Text = "[Phan_bien2]"
         '
         'XrLabel2
         '
@@ -1042,7 +1042,7 @@ Partial Class rptPriteLix_PhuLucVanBang_ThacSi
         Me.Phan_bien1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.Phan_bien1.SizeF = New System.Drawing.SizeF(265.409!, 22.99999!)
         Me.Phan_bien1.StylePriority.UseFont = False
-        Me.Phan_bien1.Text = "[Thu_ky_hoi_dong]"
+        Me.Phan_bien1.Text = "[Phan_bien1]"
         '
         'XrLabel35
         '
@@ -1064,7 +1064,7 @@ Partial Class rptPriteLix_PhuLucVanBang_ThacSi
         Me.Thu_ky_hoi_dong.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.Thu_ky_hoi_dong.SizeF = New System.Drawing.SizeF(265.409!, 22.99998!)
         Me.Thu_ky_hoi_dong.StylePriority.UseFont = False
-        Me.Thu_ky_hoi_dong.Text = "[Uy_vien]"
+        Me.Thu_ky_hoi_dong.Text = "[Thu_ky_hoi_dong]"
         '
         'XrLabel28
         '

@@ -25,6 +25,7 @@ Public Class rptSoGocCapChungChi
         ' Bracketed names are filled from each row's Xep_hang and TBCHT columns, so "Kha" and 7.5
         ' print as "Kha/7.5".
         Xeploai_Diem.Text = "[Xep_hang]/[TBCHT]"
+        So_hieu.DataBindings.Add("Text", DataSource, "So_hieu")
         So_vao_so.DataBindings.Add("Text", DataSource, "So_vao_so")
     End Sub
 End Class

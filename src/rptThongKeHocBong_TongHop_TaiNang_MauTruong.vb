@@ -29,8 +29,9 @@ Public Class rptThongKeHocBong_TongHop_TaiNang_MauTruong
         Me.zSo_suat_dat.DataBindings.Add("Text", Me.DataSource, "So_suat_dat")
         Me.zSi_so.DataBindings.Add("Text", Me.DataSource, "Si_so")
 
-        Me.zSo_suat.DataBindings.Add("Text", Me.DataSource, "So_xuat")
-        Me.zSo_suat_dat.DataBindings.Add("Text", Me.DataSource, "So_suat_dat")
+        Me.zMuc1.DataBindings.Add("Text", Me.DataSource, "Muc1")
+        Me.zMuc2.DataBindings.Add("Text", Me.DataSource, "Muc2")
+        Me.zMuc3.DataBindings.Add("Text", Me.DataSource, "Muc3")
 
     End Sub
 

@@ -154,9 +154,16 @@ Public Class Batch5Tests
 
     <Fact>
     Public Sub PriteLixPhuLucVanBangThacSi_AddsYearsUnitAndNumbersAllCourses()
-        Dim lines = Print(New rptPriteLix_PhuLucVanBang_ThacSi(PhuLucRows({0, "Toán", "CD"}, {1, "Luận văn", "X"}), Nothing))
+        Dim dt = PhuLucRows({0, "Toán", "CD"}, {1, "Luận văn", "X"})
+        For Each c In {"Chu_tich_hoi_dong", "Phan_bien1", "Phan_bien2", "Uy_vien", "Thu_ky_hoi_dong"}
+            dt.Columns.Add(c, GetType(String), "'" & c & "'")
+            dt.Columns.Add("CQ_Congtac_" & c, GetType(String), "'CQ " & c & "'")
+        Next
+        Dim lines = Print(New rptPriteLix_PhuLucVanBang_ThacSi(dt, Nothing))
         Assert.Contains(lines, Function(l) l.Contains("| Thời gian đào tạo: | 2 năm |"))
         Assert.Contains(lines, Function(l) l.StartsWith("2 | Luận văn | 3 |") AndAlso l.EndsWith("| B+ | "))
+        ' Each committee member and workplace prints on its caption's line (texts in position order).
+        Assert.Contains(lines, Function(l) l.Contains("| Chu_tich_hoi_dong | CQ Chu_tich_hoi_dong | Chủ tịch hội đồng: | Phan_bien1 | CQ Phan_bien1 | Phản biện 1: | Phản biện 2: | CQ Phan_bien2 | Phan_bien2 | CQ Uy_vien | Ủy viên: | Uy_vien | CQ Thu_ky_hoi_dong | Ủy viên thư ký: | Thu_ky_hoi_dong |"))
     End Sub
 
     <Fact>
@@ -211,8 +218,8 @@ Public Class Batch5Tests
     <Fact>
     Public Sub SoGocCapChungChi_MergesRankAndScore()
         Dim lines = Print(New rptSoGocCapChungChi(SoGocRows()))
-        Assert.Contains("1 | Lê An | 05/03/2001 | Hà Nội | Nam | Kinh | Khá/7.5 |  | S1 |  | ", lines)
-        Assert.Contains(lines, Function(l) l.StartsWith("2 | Trần Bình |") AndAlso l.Contains("| Giỏi/8.5 |"))
+        Assert.Contains("1 | Lê An | 05/03/2001 | Hà Nội | Nam | Kinh | Khá/7.5 | B1 | S1 |  | ", lines)
+        Assert.Contains(lines, Function(l) l.StartsWith("2 | Trần Bình |") AndAlso l.Contains("| Giỏi/8.5 | B2 | S2 |"))
     End Sub
 
     <Fact>
@@ -289,10 +296,10 @@ Public Class Batch5Tests
 
     <Fact>
     Public Sub ThongKeHocBongTaiNang_TotalsClasses()
-        Dim dt = Table({"Ten_lop", "Si_so", "So_xuat", "So_suat_dat", "Muc1", "Muc2", "Muc3"}, {"L1", 50, 5, 4, 1, 2, 1}, {"L2", 40, 4, 2, 0, 1, 1})
+        Dim dt = Table({"Ten_lop", "Si_so", "So_xuat", "So_suat_dat", "Muc1", "Muc2", "Muc3"}, {"L1", 50, 5, 4, 1, 2, 1}, {"L2", 40, 4, 2, 0, 1, 2})
         Dim lines = Print(New rptThongKeHocBong_TongHop_TaiNang_MauTruong(dt.DefaultView, "T1", "T2"))
-        Assert.Contains("2 | L2 | 40 | 4 | 2 | 0 | 1 | 1 | ", lines)
-        Assert.Contains(lines, Function(l) l.StartsWith("Tổng cộng | 90 | 9 | 6 |"))
+        Assert.Contains("2 | L2 | 40 | 4 | 2 | 0 | 1 | 2 | ", lines)
+        Assert.Contains("Tổng cộng | 90 | 9 | 6 | 1 | 3 | 3 | ", lines)
     End Sub
 
     <Fact>
