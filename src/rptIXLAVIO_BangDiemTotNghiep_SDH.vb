@@ -89,6 +89,10 @@ Public Class rptIXLAVIO_BangDiemTotNghiep_SDH
         XrSubreport1.ReportSource = subReport
     End Sub
 
+    Private Sub XrSubreport2_BeforePrint(sender As Object, e As PrintEventArgs) Handles XrSubreport2.BeforePrint
+        XrSubreport2.ReportSource = New rptIXLAVIO_PhuLucVanBangCuNhan_Sub_ChungChi(mdtChungChi, False)
+    End Sub
+
     Private Sub ReportHeader_BeforePrint(sender As Object, e As PrintEventArgs) Handles ReportHeader.BeforePrint
         Dim mTen_nganh As String = Me.Report.GetCurrentColumnValue("Ten_nganh").ToString
         Dim mChuyen_nganh As String = Me.Report.GetCurrentColumnValue("Chuyen_nganh").ToString

@@ -15,6 +15,7 @@ Public Class rptIXLAVIO_BangSoSanhKQTNCacNam
 
         If dt.Rows.Count > 0 Then
         End If
+        DataSource = dt
         ' Runs after InitializeComponent, because the cells it binds are created there.
         Binding()
     End Sub

@@ -97,7 +97,5 @@ Partial Class rptIXLAVIO_BangTongHopKQHTLopHe
     Friend WithEvents Ten_he As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents GroupHeader2 As DevExpress.XtraReports.UI.GroupHeaderBand
     Friend WithEvents ReportFooter As DevExpress.XtraReports.UI.ReportFooterBand
-    Friend WithEvents Font As System.Drawing.Font
-    Friend WithEvents Margins As System.Drawing.Printing.Margins
 End Class
 End Namespace

@@ -10,6 +10,7 @@ Public Class rptIXLAVIO_ThongKeSoLieuTuyenSinhChinhQuy
         If dt.Rows.Count > 0 Then
 
         End If
+        Me.DataSource = dt
         ' Must follow InitializeComponent, which creates the bound cells.
         Binding()
     End Sub

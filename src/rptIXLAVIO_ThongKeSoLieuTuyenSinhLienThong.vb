@@ -13,6 +13,7 @@ Public Class rptIXLAVIO_ThongKeSoLieuTuyenSinhLienThong
         End If
 
         ' Add any initialization after the InitializeComponent() call.
+        DataSource = dt
         Binding()
     End Sub
 
