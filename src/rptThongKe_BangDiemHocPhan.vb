@@ -100,6 +100,7 @@ Public Class rptThongKe_BangDiemHocPhan
             Next
             dtThongKe.Rows.Add(Row)
         End If
+        dv.RowFilter = ""
 
 
         Ma_sv.DataBindings.Add("Text", Me.DataSource, "Ma_sv")

@@ -20,6 +20,9 @@ Public Class rpt_ALTELOR_MARK_BangDiemTongHopMonHoc_0LTTH
     Public Sub New(ByVal Tieu_de_ten_bo As String, ByVal Tieu_de_ten_truong As String, ByVal Tieu_de_phong_ban As String, ByVal Tieu_de_chuc_danh1 As String, ByVal Tieu_de_chuc_danh2 As String, ByVal Tieu_de_chuc_danh3 As String, ByVal Tieu_de_chuc_danh4 As String, ByVal Tieu_de_nguoi_ky1 As String, ByVal Tieu_de_nguoi_ky2 As String, ByVal Tieu_de_nguoi_ky3 As String, ByVal Tieu_de_nguoi_ky4 As String, ByVal Tieu_de_noi_ky As String, Optional ByVal Tieu_de1 As String = "", Optional ByVal Tieu_de2 As String = "", Optional ByVal Tieu_de3 As String = "", Optional ByVal Tieu_de4 As String = "", Optional ByVal Tieu_de5 As String = "", Optional ByVal Tieu_de6 As String = "", Optional ByVal Tieu_de7 As String = "", Optional ByVal dvColTP As DataView = Nothing, Optional ByVal dvColTPT As DataView = Nothing)
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
+        Me.Tieu_de_ten_bo.Text = Tieu_de_ten_bo
+        Me.Tieu_de_ten_truong.Text = Tieu_de_ten_truong
+        Me.Tieu_de_chuc_danh3.Text = Tieu_de_chuc_danh3
         Me.Tieu_de_phong_ban.Text = Tieu_de7.ToUpper
         Me.Tieu_de1.Text = Tieu_de1
         Me.Tieu_de2.Text = Tieu_de2

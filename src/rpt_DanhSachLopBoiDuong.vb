@@ -25,6 +25,8 @@ Public Class rpt_DanhSachLopBoiDuong
         InitializeComponent()
         ' Tieu_de1 defaults to empty, blanking this line.
         Tieu_de_1.Text = Tieu_de1
+        Tieu_de_2.Text = Tieu_de2
+        Tieu_de_3.Text = Tieu_de3
 
     End Sub
     ''' <summary>

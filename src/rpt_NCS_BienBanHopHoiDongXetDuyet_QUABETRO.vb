@@ -23,6 +23,7 @@ Public Class rpt_NCS_BienBanHopHoiDongXetDuyet_QUABETRO
         Me.lblChuyenNganh.Text = chuyenNganh
         Me.lblNoiKy.Text = ReportModel.Tieu_de_noi_ki & ReportModel.GetReportDate
         Me.txtTieu_de2.Text = Tieu_de2
+        rtHoiDongDanhGia.Html = hoiDongDanhGia
         Binding(dt)
         Me.DataSource = subData
     End Sub

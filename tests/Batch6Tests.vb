@@ -55,8 +55,12 @@ Public Class Batch6Tests
 
     <Fact>
     Public Sub ThongKeBangDiemHocPhan_SubreportGivesGradeSharesPerComponent()
-        Dim report As New rptThongKe_BangDiemHocPhan(Scores(), Table({"Ky_hieu"}, {"CC"}), Table({"Ky_hieu"}), Grades())
+        Dim dt = Scores()
+        dt.Rows.Add("SV4", "Dũng", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "Vắng")
+        Dim report As New rptThongKe_BangDiemHocPhan(dt, Table({"Ky_hieu"}, {"CC"}), Table({"Ky_hieu"}), Grades())
         Dim lines = Print(report)
+        ' The statistics' filters are cleared: the absent student, with no score, still prints.
+        Assert.Contains("SV4 | Dũng |  |  |  |  |  | Vắng", lines)
         Assert.Contains(lines, Function(l) l.StartsWith("TỔNG | A | B | F"))
         ' CC: 2 graded students (SV3 has none), 9 is an A and 6 an F.
         Assert.Contains("2 | 50 | 0 | 50 | CC", lines)
@@ -154,6 +158,8 @@ Public Class Batch6Tests
         report.binding()
         Dim lines = Print(report)
         Assert.True(Has(lines, "PHÒNG ĐÀO TẠO", "| CC | GK |", "| THI |"))
+        Assert.Contains(lines, Function(l) l.StartsWith("TRƯỜNG | PHÒNG ĐÀO TẠO |") AndAlso Not l.Contains("VIỆN ĐÀO TẠO MẪU"))
+        Assert.Contains(lines, Function(l) l.EndsWith("| LÃNH ĐẠO  BỘ MÔN | cd3"))
         Assert.Contains(String.Format("1 | L1 | SV1 | An |   | {0:n1} | {1:n1} |  | {2:n1} | {3:n1} | ", 9.0, 7.46, 6.0, 6.85), lines)
         Assert.Contains(String.Format("2 | L1 | SV2 | Bình |   |  | {0:n1} |  | {1:n1} | {2:n1} | Nợ", 5.0, 4.0, 4.2), lines)
     End Sub
@@ -162,18 +168,23 @@ Public Class Batch6Tests
     Public Sub DanhSachLopBoiDuong_NumbersTrainees()
         Dim dt = Table({"Ho_ten", "Ngay_sinh", "Noi_sinh", "Gioi_tinh", "Dan_toc", "Don_vi_cong_tac", "Ghi_chu"},
                        {"An", #9/5/1980#, "HN", "Nam", "Kinh", "Sở GD", ""}, {"Bình", Nothing, "HP", "Nữ", "Tày", "Trường X", "x"})
-        Dim report As New rpt_DanhSachLopBoiDuong("BỘ", "TRƯỜNG", "cd1", "cd2", "cd3", "n1", "n2", "n3", "Hà Nội", dt.DefaultView, "LỚP BỒI DƯỠNG K1")
+        Dim report As New rpt_DanhSachLopBoiDuong("BỘ", "TRƯỜNG", "cd1", "cd2", "cd3", "n1", "n2", "n3", "Hà Nội", dt.DefaultView, "LỚP BỒI DƯỠNG K1", "TỪ 01/03/2023 - 30/04/2023", "(Kèm theo Quyết định số 9/QĐ)")
         report.DataSource = dt
         report.binding()
         Dim lines = Print(report)
-        Assert.True(Has(lines, "LỚP BỒI DƯỠNG K1"))
+        Assert.True(Has(lines, "LỚP BỒI DƯỠNG K1 | TỪ 01/03/2023 - 30/04/2023 | (Kèm theo Quyết định số 9/QĐ) |"))
         Assert.Contains("1 | An | 05/09/1980 | HN | Nam | Kinh | Sở GD | ", lines)
         Assert.Contains("2 | Bình |  | HP | Nữ | Tày | Trường X | x", lines)
     End Sub
 
     <Fact>
     Public Sub DanhSachSinhVienCanhBaoTheoKhoaHoc_CountsStudentsPerFaculty()
-        Dim lines = Print(New rpt_DanhSachSinhVien_CanhBao_TheoKhoaHoc(Warnings(), "DANH SÁCH CẢNH BÁO", "X"))
+        ' A first faculty whose heading the upper-casing changes: the second heading still names its own.
+        Dim dt = Warnings()
+        dt.Rows(0)("Ten_khoa") = "Công nghệ"
+        Dim lines = Print(New rpt_DanhSachSinhVien_CanhBao_TheoKhoaHoc(dt, "DANH SÁCH CẢNH BÁO", "X"))
+        Assert.True(Has(lines, "| CÔNG NGHỆ          HÌNH THỨC ĐÀO TẠO: CHÍNH QUY |"))
+        Assert.True(Has(lines, "| KINH TẾ          HÌNH THỨC ĐÀO TẠO: CHÍNH QUY |"))
         Assert.Equal(1, lines.Count(Function(l) l.Contains("Danh sách này có (01) sinh viên")))
         Assert.Equal(1, lines.Count(Function(l) l.Contains("Danh sách này có (02) sinh viên")))
         Assert.Contains(lines, Function(l) l.StartsWith("2 | SV3 | Cường | 03/02/2002 |") AndAlso l.Contains("| 30 | 1.1 |"))
@@ -285,7 +296,8 @@ Public Class Batch6Tests
 
     <Fact>
     Public Sub NcsBienBanHopHoiDongXetDuyet_WritesDecisionLine()
-        Dim lines = Print(New rpt_NCS_BienBanHopHoiDongXetDuyet_QUABETRO(Committee(), "Lê Học", "Đề tài X", "Kinh tế", "8310110", "TS. Hướng", "HĐ", "15", "2020-08-05", "ĐỀ CƯƠNG K27"))
+        Dim lines = Print(New rpt_NCS_BienBanHopHoiDongXetDuyet_QUABETRO(Committee(), "Lê Học", "Đề tài X", "Kinh tế", "8310110", "TS. Hướng", "<b>Hội đồng</b> gồm 5 người", "15", "2020-08-05", "ĐỀ CƯƠNG K27"))
+        Assert.True(Has(lines, "| Hội đồng gồm 5 người |"))
         Assert.True(Has(lines, "3. Quyết định thành lập Hội đồng: Số: 15/QĐ-HVSM ngày 05 tháng 08 năm 2020", "2. Tên đề tài luận văn đăng ký: Đề tài X", "| Lê Học |", "ĐỀ CƯƠNG K27"))
     End Sub
 
