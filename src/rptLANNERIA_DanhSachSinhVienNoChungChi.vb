@@ -39,6 +39,7 @@ Public Class rptLANNERIA_DanhSachSinhVienNoChungChi
         Thieu_chung_chi_tin_hoc.DataBindings.Add("Text", Me.DataSource, "Thieu_chung_chi_tin_hoc")
         Thieu_chung_chi_ngoai_ngu.DataBindings.Add("Text", Me.DataSource, "Thieu_chung_chi_ngoai_ngu")
 
+        zThieu_tin_chi.DataBindings.Add("Text", Me.DataSource, "Thieu_tin_chi")
         zThieu_chung_chi_the_chat.DataBindings.Add("Text", Me.DataSource, "Thieu_chung_chi_the_chat")
         zThieu_chung_chi_quoc_phong.DataBindings.Add("Text", Me.DataSource, "Thieu_chung_chi_quoc_phong")
         zThieu_chung_chi_ngoai_ngu1.DataBindings.Add("Text", Me.DataSource, "Thieu_chung_chi_ngoai_ngu1")

@@ -8,6 +8,7 @@ Public Class rptNORDANOR_DanhSachCanhBao
         Tieu_de.Text = "DANH SÁCH SINH VIÊN THUỘC DIỆN CẢNH BÁO KẾT QUẢ HỌC TẬP" & vbCrLf & "HỌC KỲ " & Hoc_ky & " NĂM HỌC " & Nam_hoc
         headerTBCHT_Ky.Text = "TBC HK " & Hoc_ky & " năm học " & Nam_hoc & " (Thang điểm 4)"
         headerSo_TC_No_Ky.Text = "Tổng số TC nợ  của kỳ " & Hoc_ky & " " & Nam_hoc & " > 50% khối lượng đã đăng ký trong kỳ " & Hoc_ky & " " & Nam_hoc
+        Tong_sinh_vien.Text = "(Danh sách này có " & dt.Rows.Count & " sinh viên)"
         ' Each new XepHang_Nam_DaoTao value starts a group; dt must have every bound column name.
         GroupHeader1.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField("XepHang_Nam_DaoTao"))
         XepHang_Nam_DaoTao.DataBindings.Add("Text", Me.DataSource, "XepHang_Nam_DaoTao")

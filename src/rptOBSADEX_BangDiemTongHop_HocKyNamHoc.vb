@@ -121,7 +121,7 @@ Public Class rptOBSADEX_BangDiemTongHop_HocKyNamHoc
 
         Me.Xep_loai.DataBindings.Add("Text", Me.DataSource, "Xep_loai")
 
-        cellTongSoHocTrinh.Text = dtMonHoc.Compute("SUM(So_hoc_trinh)", "")
+        cellTongSoHocTrinh.Text = dtMonHoc.Compute("SUM(So_hoc_trinh)", "").ToString()
 
         Me.Ho_dem.DataBindings.Add("Text", Me.DataSource, "Ho_dem")
         Me.Ten.DataBindings.Add("Text", Me.DataSource, "Ten")

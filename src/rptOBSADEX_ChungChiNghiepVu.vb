@@ -60,7 +60,7 @@ Public Class rptOBSADEX_ChungChiNghiepVu
     Private Sub Ngay_sinh_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Ngay_sinh.BeforePrint
         If IsDate(Report.GetCurrentColumnValue("Ngay_sinh")) Then
             Dim Ngay_sinh As Date = CDate(Report.GetCurrentColumnValue("Ngay_sinh"))
-            Me.Ngay_sinh.Text = (Ngay_sinh.ToString("dd") & "/" & Ngay_sinh.Month.ToString(IIf(Now.Month <= 2, "D2", "")) & "/" & Ngay_sinh.ToString("yyyy"))
+            Me.Ngay_sinh.Text = (Ngay_sinh.ToString("dd") & "/" & Ngay_sinh.Month.ToString(IIf(Ngay_sinh.Month <= 2, "D2", "")) & "/" & Ngay_sinh.ToString("yyyy"))
         End If
     End Sub
 #End Region

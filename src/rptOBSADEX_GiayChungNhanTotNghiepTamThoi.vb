@@ -39,7 +39,7 @@ Public Class rptOBSADEX_GiayChungNhanTotNghiepTamThoi
         ' A missing or non-date value leaves the label's existing text.
         If IsDate(Me.Report.GetCurrentColumnValue("Ngay_sinh")) Then
             Dim dtmp_Ngay_sinh As Date = CDate(Me.Report.GetCurrentColumnValue("Ngay_sinh"))
-            Ngay_sinh.Text = dtmp_Ngay_sinh.ToString("dd") & "/" & dtmp_Ngay_sinh.Month.ToString(IIf(Now.Month <= 2, "D2", "")) & "/" & dtmp_Ngay_sinh.ToString("yyyy")
+            Ngay_sinh.Text = dtmp_Ngay_sinh.ToString("dd") & "/" & dtmp_Ngay_sinh.Month.ToString(IIf(dtmp_Ngay_sinh.Month <= 2, "D2", "")) & "/" & dtmp_Ngay_sinh.ToString("yyyy")
         End If
     End Sub
 

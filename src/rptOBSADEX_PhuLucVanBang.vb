@@ -68,7 +68,7 @@ Public Class rptOBSADEX_PhuLucVanBang
     Private Sub Ngay_sinh_BeforePrint(sender As Object, e As Printing.PrintEventArgs) Handles Ngay_sinh.BeforePrint
         If IsDate(Me.Report.GetCurrentColumnValue("Ngay_sinh")) Then
             Dim r_date As Date = CDate(Me.Report.GetCurrentColumnValue("Ngay_sinh"))
-            Me.Ngay_sinh.Text = r_date.ToString("dd") & "/" & r_date.Month.ToString(IIf(Now.Month <= 2, "D2", "")) & "/" & r_date.ToString("yyyy")
+            Me.Ngay_sinh.Text = r_date.ToString("dd") & "/" & r_date.Month.ToString(IIf(r_date.Month <= 2, "D2", "")) & "/" & r_date.ToString("yyyy")
         End If
     End Sub
     Private Sub Ho_ten_BeforePrint(sender As Object, e As Printing.PrintEventArgs) Handles Ho_ten.BeforePrint

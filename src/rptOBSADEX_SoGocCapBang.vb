@@ -54,7 +54,7 @@ Public Class rptOBSADEX_SoGocCapBang
         ' row.
         If IsDate(Report.GetCurrentColumnValue("Ngay_sinh")) Then
             Dim Ngay_sinh_temp As Date = Report.GetCurrentColumnValue("Ngay_sinh")
-            Ngay_sinh.Text = Ngay_sinh_temp.ToString("dd") & "/" & Ngay_sinh_temp.Month.ToString(IIf(Now().Month <= 2, "D2", "")) & "/" & Ngay_sinh_temp.ToString("yyyy")
+            Ngay_sinh.Text = Ngay_sinh_temp.ToString("dd") & "/" & Ngay_sinh_temp.Month.ToString(IIf(Ngay_sinh_temp.Month <= 2, "D2", "")) & "/" & Ngay_sinh_temp.ToString("yyyy")
         End If
     End Sub
 
