@@ -38,6 +38,7 @@ Public Class rptDanhSachDuKienXetThoiHoc
         fhTCDK_ky.Text = hTCDK_ky.Text
         hTBCHT_ky.Text = "Điểm TBC " & Hoc_ky & "/" & Nam_hoc.Substring(2, 2) & "-" & Nam_hoc.Substring(7, 2)
         fhTBCHT_ky.Text = hTBCHT_ky.Text
+        hSo_tin_chi_dk.Text = "Số TCĐK " & ky_truoc_2 & "/" & nam_hoc_truoc_2.Substring(2, 2) & "-" & nam_hoc_truoc_2.Substring(7, 2)
         ' hiển thị nội dung xét buộc thôi học
         lblDieu_kien.Text = Dieu_kien_xet
         lblhTCDK_ky_truoc.Text = "Số tín chỉ đăng kí học kì " & ky_truoc & " năm học " & nam_hoc_truoc

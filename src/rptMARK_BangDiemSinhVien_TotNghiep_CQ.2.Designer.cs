@@ -54,6 +54,26 @@ namespace TorvoLor
         public void binding()
         {
             Nam_hoc.DataBindings.Add("Text", DataSource, "Nam_hoc");
+            Ho_ten.DataBindings.Add("Text", DataSource, "Ho_ten");
+            Ma_sv.DataBindings.Add("Text", DataSource, "Ma_sv");
+            Ngay_sinh.DataBindings.Add("Text", DataSource, "Ngay_sinh", "{0:dd/MM/yyyy}");
+            Ten_lop.DataBindings.Add("Text", DataSource, "Ten_lop");
+            Ten_nganh.DataBindings.Add("Text", DataSource, "Ten_nganh");
+            Chuyen_nganh.DataBindings.Add("Text", DataSource, "Chuyen_nganh");
+            Nien_khoa.DataBindings.Add("Text", DataSource, "Nien_khoa");
+            Ten_tinh.DataBindings.Add("Text", DataSource, "Ten_tinh");
+            Ten_bac_hoc.DataBindings.Add("Text", DataSource, "Ten_bac_hoc");
+            Ten_he.DataBindings.Add("Text", DataSource, "Ten_he");
+            Ten_mon_TN1.DataBindings.Add("Text", DataSource, "Ten_mon_TN1");
+            Mon_TN1.DataBindings.Add("Text", DataSource, "Mon_TN1");
+            Ten_mon_TN2.DataBindings.Add("Text", DataSource, "Ten_mon_TN2");
+            Mon_TN2.DataBindings.Add("Text", DataSource, "Mon_TN2");
+            Ten_mon_TN3.DataBindings.Add("Text", DataSource, "Ten_mon_TN3");
+            Mon_TN3.DataBindings.Add("Text", DataSource, "Mon_TN3");
+            TBCTN.DataBindings.Add("Text", DataSource, "TBCTN");
+            TBCTK.DataBindings.Add("Text", DataSource, "TBCTK");
+            Xep_hang_TN.DataBindings.Add("Text", DataSource, "Xep_hang_TN");
+            Xep_loai_RL.DataBindings.Add("Text", DataSource, "Xep_loai_RL");
 
         }
 

@@ -150,15 +150,5 @@ Partial Public Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
         ZTyle_TH.DataBindings.Add("Text", Me.DataSource, "THHPT", "{0:0.00%}")
 
     End Sub
-
-    ''' <summary>
-    ''' Groups rows by the Khoa_hoc column, which is also the column bound to the Khoa_hoc cell. The
-    ''' string here must match that column name exactly.
-    ''' </summary>
-    Private Sub GroupHeader1_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
-        Dim group As New GroupField("Khoa_hoc")
-        GroupHeader1.GroupFields.Add(group)
-
-    End Sub
 End Class
 End Namespace

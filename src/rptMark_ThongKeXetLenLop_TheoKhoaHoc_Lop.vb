@@ -63,6 +63,7 @@ Partial Public Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
         ' builds the bands and cells.
         count = 0
         InitializeComponent()
+        GroupHeader1.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField("Khoa_hoc"))
         ' Titles are assigned only after InitializeComponent, because until then the label fields
         ' are Nothing and setting Text would throw a NullReferenceException.
         Tieu_de_bao_cao1.Text = Tieu_de1

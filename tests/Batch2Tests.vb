@@ -145,7 +145,8 @@ Public Class Batch2Tests
     <Fact>
     Public Sub DuKienXetThoiHoc_LooksAheadToTheNextYear()
         Dim lines = Print(New rptDanhSachDuKienXetThoiHoc(WarningRows(), "DANH SÁCH", 2, "2020-2021", "TBC < 0.8"))
-        Assert.True(Has(lines, "Số tín chỉ đăng kí học kì 1 năm học 2021-2022", "Điểm trung bình trung học kì 1 năm học 2020-2021"))
+        Assert.True(Has(lines, "Số TC nợ | Số TCĐK 1/21-22 | Điểm TBCTK"))
+        Assert.True(Has(lines, "Số TCĐK 1/21-22 | Số tín chỉ đăng kí học kì 1 năm học 2021-2022", "Điểm trung bình trung học kì 1 năm học 2020-2021"))
         Assert.Contains(lines, Function(l) l.StartsWith("1 | SV1 | An | L1 | 15 | 1.23 | 14 | 0.90 | 6 | 12 | 1.50 | 40 | 1.70 | Buộc thôi học"))
     End Sub
 
@@ -181,6 +182,7 @@ Public Class Batch2Tests
         Assert.Contains("Xuất sắc | 0 | 2 | Giỏi | 0 | 3 | Khá | 0 | 4 | Trung bình | 0 | 5 | Tổng số sinh viên TN | 1", tallies(1))
         Assert.True(Has(lines, "2/ | NGÀNH: KT K10"))
         Assert.True(Has(lines, "1/ | NGÀNH: KT K11"))
+        Assert.True(Has(lines, "DANH SÁCH SINH VIÊN TỐT NGHIỆP K11 ĐỢT THÁNG 9 NĂM 2014 CHÍNH QUY"))
     End Sub
 
     <Fact>

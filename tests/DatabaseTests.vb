@@ -81,13 +81,16 @@ Public Class DatabaseTests
         Dim report As New rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop("THỐNG KÊ XÉT LÊN LỚP", "Năm học 2022-2023")
         report.DataSource = Table({"Khoa_hoc", "Ten_lop", "So_sv_lop", "XLSL1", "XLPT1", "XLKPT1", "XLHPT1", "HTSL", "HTPT"},
                                   {"K65", "K65A", 40, 5, 0.125, 0.1, 0.05, 30, 0.75},
+                                  {"K66", "K66A", 30, 3, 0.1, 0.04, 0.02, 18, 0.6},
                                   {"K65", "K65B", 20, 2, 0.1, 0.04, 0.02, 18, 0.9})
         report.binding()
         Dim lines = Print(report)
         Assert.StartsWith(" | CỘNG HÒA XÃ HỘI CHỦ NGHĨA VIỆT NAM | TRƯỜNG ĐẠI HỌC MẪU | ", lines(0))
         Assert.Contains(lines, Function(l) l.StartsWith("K65A | 40 | 5 | 12.50% | "))
-        ' The course footer sums the classes: 60 students, 7 excellent.
+        ' One group per course, however its rows come; the course footer sums its classes: 60 students, 7 excellent.
+        Assert.Equal({"Khóa: | K65", "Khóa: | K66"}, lines.Where(Function(l) l.StartsWith("Khóa: ")).ToArray())
         Assert.Contains(lines, Function(l) l.StartsWith("Tổng khóa | 60 | 7 | "))
+        Assert.Contains(lines, Function(l) l.StartsWith("Tổng khóa | 30 | 3 | "))
         Assert.Contains(lines, Function(l) l.Contains(" | Hà Nội | ") AndAlso l.Contains(" | NGƯỜI LẬP BIỂU | "))
     End Sub
 
