@@ -150,5 +150,9 @@ Partial Public Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
         ZTyle_TH.DataBindings.Add("Text", Me.DataSource, "THHPT", "{0:0.00%}")
 
     End Sub
+
+    Private Sub GroupHeader1_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
+
+    End Sub
 End Class
 End Namespace

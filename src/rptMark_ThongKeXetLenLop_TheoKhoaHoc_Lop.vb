@@ -63,6 +63,8 @@ Partial Public Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
         ' builds the bands and cells.
         count = 0
         InitializeComponent()
+        ' Groups rows by the Khoa_hoc column, which is also the column bound to the Khoa_hoc cell. The
+        ' string here must match that column name exactly; the field is set once, before the document is built.
         GroupHeader1.GroupFields.Add(New DevExpress.XtraReports.UI.GroupField("Khoa_hoc"))
         ' Titles are assigned only after InitializeComponent, because until then the label fields
         ' are Nothing and setting Text would throw a NullReferenceException.
