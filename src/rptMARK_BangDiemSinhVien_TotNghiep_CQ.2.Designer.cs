@@ -71,6 +71,7 @@ namespace TorvoLor
             Ten_mon_TN3.DataBindings.Add("Text", DataSource, "Ten_mon_TN3");
             Mon_TN3.DataBindings.Add("Text", DataSource, "Mon_TN3");
             TBCTN.DataBindings.Add("Text", DataSource, "TBCTN");
+            TBCHT10.DataBindings.Add("Text", DataSource, "TBCHT10");
             TBCTK.DataBindings.Add("Text", DataSource, "TBCTK");
             Xep_hang_TN.DataBindings.Add("Text", DataSource, "Xep_hang_TN");
             Xep_loai_RL.DataBindings.Add("Text", DataSource, "Xep_loai_RL");

@@ -45,7 +45,7 @@ Public Class rpt_DanhSachSinhVien_ThoiHoc_TheoKhoa
         TBCHT10_Ky.DataBindings.Add("Text", Me.DataSource, "TBCHT10_Ky")
         Ket_qua_hoc_ky.DataBindings.Add("Text", Me.DataSource, "Ket_qua_hoc_ky")
 
-        So_TCTL.DataBindings.Add("Text", Me.DataSource, "So_TCHT")
+        So_TCTL.DataBindings.Add("Text", Me.DataSource, "So_TCTL")
         TBCTL.DataBindings.Add("Text", Me.DataSource, "TBCTL")
 
         XepHang_Nam_DaoTao.DataBindings.Add("Text", Me.DataSource, "XepHang_Nam_DaoTao")

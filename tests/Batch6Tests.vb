@@ -21,14 +21,14 @@ Public Class Batch6Tests
                      {"SV3", "Chi", Nothing, 9.0, "7.5", 7.0, "B", 3.0, "vắng"})
     End Function
 
-    Private Shared ReadOnly WarningColumns As String() = {"ID_nganh", "Ten_khoa", "Khoa_hoc", "Ten_nganh", "Ten_bac_hoc", "Loai_dao_tao", "Ma_sv", "Ho_ten", "Ngay_sinh", "Ten_lop", "Xep_hang_hoc_ky_truoc", "So_TCHT_Ky", "TBCHT_Ky", "TBCHT10_Ky", "Ket_qua_hoc_ky", "So_TCTL", "So_TCHT", "TBCTL", "XepHang_Nam_DaoTao", "Xep_hang_toan_khoa", "Lan_canh_bao_khong_lien_tiep", "So_lan_canh_bao_lien_tiep", "Muc_canh_bao_ky_truoc", "So_TC_No", "Xep_loai", "Ket_qua_hoi_dong", "Ghi_chu"}
+    Private Shared ReadOnly WarningColumns As String() = {"ID_nganh", "Ten_khoa", "Khoa_hoc", "Ten_nganh", "Ten_bac_hoc", "Loai_dao_tao", "Ma_sv", "Ho_ten", "Ngay_sinh", "Ten_lop", "Xep_hang_hoc_ky_truoc", "So_TCHT_Ky", "TBCHT_Ky", "TBCHT10_Ky", "Ket_qua_hoc_ky", "So_TCTL", "TBCTL", "XepHang_Nam_DaoTao", "Xep_hang_toan_khoa", "Lan_canh_bao_khong_lien_tiep", "So_lan_canh_bao_lien_tiep", "Muc_canh_bao_ky_truoc", "So_TC_No", "Xep_loai", "Ket_qua_hoi_dong", "Ghi_chu"}
 
     ''' <summary>Three warned students: SV1 in CNTT, SV2 and SV3 in Kinh tế; SV2 has no consecutive-warning count.</summary>
     Private Shared Function Warnings() As DataTable
         Return Table(WarningColumns,
-            {2, "CNTT", "K60", "Tin học", "Đại học", "Chính quy", "SV1", "An", #9/5/2001#, "L1", "Yếu", 15, 1.2, 4.5, "Cảnh báo 1", 60, 14, 1.8, "Năm 2", "Yếu", 3, 2, "Mức 1", 6, "Yếu", "Cảnh báo", ""},
-            {1, "Kinh tế", "K61", "Kế toán", "Đại học", "Chính quy", "SV2", "Bình", #1/3/2002#, "L2", "Kém", 12, 0.9, 3.5, "Cảnh báo 2", 30, 11, 1.1, "Năm 1", "Kém", 1, Nothing, "Mức 2", 9, "Kém", "Thôi học", ""},
-            {1, "Kinh tế", "K61", "Kế toán", "Đại học", "Chính quy", "SV3", "Cường", #2/3/2002#, "L2", "Kém", 12, 0.9, 3.5, "Cảnh báo 1", 30, 11, 1.1, "Năm 1", "Kém", 2, 1, "Mức 1", 9, "Kém", "Cảnh báo", ""})
+            {2, "CNTT", "K60", "Tin học", "Đại học", "Chính quy", "SV1", "An", #9/5/2001#, "L1", "Yếu", 15, 1.2, 4.5, "Cảnh báo 1", 60, 1.8, "Năm 2", "Yếu", 3, 2, "Mức 1", 6, "Yếu", "Cảnh báo", ""},
+            {1, "Kinh tế", "K61", "Kế toán", "Đại học", "Chính quy", "SV2", "Bình", #1/3/2002#, "L2", "Kém", 12, 0.9, 3.5, "Cảnh báo 2", 30, 1.1, "Năm 1", "Kém", 1, Nothing, "Mức 2", 9, "Kém", "Thôi học", ""},
+            {1, "Kinh tế", "K61", "Kế toán", "Đại học", "Chính quy", "SV3", "Cường", #2/3/2002#, "L2", "Kém", 12, 0.9, 3.5, "Cảnh báo 1", 30, 1.1, "Năm 1", "Kém", 2, 1, "Mức 1", 9, "Kém", "Cảnh báo", ""})
     End Function
 
     Private Shared Function Settings(ParamArray rows As Object()()) As DataTable
@@ -196,8 +196,8 @@ Public Class Batch6Tests
         Assert.True(Has(lines, "Quyết định số 12/QĐ"))
         Assert.True(Has(lines, "DANH SÁCH THÔI HỌC"))
         Assert.Equal(2, lines.Count(Function(l) l.Contains("Danh sách này có (0")))
-        ' The credits column of this list reads So_TCHT.
-        Assert.Contains(lines, Function(l) l.StartsWith("1 | SV1 |") AndAlso l.Contains("| Cảnh báo 1 | 14 | 1.8 |"))
+        Assert.Contains(lines, Function(l) l.StartsWith("1 | SV1 |") AndAlso l.Contains("| Cảnh báo 1 | 60 | 1.8 |"))
+        Assert.Contains(lines, Function(l) l.StartsWith("1 | SV2 |") AndAlso l.Contains("| Cảnh báo 2 | 30 | 1.1 |"))
     End Sub
 
     <Fact>

@@ -35,9 +35,9 @@ public class CSharpReportTests
         var sem1 = Table(courses, new object[] { "2020-2021", "Toán cao cấp", 3, 4.0, 6.5 }, new object[] { "2020-2021", "Triết học", 2, 7.0, 0.0 }, new object[] { "2021-2022", "Kinh tế vi mô", 3, 8.0, 0.0 });
         var sem2 = Table(courses, new object[] { "2020-2021", "Tin học", 2, 9.0, 0.0 }, new object[] { "2021-2022", "Kế toán", 3, 5.5, 0.0 });
         setup(sem1.DefaultView, sem2.DefaultView);
-        var student = "Nam_hoc,Ho_ten,Ma_sv,Ngay_sinh,Ten_lop,Ten_nganh,Chuyen_nganh,Nien_khoa,Ten_tinh,Ten_bac_hoc,Ten_he,Ten_mon_TN1,Mon_TN1,Ten_mon_TN2,Mon_TN2,Ten_mon_TN3,Mon_TN3,TBCTN,TBCTK,Xep_hang_TN,Xep_loai_RL";
+        var student = "Nam_hoc,Ho_ten,Ma_sv,Ngay_sinh,Ten_lop,Ten_nganh,Chuyen_nganh,Nien_khoa,Ten_tinh,Ten_bac_hoc,Ten_he,Ten_mon_TN1,Mon_TN1,Ten_mon_TN2,Mon_TN2,Ten_mon_TN3,Mon_TN3,TBCTN,TBCTK,Xep_hang_TN,Xep_loai_RL,TBCHT10";
         object[] Year(string namHoc) => new object[] { namHoc, "Nguyễn Văn An", "SV1", new DateTime(2001, 2, 4), "K65A", "Kế toán", "Kế toán DN", "2019-2023", "Nam Định", "Đại học", "Chính quy",
-                                                       "Chính trị", 7.5, "Kinh tế học", 8.0, "Kế toán tài chính", 6.5, 7.33, 7.1, "Khá", "Tốt" };
+                                                       "Chính trị", 7.5, "Kinh tế học", 8.0, "Kế toán tài chính", 6.5, 7.33, 7.1, "Khá", "Tốt", 7.65 };
         report.DataSource = Table(student, Year("2020-2021"), Year("2021-2022"));
         binding();
         return Print(report);
@@ -56,7 +56,7 @@ public class CSharpReportTests
     {
         Assert.Contains(lines, l => l.Contains("Họ và tên | Nguyễn Văn An | Mã sinh viên  | : | SV1 |") && l.Contains("Ngày sinh | : | 04/02/2001 |")
             && l.Contains("| Đại học |") && l.Contains("| Nam Định |") && l.Contains("| Chính quy |") && l.EndsWith("| K65A | Chuyên ngành | Kế toán DN"));
-        Assert.Contains(lines, l => l.Contains("| Chính trị | 7.5 |") && l.Contains("| Kinh tế học | 8 | Điểm xếp loại tốt nghiệp | 7.1 |")
+        Assert.Contains(lines, l => l.Contains("| Chính trị | 7.5 | Điểm trung bình chung toàn khóa | 7.65 |") && l.Contains("| Kinh tế học | 8 | Điểm xếp loại tốt nghiệp | 7.1 |")
             && l.Contains("| Kế toán tài chính | 6.5 | Xếp loại tốt nghiệp | Khá |") && l.Contains("| Điểm trung bình tốt nghiệp | 7.33 | Xếp loại Rèn luyện | Tốt |"));
     }
 
