@@ -215,10 +215,9 @@ Public Module ReportModel
 
         MangKyTu2 = {"a", "A", "O", "E", "U", "I", "Y", "D", "o", "e", "u", "i", "y", "d"}
 
-        Dim result As String = mystr
-        Dim stemp As String = ""
-        For i As Integer = 0 To result.Length - 1
-            Dim letter As String = result.Substring(i, 1)
+        Dim result As String = ""
+        For i As Integer = 0 To mystr.Length - 1
+            Dim letter As String = mystr.Substring(i, 1)
             Dim sRes As String = letter
             For j As Integer = 0 To MangKyTu1.Length - 1
                 ' The first group containing the character decides the replacement.
@@ -227,9 +226,9 @@ Public Module ReportModel
                     Exit For
                 End If
             Next
-            stemp = stemp & sRes
+            result = result & sRes
         Next
-        Return stemp
+        Return result
     End Function
 End Module
 
