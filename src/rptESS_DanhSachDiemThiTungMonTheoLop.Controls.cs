@@ -762,7 +762,7 @@ namespace TorvoLor
                 XrLabelValue.HeightF = 50f;
                 XrLabelValue.Borders = DevExpress.XtraPrinting.BorderSide.Right;
 
-                XrLabelValue.LocationF = new Point((int)(Math.Round((double)j * width)), 23);
+                XrLabelValue.LocationF = new Point((int)(Math.Round(j * width)), 23);
 
                 //Add the dynamic control to the table:============
                 XrTableCell6.Controls.Add(XrLabelValue);
@@ -783,7 +783,7 @@ namespace TorvoLor
                 XrLabelValue.Borders = DevExpress.XtraPrinting.BorderSide.Right;
                 XrLabelValue.Font = new System.Drawing.Font("Times New Roman", 8f);
 
-                XrLabelValue.LocationF = new Point((int)(Math.Round((double)j * width)), 0);
+                XrLabelValue.LocationF = new Point((int)(Math.Round(j * width)), 0);
 
                 //Add the dynamic control to the table:============
                 Kiem_tra_list.Controls.Add(XrLabelValue);
