@@ -131,7 +131,7 @@ Public Class Batch5Tests
         Assert.Contains("1 | Y1A | 30 | 3 | 10 % | 6 | 20 % | 12 | 40 % | 6 | 20 % | 3 | 10 % | 0 | 0 % | 0 | 0 % | ", lines)
         ' Major "Y đa khoa": 50 students, 5 excellent = 10%; programme: 60 students, 5 excellent.
         Assert.Contains("Y đa khoa | 50 | 5 | 10% | 10 | 20% | 20 | 40% | 10 | 20% | 5 | 10% | 0 | 0% | 0 | 0% | ", lines)
-        Assert.Contains(lines, Function(l) l.StartsWith("Tổng (I) | 60 | 5 | " & CStr(Math.Round(500 / 60, 1)) & "% | 11 | "))
+        Assert.Contains(lines, Function(l) l.StartsWith("Tổng (I) | 60 | 5 | " & Math.Round(500 / 60, 1) & "% | 11 | "))
     End Sub
 
     <Fact>
