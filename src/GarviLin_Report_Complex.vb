@@ -380,7 +380,7 @@ Public Class GarviLin_Report_Complex
     ''' Shades a failing mark RosyBrown, chosen by the binding name's first two letters. "MI" fails
     ''' below 5, "MC" fails on grade F or F+, and "MS" fails below 1. One cell object prints every
     ''' record, so each branch sets white explicitly to clear the previous record's colour. Any
-    ''' exception is caught and leaves the colour unset.
+    ''' exception is caught and sets the colour to white.
     ''' </summary>
     Function FillBackColor(ByVal cell As XRTableCell, ByVal Name As String) As Integer
         Try
@@ -432,7 +432,7 @@ Public Class GarviLin_Report_Complex
 
             Return 0
         Catch e As Exception
-
+            cell.BackColor = Color.White
         End Try
     End Function
 

@@ -77,6 +77,18 @@ Public Class GarviLinTests
     End Sub
 
     <Fact>
+    Public Sub FailingMarks_TextThatIsNoNumberClearsThePreviousShade()
+        Dim report = NewReport()
+        report.DataSource = Marks({"SV01", "A", "4", "F", 0.5, 5.0},
+                                  {"SV02", "B", "x", "D+", 1.0, 6.0})
+        Dim cell = ValueCell(report, "HK1_MI")
+        Dim seen As New List(Of String)
+        AddHandler cell.AfterPrint, Sub(s, e) seen.Add(cell.Text & ":" & cell.BackColor.Name)
+        Print(report)
+        Assert.Equal({"4:RosyBrown", "x:White"}, seen)
+    End Sub
+
+    <Fact>
     Public Sub Footer_PrintsNotesAndSignersOnlyForBELTAREX()
         Dim beltarex = NewReport("BELTAREX")
         beltarex.DataSource = Marks({"SV01", "A", 8.0, "B+", 3.5, 8.0})
