@@ -113,6 +113,7 @@ Public Class rptBELTAREXBangTiLeThoiHoc
     End Sub
     Dim sTongHV As Integer = 0
     Dim sChuaTN As Integer = 0
+    Dim sTHCaNhan As Integer = 0
 
     Private Sub GroupFooter1_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles GroupFooter1.BeforePrint
         ' Adds the eight term counts, two terms for each of the four academic years.
@@ -131,19 +132,41 @@ Public Class rptBELTAREXBangTiLeThoiHoc
         Gr42.Text = s42.ToString()
 
         GrTongTH.Text = sTongHV.ToString()
-        GrTongTHCanhan.Text = "0"
-        GrTong.Text = sTongHV.ToString()
+        GrTongTHCanhan.Text = sTHCaNhan.ToString()
+        GrTong.Text = (sTongHV + sTHCaNhan).ToString()
         GrChuaTN.Text = sChuaTN.ToString()
 
         ' The "/" operator divides as Double, so the ratio is not truncated. For example, 12 of
         ' 300 gives 4%. Math.Round rounds halves to even, so 2.5 becomes 2.
-        GrTyLe.Text = Math.Round(((sTongHV / sChuaTN) * 100)).ToString() + "%"
+        If sChuaTN <> 0 Then
+            GrTyLe.Text = Math.Round(((sTongHV / sChuaTN) * 100)).ToString() + "%"
+        Else
+            GrTyLe.Text = "0%"
+        End If
 
     End Sub
     Private Sub ChuaTN_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles ChuaTN.BeforePrint
         If IsNumeric(ChuaTN.Text) Then
             sChuaTN += Convert.ToInt32(ChuaTN.Text)
         End If
+    End Sub
+    Private Sub TongTHCaNhan_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles TongTHCaNhan.BeforePrint
+        If IsNumeric(TongTHCaNhan.Text) Then
+            sTHCaNhan += Convert.ToInt32(TongTHCaNhan.Text)
+        End If
+    End Sub
+    Private Sub Report_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        s11 = 0
+        s12 = 0
+        s21 = 0
+        s22 = 0
+        s31 = 0
+        s32 = 0
+        s41 = 0
+        s42 = 0
+        sTongHV = 0
+        sChuaTN = 0
+        sTHCaNhan = 0
     End Sub
 End Class
 End Namespace
