@@ -7,10 +7,33 @@ Partial Public Class rptBELTAREXXetHV
     Dim sTongSVThoiHoc As Integer = 0
     Dim sTongSVCanhBao As Integer = 0
     Dim sTongSVTiepTuc As Integer = 0
+    Dim sTongSVThoiHocKyTruoc As Integer = 0
+    Dim sTongSVCanhBaoKyTruoc As Integer = 0
     Dim mTu_khoa As Integer = 0
     Dim mDen_khoa As Integer = 0
     Dim mHoc_ky As Integer = 0
     Dim mNam_hoc As String = ""
+    Private Sub rptBELTAREXXetHV_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles MyBase.BeforePrint
+        sTongSV = 0
+        sTongSVThoiHoc = 0
+        sTongSVCanhBao = 0
+        sTongSVTiepTuc = 0
+        sTongSVThoiHocKyTruoc = 0
+        sTongSVCanhBaoKyTruoc = 0
+    End Sub
+
+    Private Sub TongSVThoiHocKyTruoc_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles TongSVThoiHocKyTruoc.BeforePrint
+        If IsNumeric(TongSVThoiHocKyTruoc.Text) Then
+            sTongSVThoiHocKyTruoc += Convert.ToInt32(TongSVThoiHocKyTruoc.Text)
+        End If
+    End Sub
+
+    Private Sub TongSVCanhBaoKyTruoc_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles TongSVCanhBaoKyTruoc.BeforePrint
+        If IsNumeric(TongSVCanhBaoKyTruoc.Text) Then
+            sTongSVCanhBaoKyTruoc += Convert.ToInt32(TongSVCanhBaoKyTruoc.Text)
+        End If
+    End Sub
+
     Private Sub SLThoiHoc_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles SLThoiHoc.BeforePrint
         ' Blank or non-numeric cells are skipped, so they count as 0 in the total.
         If IsNumeric(SLThoiHoc.Text) Then
@@ -35,20 +58,20 @@ Partial Public Class rptBELTAREXXetHV
     ''' BeforePrint handlers.
     ''' </summary>
     Private Sub GroupFooter1_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles GroupFooter1.BeforePrint
-        TongSVThoiHocKyTruoc_Gr.Text = "0"
-        TongSVCanhBaoKyTruoc_Gr.Text = "0"
+        TongSVThoiHocKyTruoc_Gr.Text = sTongSVThoiHocKyTruoc.ToString
+        TongSVCanhBaoKyTruoc_Gr.Text = sTongSVCanhBaoKyTruoc.ToString
         TongSVConLai_Gr.Text = sTongSV.ToString
         SLThoiHoc_Gr.Text = sTongSVThoiHoc.ToString
         ' Integer / Integer gives a Double here, so 3 of 40 students shows 7.5. When sTongSV is 0,
-        ' the result is NaN or Infinity rather than an error.
-        TyLeThoiHoc_Gr.Text = Math.Round(sTongSVThoiHoc / sTongSV * 100, 2)
+        ' the rate shows 0.
+        TyLeThoiHoc_Gr.Text = If(sTongSV = 0, 0, Math.Round(sTongSVThoiHoc / sTongSV * 100, 2))
         SLCanhBao_Gr.Text = sTongSVCanhBao.ToString
-        TyLeCanhBao_Gr.Text = Math.Round(sTongSVCanhBao / sTongSV * 100, 2)
+        TyLeCanhBao_Gr.Text = If(sTongSV = 0, 0, Math.Round(sTongSVCanhBao / sTongSV * 100, 2))
         SLTiepTuc_Gr.Text = sTongSVTiepTuc.ToString
-        TyLeTiepTuc_Gr.Text = Math.Round(sTongSVTiepTuc / sTongSV * 100, 2)
+        TyLeTiepTuc_Gr.Text = If(sTongSV = 0, 0, Math.Round(sTongSVTiepTuc / sTongSV * 100, 2))
         TongSVTiepTuc_Gr.Text = sTongSVTiepTuc.ToString
         TongSoSV_Gr.Text = sTongSV.ToString
-        TyLe_Gr.Text = Math.Round(sTongSVTiepTuc / sTongSV * 100, 2)
+        TyLe_Gr.Text = If(sTongSV = 0, 0, Math.Round(sTongSVTiepTuc / sTongSV * 100, 2))
     End Sub
 
     ''' <summary>
