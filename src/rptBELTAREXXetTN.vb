@@ -49,7 +49,6 @@ Public Class rptBELTAREXXetTN
         Me.TongSVXetCacDot.DataBindings.Add("Text", Me.DataSource, "TongSVTN")
         Me.TiLeTN.DataBindings.Add("Text", Me.DataSource, "")
         Me.HoanTN.DataBindings.Add("Text", Me.DataSource, "HoanXetTN")
-        Me.TongSVXetTN.DataBindings.Add("Text", Me.DataSource, "TongSVTN")
         Me.DuDK.DataBindings.Add("Text", Me.DataSource, "DuDK")
         Me.DuDKTiLe.DataBindings.Add("Text", Me.DataSource, "TiLeDuDK")
         Me.KDuDK.DataBindings.Add("Text", Me.DataSource, "KDuDK")
@@ -167,6 +166,13 @@ Public Class rptBELTAREXXetTN
             Me.TBGr.Text = sTB.ToString()
             Me.TiLeTBGr.Text = Math.Round((sTB / sDuDk) * 100).ToString + "%"
         End If
+        sTongSV = 0
+        sDuDk = 0
+        sKduDK = 0
+        sGioi = 0
+        sXS = 0
+        sKha = 0
+        sTB = 0
 
     End Sub
 
