@@ -67,7 +67,8 @@ Public Class rptBELTAREX_BangDiemQuaTrinh_TheoKy_Sub
             ' The small offset before rounding to two places lifts values stored just under a
             ' midpoint. For example, 34.5 over 5 credits gives 6.900004, printed as 6.9.
             Dim Diem_tbc_hoc_ky = Math.Round(Tong_diem_hoc_ky / So_tin_chi_ht_ky + 0.000001, 2, MidpointRounding.AwayFromZero)
-            Dim Diem_tbc_tl = Math.Round(Tong_diem_tl / So_tin_chi_tl + 0.000001, 2, MidpointRounding.AwayFromZero)
+            Dim Diem_tbc_tl As Object = ""
+            If So_tin_chi_tl > 0 Then Diem_tbc_tl = Math.Round(Tong_diem_tl / So_tin_chi_tl + 0.000001, 2, MidpointRounding.AwayFromZero)
             Ket_qua_hoc_ky.Text = String.Format("Kết quả: Khối lượng học tập: {0} TC, học lại: {1} TC; Điểm TBC: {2}; Số TC tích lũy từ đầu khóa: {3}; điểm TBCTL: {4}; điểm rèn luyện: {5}", So_tin_chi_ht_ky, So_tin_chi_hoc_lai_ky, Diem_tbc_hoc_ky, So_tin_chi_tl, Diem_tbc_tl, tongdiemRL)
         Else
             Ket_qua_hoc_ky.Text = "Kết quả: Khối lượng học tập:  TC, học lại:  TC; Điểm TBC: ; Số TC tích lũy từ đầu khóa: ; điểm TBCTL: ; điểm rèn luyện: "
