@@ -270,7 +270,7 @@ Partial Class rptBELTAREX_BangDoiChieuDiem
         Me.XrTableCell17.Dpi = 100.0!
         Me.XrTableCell17.Name = "XrTableCell17"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell17.Summary = XrSummary1
         Me.XrTableCell17.Text = "STT"
         Me.XrTableCell17.Weight = 0.43223446154537704R
