@@ -49,9 +49,9 @@ Public Class rptBELTAREX_DanhSachSinhVienXetTotNghiep_Page
     ''' An empty Ngay_xet keeps the designer title. CDate parses the date with the current culture.
     ''' </summary>
     Private Sub Tieu_de_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Tieu_de.BeforePrint
-        Dim ngay_xet As String = Report.GetCurrentColumnValue("Ngay_xet")
-        Dim lan_xet As String = Report.GetCurrentColumnValue("Lan_xet")
-        Dim nam_nhap_hoc As String = Report.GetCurrentColumnValue("Nam_nhap_hoc")
+        Dim ngay_xet As String = Convert.ToString(Report.GetCurrentColumnValue("Ngay_xet"))
+        Dim lan_xet As String = Convert.ToString(Report.GetCurrentColumnValue("Lan_xet"))
+        Dim nam_nhap_hoc As String = Convert.ToString(Report.GetCurrentColumnValue("Nam_nhap_hoc"))
         If ngay_xet <> "" Then Tieu_de.Text = "DANH SÁCH SINH VIÊN KHÓA " & nam_nhap_hoc & " XÉT TỐT NGHIỆP ĐỢT " & lan_xet & " NĂM " & CDate(ngay_xet).ToString("yyyy")
     End Sub
 
@@ -83,12 +83,12 @@ Public Class rptBELTAREX_DanhSachSinhVienXetTotNghiep_Page
         mTong_sv += 1
 
         ' ToString of a null value gives "", so a null or empty certificate counts as missing.
-        ' These counts include every row, passed or not.
-        If Report.GetCurrentColumnValue("Chung_chi_the_chat").ToString = "" Then mThieuGDTC += 1
-        If Report.GetCurrentColumnValue("Chung_chi_quoc_phong").ToString = "" Then mThieuGDQP += 1
-        If Report.GetCurrentColumnValue("Chung_chi_tin_hoc").ToString = "" Then mThieuTinHoc += 1
-        If Report.GetCurrentColumnValue("Chung_chi_ngoai_ngu1").ToString = "" Then mThieuNN1 += 1
-        If Report.GetCurrentColumnValue("Chung_chi_ngoai_ngu2").ToString = "" Then mThieuNN2 += 1
+        ' These counts include only rows that are not graduating.
+        If v <= 0 AndAlso Report.GetCurrentColumnValue("Chung_chi_the_chat").ToString = "" Then mThieuGDTC += 1
+        If v <= 0 AndAlso Report.GetCurrentColumnValue("Chung_chi_quoc_phong").ToString = "" Then mThieuGDQP += 1
+        If v <= 0 AndAlso Report.GetCurrentColumnValue("Chung_chi_tin_hoc").ToString = "" Then mThieuTinHoc += 1
+        If v <= 0 AndAlso Report.GetCurrentColumnValue("Chung_chi_ngoai_ngu1").ToString = "" Then mThieuNN1 += 1
+        If v <= 0 AndAlso Report.GetCurrentColumnValue("Chung_chi_ngoai_ngu2").ToString = "" Then mThieuNN2 += 1
         ' The credit check runs only when the required credit count is numeric. So_tin_chi_tl must
         ' then convert to Integer as well.
         If IsNumeric(Report.GetCurrentColumnValue("So_tin_chi_yeu_cau_CTrDT")) Then
