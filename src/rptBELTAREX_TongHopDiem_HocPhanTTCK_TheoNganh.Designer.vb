@@ -935,7 +935,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zTong_sv.Dpi = 100.0!
         Me.zTong_sv.Name = "zTong_sv"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zTong_sv.Summary = XrSummary2
         Me.zTong_sv.Text = "XrTableCell23"
         Me.zTong_sv.Weight = 0.19793035600568887R
@@ -944,7 +944,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zA.Dpi = 100.0!
         Me.zA.Name = "zA"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zA.Summary = XrSummary3
         Me.zA.Text = "SL"
         Me.zA.Weight = 0.14597902681444072R
@@ -960,7 +960,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zB.Dpi = 100.0!
         Me.zB.Name = "zB"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zB.Summary = XrSummary4
         Me.zB.Text = "SL"
         Me.zB.Weight = 0.14597902681444072R
@@ -976,7 +976,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zC.Dpi = 100.0!
         Me.zC.Name = "zC"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zC.Summary = XrSummary5
         Me.zC.Text = "SL"
         Me.zC.Weight = 0.1459790268144407R
@@ -992,7 +992,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zD.Dpi = 100.0!
         Me.zD.Name = "zD"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zD.Summary = XrSummary6
         Me.zD.Text = "SL"
         Me.zD.Weight = 0.1459790268144407R
@@ -1008,7 +1008,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zF.Dpi = 100.0!
         Me.zF.Name = "zF"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zF.Summary = XrSummary7
         Me.zF.Text = "SL"
         Me.zF.Weight = 0.14598506147211251R
@@ -1024,7 +1024,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zI.Dpi = 100.0!
         Me.zI.Name = "zI"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zI.Summary = XrSummary8
         Me.zI.Text = "SL"
         Me.zI.Weight = 0.14598506147211251R
@@ -1040,7 +1040,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zGioi.Dpi = 100.0!
         Me.zGioi.Name = "zGioi"
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zGioi.Summary = XrSummary9
         Me.zGioi.Text = "SL"
         Me.zGioi.Weight = 0.16684877622377621R
@@ -1056,7 +1056,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zKha.Dpi = 100.0!
         Me.zKha.Name = "zKha"
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zKha.Summary = XrSummary10
         Me.zKha.Text = "SL"
         Me.zKha.Weight = 0.16684877622377621R
@@ -1072,7 +1072,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zTrung_binh.Dpi = 100.0!
         Me.zTrung_binh.Name = "zTrung_binh"
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zTrung_binh.Summary = XrSummary11
         Me.zTrung_binh.Text = "SL"
         Me.zTrung_binh.Weight = 0.16684877622377621R
@@ -1088,7 +1088,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zTrung_binh_yeu.Dpi = 100.0!
         Me.zTrung_binh_yeu.Name = "zTrung_binh_yeu"
-        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zTrung_binh_yeu.Summary = XrSummary12
         Me.zTrung_binh_yeu.Text = "SL"
         Me.zTrung_binh_yeu.Weight = 0.16684877622377621R
@@ -1104,7 +1104,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zKem.Dpi = 100.0!
         Me.zKem.Name = "zKem"
-        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zKem.Summary = XrSummary13
         Me.zKem.Text = "SL"
         Me.zKem.Weight = 0.16691992166159029R
@@ -1120,7 +1120,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         '
         Me.zChua_xep_loai.Dpi = 100.0!
         Me.zChua_xep_loai.Name = "zChua_xep_loai"
-        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zChua_xep_loai.Summary = XrSummary14
         Me.zChua_xep_loai.Text = "SL"
         Me.zChua_xep_loai.Weight = 0.16691992166159029R
