@@ -125,16 +125,16 @@ Public Class rptBRARATOR_KetQuaHocTapKy
         SLGioi.Text = dt.Select("Xep_loai = 'Giỏi'").Length
         ' The share is the count times 100 over all rows, to two places. For example, 7 of 30
         ' gives 23.33%. Grades outside the four names are counted in no row.
-        TLGioi.Text = Math.Round(CDbl(SLGioi.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero) & "%"
+        TLGioi.Text = If(dt.Rows.Count = 0, 0.0, Math.Round(CDbl(SLGioi.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero)) & "%"
         'Kha
         SLKha.Text = dt.Select("Xep_loai = 'Khá'").Length
-        TLKha.Text = Math.Round(CDbl(SLKha.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero) & "%"
+        TLKha.Text = If(dt.Rows.Count = 0, 0.0, Math.Round(CDbl(SLKha.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero)) & "%"
         'Trung binh
         SLTrung_binh.Text = dt.Select("Xep_loai = 'Trung bình'").Length
-        TLTrung_binh.Text = Math.Round(CDbl(SLTrung_binh.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero) & "%"
+        TLTrung_binh.Text = If(dt.Rows.Count = 0, 0.0, Math.Round(CDbl(SLTrung_binh.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero)) & "%"
         'Yeu
         SLYeu.Text = dt.Select("Xep_loai = 'Yếu'").Length
-        TLYeu.Text = Math.Round(CDbl(SLYeu.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero) & "%"
+        TLYeu.Text = If(dt.Rows.Count = 0, 0.0, Math.Round(CDbl(SLYeu.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero)) & "%"
 
 
         '*********************************************************
