@@ -42,7 +42,7 @@ Public Class rptBangDiemCaNhan_ThacSy
         Ma_chuyen_nganh.DataBindings.Add("Text", DataSource, "Ma_chuyen_nganh")
         Gioi_tinh.DataBindings.Add("Text", DataSource, "Gioi_tinh")
         Noi_sinh.DataBindings.Add("Text", DataSource, "Ten_tinh")
-        Loai_dao_tao.DataBindings.Add("Text", DataSource, "Loai_dao_tao_en")
+        Loai_dao_tao.DataBindings.Add("Text", DataSource, "Loai_dao_tao")
         Khoa_hoc.DataBindings.Add("Text", DataSource, "Khoa_hoc")
 
         So_TC_Tichluy.DataBindings.Add("Text", DataSource, "So_TC_Tichluy")
