@@ -106,7 +106,7 @@ Partial Class rptBangDiemTongHopTatCaCacKy_Lop
         Me.XrTableCell19.Dpi = 100.0!
         Me.XrTableCell19.Name = "XrTableCell19"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrTableCell19.Summary = XrSummary1
         Me.XrTableCell19.Weight = 0.14767681050236675R
         '
