@@ -111,7 +111,8 @@ Public Class rptBangDiemTongHopTatCaCacKy_Lop
     ''' Page counting restarts at each class group.
     ''' </summary>
     Private Sub GroupHeader1_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
-        Trang = 0
+        ' The page header of this page has already been numbered, so this page counts as page 1.
+        Trang = 1
     End Sub
 End Class
 End Namespace
