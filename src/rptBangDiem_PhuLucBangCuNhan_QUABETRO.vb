@@ -17,7 +17,7 @@ Public Class rptBangDiem_PhuLucBangCuNhan_QUABETRO
         ' Only the first row of dtMain is read, so an empty table throws here.
         Ma_sv.Text = dtMain.Rows(0)("Ma_sv").ToString()
         Ho_ten.Text = dtMain.Rows(0)("Ho_ten").ToString()
-        Ngay_sinh.Text = dtMain.Rows(0)("Ngay_sinh")
+        Ngay_sinh.Text = If(IsDBNull(dtMain.Rows(0)("Ngay_sinh")), "", CStr(dtMain.Rows(0)("Ngay_sinh")))
         Ten_nganh.Text = dtMain.Rows(0)("Ten_nganh").ToString
         Chuyen_nganh.Text = dtMain.Rows(0)("Chuyen_nganh").ToString()
         If IsDate(dtMain.Rows(0)("Ngay_nhap_hoc")) Then

@@ -417,6 +417,10 @@ Public Class Batch2Tests
         Dim appendix = Print(New rptBangDiem_PhuLucBangCuNhan_QUABETRO(AppendixMain("B-0042", "chưa rõ"), AppendixCourses(), "PHỤ LỤC", Nothing))
         Assert.True(Has(appendix, "Số hiệu Bằng cử nhân: | B-0042"))
         Assert.True(Has(appendix, "Ngày nhập học: |  | 05/03/2001"))
+        ' An unknown birth date prints blank.
+        Dim noBirthDate = AppendixMain("", Nothing)
+        noBirthDate.Rows(0)("Ngay_sinh") = DBNull.Value
+        Assert.True(Has(Print(New rptBangDiem_PhuLucBangCuNhan_QUABETRO(noBirthDate, AppendixCourses(), "PHỤ LỤC", Nothing)), "Ngày nhập học: |  |  | Đại học"))
         ' No report settings row and ranks shown: the caller's title stays and both ranks print.
         Dim baoCao = Table({"Tieu_de", "Nguoi_lap_tpm", "Ho_ten_nguoi_lap_tmp", "Chieu_cao_dong_diem_PLVB"})
         Dim transcript = Print(New rptBangKetQuaHocTap_ToanKhoa_QUABETRO("KẾT QUẢ HỌC TẬP", TranscriptMain(), True, baoCao, TranscriptCourses(), False))
