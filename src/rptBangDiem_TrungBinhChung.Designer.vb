@@ -107,7 +107,7 @@ Partial Class rptBangDiem_TrungBinhChung
         Me.XrTableCell13.Dpi = 100.0!
         Me.XrTableCell13.Name = "XrTableCell13"
         xrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        xrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        xrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell13.Summary = xrSummary1
         Me.XrTableCell13.Text = "STT"
         Me.XrTableCell13.Weight = 0.34423646595502466R
