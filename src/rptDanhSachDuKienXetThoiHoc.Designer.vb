@@ -127,7 +127,7 @@ Partial Class rptDanhSachDuKienXetThoiHoc
         Me.XrTableCell16.Dpi = 100.0!
         Me.XrTableCell16.Name = "XrTableCell16"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell16.Summary = XrSummary1
         Me.XrTableCell16.Weight = 0.36273084807064881R
         '
