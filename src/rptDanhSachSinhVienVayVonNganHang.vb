@@ -15,7 +15,6 @@ Public Class rptDanhSachSinhVienVayVonNganHang
         ' Prints as day/month/year.
         Ngay_vay.DataBindings.Add("Text", DataSource, "Ngay_vay", "{0:dd/MM/yyyy}")
         Ma_sv.DataBindings.Add("Text", DataSource, "Ma_sv")
-        Ho_ten.DataBindings.Add("Text", DataSource, "Ho_ten")
         CCCD.DataBindings.Add("Text", DataSource, "CMND")
         So_tien.DataBindings.Add("Text", DataSource, "So_tien")
         Ten_to_chuc.DataBindings.Add("Text", DataSource, "Ten_ngan_hang")
