@@ -40,7 +40,7 @@ Partial Public Class rptGALRARO_BaoCaoNhanHocTheoKhoa
         Me.Email.DataBindings.Add("Text", Me.DataSource, "Email")
         Me.Ma_tinh.DataBindings.Add("Text", Me.DataSource, "Ma_tinh")
         Me.Ma_quan.DataBindings.Add("Text", Me.DataSource, "Ma_quan")
-        Me.Ma_tinh_lop_12.DataBindings.Add("Text", Me.DataSource, "Ma_tinh")
+        Me.Ma_tinh_lop_12.DataBindings.Add("Text", Me.DataSource, "Ma_tinh_lop_12")
         Me.Ma_truong_lop_12.DataBindings.Add("Text", Me.DataSource, "Ma_truong_lop_12")
         ' The column name differs from the cell name. This cell reads TruongTHPT, not a column
         ' named after the cell.

@@ -187,10 +187,10 @@ Public Class Batch2Tests
 
     <Fact>
     Public Sub BaoCaoNhanHoc_ReadsRenamedColumns()
-        Dim lines = Print(New rptGALRARO_BaoCaoNhanHocTheoKhoa(Table({"Dot_xet", "Ho_ten", "Ngay_sinh", "Ma_tinh", "TruongTHPT", "Ten_lop", "Ma_sv"},
-                                                                     {"Đợt 1", "An", #3/5/2001#, "01", "THPT A", "L1", "SV1"},
-                                                                     {"Đợt 1", "Bình", Nothing, "02", Nothing, "L2", "SV2"})))
-        Assert.Contains(lines, Function(l) l.StartsWith("1 | Đợt 1 |  |  |  | An |  05/03/2001 |") AndAlso l.Contains("| 01 |  | 01 |  | THPT A |") AndAlso l.Contains("| SV1 | L1 |"))
+        Dim lines = Print(New rptGALRARO_BaoCaoNhanHocTheoKhoa(Table({"Dot_xet", "Ho_ten", "Ngay_sinh", "Ma_tinh", "Ma_tinh_lop_12", "TruongTHPT", "Ten_lop", "Ma_sv"},
+                                                                     {"Đợt 1", "An", #3/5/2001#, "01", "26", "THPT A", "L1", "SV1"},
+                                                                     {"Đợt 1", "Bình", Nothing, "02", "02", Nothing, "L2", "SV2"})))
+        Assert.Contains(lines, Function(l) l.StartsWith("1 | Đợt 1 |  |  |  | An |  05/03/2001 |") AndAlso l.Contains("| 01 |  | 26 |  | THPT A |") AndAlso l.Contains("| SV1 | L1 |"))
         Assert.Contains(lines, Function(l) l.StartsWith("2 | Đợt 1 |  |  |  | Bình |  |"))
     End Sub
 
