@@ -133,7 +133,7 @@ Partial Class rptGALRARO_DSSV_MauBHYT
         Me.STT.Name = "STT"
         Me.STT.StylePriority.UseBackColor = False
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.STT.Summary = XrSummary1
         Me.STT.Text = "1"
         Me.STT.Weight = 0.219124569702274R
