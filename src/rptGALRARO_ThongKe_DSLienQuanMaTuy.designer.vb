@@ -126,7 +126,7 @@ Partial Class rptGALRARO_ThongKe_DSLienQuanMaTuy
         '
         Me.XrTableCell18.Name = "XrTableCell18"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell18.Summary = XrSummary1
         Me.XrTableCell18.Text = " "
         Me.XrTableCell18.Weight = 0.3683331680297851R
