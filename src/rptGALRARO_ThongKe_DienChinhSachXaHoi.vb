@@ -44,7 +44,7 @@ Public Class rptGALRARO_ThongKe_DienChinhSachXaHoi
         Khong.DataBindings.Add("Text", DataSource, "Khong")
         Co.DataBindings.Add("Text", DataSource, "Co")
         KV1.DataBindings.Add("Text", DataSource, "KV1")
-        KV2.DataBindings.Add("Text", DataSource, "Tong_nam")
+        KV2.DataBindings.Add("Text", DataSource, "KV2")
         NT.DataBindings.Add("Text", DataSource, "NT")
         KV3.DataBindings.Add("Text", DataSource, "KV3")
         KK.DataBindings.Add("Text", DataSource, "KK")

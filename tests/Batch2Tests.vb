@@ -251,7 +251,7 @@ Public Class Batch2Tests
     <Fact>
     Public Sub ThongKeDienChinhSachXaHoi_NumbersGroupsOfStudents()
         Dim lines = Bound(Stat(Function(a, b, c, d, e, f, g, h) New rptGALRARO_ThongKe_DienChinhSachXaHoi(a, b, c, d, e, f, g, h)),
-                          Table({"Ten_dt", "So_SV", "Nam", "Nu", "KV1", "Tong_nam"}, {"Con thương binh", 10, 6, 4, 2, 3}, {"Hộ nghèo", 5, 1, 4, 1, 1}))
+                          Table({"Ten_dt", "So_SV", "Nam", "Nu", "KV1", "KV2"}, {"Con thương binh", 10, 6, 4, 2, 3}, {"Hộ nghèo", 5, 1, 4, 1, 1}))
         Assert.Contains("1 | Con thương binh | 10 | 6 | 4 |  |  |  |  | 2 | 3 |  |  | ", lines)
         Assert.Contains(lines, Function(l) l.StartsWith("2 | Hộ nghèo | 5 | 1 | 4 |"))
     End Sub
