@@ -528,7 +528,7 @@ Partial Class rptGALRARO_ThongKe_KetQuaRenLuyen
         Me.Tong_TongSV_nganh.Borders = CType((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
         Me.Tong_TongSV_nganh.Name = "Tong_TongSV_nganh"
         Me.Tong_TongSV_nganh.StylePriority.UseBorders = False
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_nganh.Summary = XrSummary2
         Me.Tong_TongSV_nganh.Text = " "
         Me.Tong_TongSV_nganh.Weight = 0.840603665778106R
@@ -536,35 +536,35 @@ Partial Class rptGALRARO_ThongKe_KetQuaRenLuyen
         'Tong_TongSV_XS
         '
         Me.Tong_TongSV_XS.Name = "Tong_TongSV_XS"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_XS.Summary = XrSummary3
         Me.Tong_TongSV_XS.Weight = 0.5394369800019128R
         '
         'Tong_TongSV_Gioi
         '
         Me.Tong_TongSV_Gioi.Name = "Tong_TongSV_Gioi"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_Gioi.Summary = XrSummary4
         Me.Tong_TongSV_Gioi.Weight = 0.5647308375839168R
         '
         'Tong_TongSV_Kha
         '
         Me.Tong_TongSV_Kha.Name = "Tong_TongSV_Kha"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_Kha.Summary = XrSummary5
         Me.Tong_TongSV_Kha.Weight = 0.5416671660252315R
         '
         'Tong_TongSV_TBK
         '
         Me.Tong_TongSV_TBK.Name = "Tong_TongSV_TBK"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_TBK.Summary = XrSummary6
         Me.Tong_TongSV_TBK.Weight = 0.6168176082034877R
         '
         'Tong_TongSV_TB
         '
         Me.Tong_TongSV_TB.Name = "Tong_TongSV_TB"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_TB.Summary = XrSummary7
         Me.Tong_TongSV_TB.Text = " "
         Me.Tong_TongSV_TB.Weight = 0.6625738319226215R
@@ -572,14 +572,14 @@ Partial Class rptGALRARO_ThongKe_KetQuaRenLuyen
         'Tong_TongSV_Yeu
         '
         Me.Tong_TongSV_Yeu.Name = "Tong_TongSV_Yeu"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_Yeu.Summary = XrSummary8
         Me.Tong_TongSV_Yeu.Weight = 0.5584081379879771R
         '
         'Tong_TongSV_Kem
         '
         Me.Tong_TongSV_Kem.Name = "Tong_TongSV_Kem"
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_Kem.Summary = XrSummary9
         Me.Tong_TongSV_Kem.Text = " "
         Me.Tong_TongSV_Kem.Weight = 0.6369054492384978R
