@@ -35,9 +35,9 @@ Public Class rptGALRARO_ThongKe_KetQuaRenLuyen
         TongSV_Gioi.DataBindings.Add("Text", Me.DataSource, "TongSV_Gioi")
         TongSV_Kha.DataBindings.Add("Text", Me.DataSource, "TongSV_Kha")
         TongSV_TBK.DataBindings.Add("Text", Me.DataSource, "TongSV_TBK")
-        TongSV_TB.DataBindings.Add("Text", Me.DataSource, "Tong_nam")
+        TongSV_TB.DataBindings.Add("Text", Me.DataSource, "TongSV_TB")
         TongSV_Yeu.DataBindings.Add("Text", Me.DataSource, "TongSV_Yeu")
-        TongSV_Kem.DataBindings.Add("Text", Me.DataSource, "Tong_nu")
+        TongSV_Kem.DataBindings.Add("Text", Me.DataSource, "TongSV_Kem")
 
 
         ' The footer cells bind the same fields as the detail row; the summaries set on them in
@@ -47,9 +47,9 @@ Public Class rptGALRARO_ThongKe_KetQuaRenLuyen
         Tong_TongSV_Gioi.DataBindings.Add("Text", Me.DataSource, "TongSV_Gioi")
         Tong_TongSV_Kha.DataBindings.Add("Text", Me.DataSource, "TongSV_Kha")
         Tong_TongSV_TBK.DataBindings.Add("Text", Me.DataSource, "TongSV_TBK")
-        Tong_TongSV_TB.DataBindings.Add("Text", Me.DataSource, "Tong_nam")
+        Tong_TongSV_TB.DataBindings.Add("Text", Me.DataSource, "TongSV_TB")
         Tong_TongSV_Yeu.DataBindings.Add("Text", Me.DataSource, "TongSV_Yeu")
-        Tong_TongSV_Kem.DataBindings.Add("Text", Me.DataSource, "Tong_nu")
+        Tong_TongSV_Kem.DataBindings.Add("Text", Me.DataSource, "TongSV_Kem")
     End Sub
 
 End Class

@@ -266,8 +266,9 @@ Public Class Batch2Tests
     <Fact>
     Public Sub ThongKeKetQuaRenLuyen_TotalsEachRank()
         Dim lines = Bound(Stat(Function(a, b, c, d, e, f, g, h) New rptGALRARO_ThongKe_KetQuaRenLuyen(a, b, c, d, e, f, g, h)),
-                          Table({"Ten_nganh", "TongSV_nganh", "TongSV_Kha", "TongSV_Yeu"}, {"CNTT", 100, 40, 3}, {"KT", 50, 25, 1}))
-        Assert.True(Has(lines, "Tổng cộng | 150 | 0 | 0 | 65 | 0 | 0 | 4 | 0"))
+                          Table({"Ten_nganh", "TongSV_nganh", "TongSV_Kha", "TongSV_TB", "TongSV_Yeu", "TongSV_Kem", "Tong_nam", "Tong_nu"},
+                                {"CNTT", 100, 40, 20, 3, 1, 60, 40}, {"KT", 50, 25, 10, 1, 0, 20, 30}))
+        Assert.True(Has(lines, "Tổng cộng | 150 | 0 | 0 | 65 | 0 | 30 | 4 | 1"))
     End Sub
 
     <Fact>
