@@ -118,7 +118,7 @@ Partial Class rptGALRARO_ThongKe_TapTheKhenThuong
         '
         Me.XrTableCell18.Name = "XrTableCell18"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell18.Summary = XrSummary1
         Me.XrTableCell18.Text = " "
         Me.XrTableCell18.Weight = 0.36833316802978513R
@@ -485,7 +485,7 @@ Partial Class rptGALRARO_ThongKe_TapTheKhenThuong
         'Tong_TongSV_Lop
         '
         Me.Tong_TongSV_Lop.Name = "Tong_TongSV_Lop"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_Lop.Summary = XrSummary2
         Me.Tong_TongSV_Lop.Text = " "
         Me.Tong_TongSV_Lop.Weight = 0.67541665384051637R
