@@ -94,8 +94,8 @@ Public Class rptIXLAVIO_BangDiemTotNghiep_SDH
     End Sub
 
     Private Sub ReportHeader_BeforePrint(sender As Object, e As PrintEventArgs) Handles ReportHeader.BeforePrint
-        Dim mTen_nganh As String = Me.Report.GetCurrentColumnValue("Ten_nganh").ToString
-        Dim mChuyen_nganh As String = Me.Report.GetCurrentColumnValue("Chuyen_nganh").ToString
+        Dim mTen_nganh As String = Convert.ToString(Me.Report.GetCurrentColumnValue("Ten_nganh"))
+        Dim mChuyen_nganh As String = Convert.ToString(Me.Report.GetCurrentColumnValue("Chuyen_nganh"))
 
         ' The specialisation line is hidden when it just repeats the programme name.
         If mTen_nganh = mChuyen_nganh Then
@@ -109,7 +109,7 @@ Public Class rptIXLAVIO_BangDiemTotNghiep_SDH
         End If
     End Sub
     Private Sub XrLabel24_BeforePrint(sender As Object, e As PrintEventArgs) Handles XrLabel24.BeforePrint
-        Dim mQuyChe As String = Me.Report.GetCurrentColumnValue("ThongTu_QuyChe").ToString
+        Dim mQuyChe As String = Convert.ToString(Me.Report.GetCurrentColumnValue("ThongTu_QuyChe"))
 
         ' Any other rule keeps the designer heading.
         If mQuyChe = "08" Then
@@ -127,8 +127,8 @@ Public Class rptIXLAVIO_BangDiemTotNghiep_SDH
     End Sub
     Private Sub Nien_khoa_BeforePrint(sender As Object, e As PrintEventArgs) Handles Nien_khoa.BeforePrint
         ' Needs at least 9 characters: takes characters 0-3 and 5-8 and drops character 4, so
-        ' "2016-2022" prints as "2016 - 2022". A shorter value throws.
-        Me.Nien_khoa.Text = Me.Nien_khoa.Text.Substring(0, 4) + " - " + Me.Nien_khoa.Text.Substring(5, 4)
+        ' "2016-2022" prints as "2016 - 2022". An empty value (no row) stays empty; a shorter one throws.
+        If Me.Nien_khoa.Text <> "" Then Me.Nien_khoa.Text = Me.Nien_khoa.Text.Substring(0, 4) + " - " + Me.Nien_khoa.Text.Substring(5, 4)
     End Sub
 
     Private Sub Noi_sinh_BeforePrint(sender As Object, e As PrintEventArgs) Handles Noi_sinh.BeforePrint
