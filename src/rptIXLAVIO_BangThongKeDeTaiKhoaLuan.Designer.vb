@@ -520,7 +520,7 @@ Partial Class rptIXLAVIO_BangThongKeDeTaiKhoaLuan
         '
         Me.zTong_chinh_quy.Dpi = 100.0!
         Me.zTong_chinh_quy.Name = "zTong_chinh_quy"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zTong_chinh_quy.Summary = XrSummary3
         Me.zTong_chinh_quy.Weight = 1.0035971243955057R
         '
@@ -528,7 +528,7 @@ Partial Class rptIXLAVIO_BangThongKeDeTaiKhoaLuan
         '
         Me.zTong_lien_thong.Dpi = 100.0!
         Me.zTong_lien_thong.Name = "zTong_lien_thong"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zTong_lien_thong.Summary = XrSummary4
         Me.zTong_lien_thong.Weight = 1.003597124395506R
         '
@@ -536,7 +536,7 @@ Partial Class rptIXLAVIO_BangThongKeDeTaiKhoaLuan
         '
         Me.zTong_nam.Dpi = 100.0!
         Me.zTong_nam.Name = "zTong_nam"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zTong_nam.Summary = XrSummary5
         Me.zTong_nam.Weight = 1.0035971243955057R
         '
@@ -544,7 +544,7 @@ Partial Class rptIXLAVIO_BangThongKeDeTaiKhoaLuan
         '
         Me.zTong.Dpi = 100.0!
         Me.zTong.Name = "zTong"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zTong.Summary = XrSummary6
         Me.zTong.Weight = 0.19224245575217022R
         '
