@@ -59,7 +59,7 @@ Public Class rptIXLAVIO_GiayChungNhanTotNghiep
         If ngay_qd = Nothing Then
             Me.lblNgay_qd.Text = "ngày    tháng    năm    của Hiệu trưởng " & mTieu_de_truong & "."
         Else
-            Me.lblNgay_qd.Text = ReportModel.GetReportDateChuan(ngay_qd) & " của " & mTieu_de_truong & "."
+            Me.lblNgay_qd.Text = ReportModel.GetReportDateChuan(ngay_qd) & " của Hiệu trưởng " & mTieu_de_truong & "."
         End If
 
         ' Both average labels sit on the same row, so exactly one pair is shown. Regulation "08"
@@ -78,10 +78,10 @@ Public Class rptIXLAVIO_GiayChungNhanTotNghiep
             TBCHT.Visible = True
         End If
 
-        If Report.GetCurrentColumnValue("ThongTu_QuyChe").ToString = "08" Then
+        If TBCHT.DataBindings("Text") Is Nothing AndAlso Report.GetCurrentColumnValue("ThongTu_QuyChe").ToString = "08" Then
             TBCHT.DataBindings.Add("Text", Me.DataSource, "TBCHT", "{0:n1}")
             TBCHT2.DataBindings.Add("Text", Me.DataSource, "TBCHT", "{0:n1}")
-        Else
+        ElseIf TBCHT.DataBindings("Text") Is Nothing Then
             TBCHT.DataBindings.Add("Text", Me.DataSource, "TBCHT", "{0:n2}")
             TBCHT2.DataBindings.Add("Text", Me.DataSource, "TBCHT", "{0:n2}")
         End If
