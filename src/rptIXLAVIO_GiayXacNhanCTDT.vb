@@ -48,7 +48,7 @@ Public Class rptIXLAVIO_GiayXacNhanCTDT
 
 
     End Sub
-    Private Sub GroupHeader1_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs)
+    Private Sub rptIXLAVIO_GiayXacNhanCTDT_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles MyBase.BeforePrint
 
         count += 1
         sum_so_tc = 0
