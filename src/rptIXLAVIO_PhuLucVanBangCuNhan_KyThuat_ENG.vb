@@ -5,9 +5,9 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_KyThuat_ENG
 
     Public Sub New(ByVal dt As DataTable)
         InitializeComponent()
-        ' "MMMM" takes the current culture, so the month name follows the machine's locale, as the
-        ' date bindings below do.
-        Tieu_de_ngay_ki.Text = "Danang, " & DateTime.Now.ToString("dd MMMM yyyy")
+        ' "MMMM" is formatted with the invariant culture, so the month name prints in English
+        ' whatever the machine's locale.
+        Tieu_de_ngay_ki.Text = "Danang, " & DateTime.Now.ToString("dd MMMM yyyy", System.Globalization.CultureInfo.InvariantCulture)
         DataSource = dt
         ' Must run after DataSource is set, because every binding is added against it.
         Binding()
