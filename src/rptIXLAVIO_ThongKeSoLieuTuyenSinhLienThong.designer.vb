@@ -136,7 +136,7 @@ Dim XrSummary1 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraRepor
         Me.XrTableCell29.Dpi = 100.0!
         Me.XrTableCell29.Name = "XrTableCell29"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.XrTableCell29.Summary = XrSummary1
         Me.XrTableCell29.Weight = 0.27491804757324073R
         '
@@ -611,7 +611,7 @@ Dim XrSummary1 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraRepor
         Me.XrTableCell1.Dpi = 100.0!
         Me.XrTableCell1.Multiline = True
         Me.XrTableCell1.Name = "XrTableCell1"
-        Me.XrTableCell1.RowSpan = 25
+        Me.XrTableCell1.RowSpan = 2
         Me.XrTableCell1.Text = "Số lượng" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "nhập học"
         Me.XrTableCell1.Weight = 1.4322799847415586R
         '
