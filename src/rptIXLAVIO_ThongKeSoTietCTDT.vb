@@ -48,6 +48,10 @@ Public Class rptIXLAVIO_ThongKeSoTietCTDT
         Thoi_gian_hoc.DataBindings.Add("Text", Me.DataSource, "So_gio")
     End Sub
 
+    Private Sub rptIXLAVIO_ThongKeSoTietCTDT_BeforePrint(sender As Object, e As PrintEventArgs) Handles Me.BeforePrint
+        count = 0
+    End Sub
+
     ''' <summary>
     ''' Runs once at the start of each knowledge-area group, before its detail rows print. It
     ''' numbers the group in print order (the third group gets "III.") and zeroes the running sums,
