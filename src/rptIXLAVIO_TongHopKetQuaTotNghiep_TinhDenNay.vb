@@ -54,7 +54,7 @@ Public Class rptIXLAVIO_TongHopKetQuaTotNghiep_TinhDenNay
     Private Sub zPTXuat_sac_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles zPTXuat_sac.BeforePrint
         ' Grade share of students eligible for graduation in this group, rounded to one decimal.
         ' For example, 3 of 40 gives 7.5.
-        zPTXuat_sac.Text = Math.Round(((zXuat_sac * 100) / mTong_sv), 1)
+        zPTXuat_sac.Text = If(mTong_sv = 0, 0, Math.Round(((zXuat_sac * 100) / mTong_sv), 1))
     End Sub
 
     Private Sub SLXuat_sac_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles SLXuat_sac.BeforePrint
@@ -64,7 +64,7 @@ Public Class rptIXLAVIO_TongHopKetQuaTotNghiep_TinhDenNay
     End Sub
 
     Private Sub zPTGioi_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles zPTGioi.BeforePrint
-        zPTGioi.Text = Math.Round(((zGioi * 100) / mTong_sv), 1)
+        zPTGioi.Text = If(mTong_sv = 0, 0, Math.Round(((zGioi * 100) / mTong_sv), 1))
 
     End Sub
     Private Sub SLGioi_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles SLGioi.BeforePrint
@@ -72,7 +72,7 @@ Public Class rptIXLAVIO_TongHopKetQuaTotNghiep_TinhDenNay
     End Sub
 
     Private Sub zPTKha_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles zPTKha.BeforePrint
-        zPTKha.Text = Math.Round(((zKha * 100) / mTong_sv), 1)
+        zPTKha.Text = If(mTong_sv = 0, 0, Math.Round(((zKha * 100) / mTong_sv), 1))
 
     End Sub
     Private Sub SLKha_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles SLKha.BeforePrint
@@ -81,7 +81,7 @@ Public Class rptIXLAVIO_TongHopKetQuaTotNghiep_TinhDenNay
 
 
     Private Sub zPTTrung_binh_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles zPTTrung_binh.BeforePrint
-        zPTTrung_binh.Text = Math.Round(((zTrung_binh * 100) / mTong_sv), 1)
+        zPTTrung_binh.Text = If(mTong_sv = 0, 0, Math.Round(((zTrung_binh * 100) / mTong_sv), 1))
     End Sub
     Private Sub SLTrung_binh_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles SLTrung_binh.BeforePrint
         zTrung_binh = zTrung_binh + CInt(SLTrung_binh.Text)
