@@ -64,8 +64,8 @@ Public Class rptLANNERIA_DanhSachSinhVienChuaTotNghiep_Page
     Private Sub Detail_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
         Dim ly_do As String = ""
 
-        ' A null accumulated credit count is not counted as missing credits.
-        If Not IsDBNull(Report.GetCurrentColumnValue("So_tin_chi_tl")) AndAlso CInt(Report.GetCurrentColumnValue("So_tin_chi_tl")) < CInt(Report.GetCurrentColumnValue("So_tin_chi_yeu_cau_CTrDT")) Then
+        ' A null accumulated or required credit count is not counted as missing credits.
+        If Not IsDBNull(Report.GetCurrentColumnValue("So_tin_chi_tl")) AndAlso Not IsDBNull(Report.GetCurrentColumnValue("So_tin_chi_yeu_cau_CTrDT")) AndAlso CInt(Report.GetCurrentColumnValue("So_tin_chi_tl")) < CInt(Report.GetCurrentColumnValue("So_tin_chi_yeu_cau_CTrDT")) Then
             mThieu_tin_chi += 1
             ly_do = "Tín chỉ tl"
         End If
@@ -113,8 +113,8 @@ Public Class rptLANNERIA_DanhSachSinhVienChuaTotNghiep_Page
     End Sub
 
     Private Sub Tieu_de_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Tieu_de.BeforePrint
-        Dim ngay_xet As String = Report.GetCurrentColumnValue("Ngay_xet")
-        Dim dot_xet As String = Report.GetCurrentColumnValue("Lan_xet")
+        Dim ngay_xet As String = Report.GetCurrentColumnValue("Ngay_xet").ToString
+        Dim dot_xet As String = Report.GetCurrentColumnValue("Lan_xet").ToString
         Dim khoa As String = Report.GetCurrentColumnValue("Nam_nhap_hoc").ToString
         ' With an empty Ngay_xet, the title keeps its designer text. Otherwise the year comes from
         ' Ngay_xet, for example "16/09/2022" gives "2022". CDate parses the value using the
