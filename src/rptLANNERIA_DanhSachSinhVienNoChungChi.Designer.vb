@@ -154,7 +154,7 @@ Partial Class rptLANNERIA_DanhSachSinhVienNoChungChi
         Me.XrTableCell33.Dpi = 100.0!
         Me.XrTableCell33.Name = "XrTableCell33"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell33.Summary = XrSummary1
         Me.XrTableCell33.Weight = 0.54847890097052144R
         '
@@ -835,7 +835,7 @@ Partial Class rptLANNERIA_DanhSachSinhVienNoChungChi
         Me.Tong_sv.SizeF = New System.Drawing.SizeF(399.9444!, 23.0!)
         XrSummary10.FormatString = "Danh sách này có {0} sinh viên"
         XrSummary10.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_sv.Summary = XrSummary10
         Me.Tong_sv.Text = "Tong_sv"
         '
