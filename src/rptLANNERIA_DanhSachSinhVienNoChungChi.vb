@@ -55,7 +55,7 @@ Public Class rptLANNERIA_DanhSachSinhVienNoChungChi
     End Sub
 
     Private Sub Tieu_de3_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Tieu_de3.BeforePrint
-        Dim ngay_xet As String = Report.GetCurrentColumnValue("Ngay_xet")
+        Dim ngay_xet As String = If(IsDBNull(Report.GetCurrentColumnValue("Ngay_xet")), "", CStr(Report.GetCurrentColumnValue("Ngay_xet")))
         ' An empty value keeps the heading text set in the designer. A non-empty value must parse
         ' with CDate, which uses the current culture.
         If ngay_xet <> "" Then
