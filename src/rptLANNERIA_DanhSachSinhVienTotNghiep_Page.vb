@@ -55,7 +55,7 @@ Public Class rptLANNERIA_DanhSachSinhVienTotNghiep_Page
     Private Sub Detail_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
         ' Runs once per printed row, so every footer figure counts rows as printed. Codes 1 to 4
         ' match the four footer rows. Any other code is counted only in the total.
-        Select Case CInt(Report.GetCurrentColumnValue("ID_xep_loai"))
+        Select Case CInt(If(IsDBNull(Report.GetCurrentColumnValue("ID_xep_loai")), 0, Report.GetCurrentColumnValue("ID_xep_loai")))
             Case 1
                 mXuat_sac += 1
             Case 2
@@ -79,25 +79,25 @@ Public Class rptLANNERIA_DanhSachSinhVienTotNghiep_Page
     Private Sub TLXuat_sac_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles TLXuat_sac.BeforePrint
         ' The footer prints after all detail rows, so the counters are final here. Example: 2 of
         ' 15 gives 13.333, shown as 13.33%.
-        TLXuat_sac.Text = Math.Round(mXuat_sac * 100 / mTong_sv, 2, MidpointRounding.AwayFromZero).ToString() & "%"
+        TLXuat_sac.Text = If(mTong_sv = 0, 0, Math.Round(mXuat_sac * 100 / mTong_sv, 2, MidpointRounding.AwayFromZero)).ToString() & "%"
     End Sub
 
     Private Sub TLGioi_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles TLGioi.BeforePrint
-        TLGioi.Text = Math.Round(mGioi * 100 / mTong_sv, 2, MidpointRounding.AwayFromZero).ToString() & "%"
+        TLGioi.Text = If(mTong_sv = 0, 0, Math.Round(mGioi * 100 / mTong_sv, 2, MidpointRounding.AwayFromZero)).ToString() & "%"
     End Sub
 
     Private Sub TLKha_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles TLKha.BeforePrint
-        TLKha.Text = Math.Round(mKha * 100 / mTong_sv, 2, MidpointRounding.AwayFromZero).ToString() & "%"
+        TLKha.Text = If(mTong_sv = 0, 0, Math.Round(mKha * 100 / mTong_sv, 2, MidpointRounding.AwayFromZero)).ToString() & "%"
     End Sub
 
     Private Sub TLTrung_binh_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles TLTrung_binh.BeforePrint
-        TLTrung_binh.Text = Math.Round(mTrung_binh * 100 / mTong_sv, 2, MidpointRounding.AwayFromZero).ToString() & "%"
+        TLTrung_binh.Text = If(mTong_sv = 0, 0, Math.Round(mTrung_binh * 100 / mTong_sv, 2, MidpointRounding.AwayFromZero)).ToString() & "%"
     End Sub
 
     Private Sub Tieu_de_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Tieu_de.BeforePrint
         ' Reads the row current when the page header prints, so every student is expected to share
         ' the round, date and intake year.
-        Dim mNgay_xet As String = Report.GetCurrentColumnValue("Ngay_xet")
+        Dim mNgay_xet As String = Convert.ToString(Report.GetCurrentColumnValue("Ngay_xet"))
         Dim mLan_xet As String = Report.GetCurrentColumnValue("Lan_xet")
         Dim mNam_nhap_hoc As String = Report.GetCurrentColumnValue("Nam_nhap_hoc").ToString()
         ' An empty review date keeps the designer's title text. A non-empty one must parse as a
