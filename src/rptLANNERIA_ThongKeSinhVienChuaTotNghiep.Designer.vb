@@ -447,7 +447,7 @@ Partial Class rptLANNERIA_ThongKeSinhVienChuaTotNghiep
         '
         Me.zSo_luong.Dpi = 100.0!
         Me.zSo_luong.Name = "zSo_luong"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zSo_luong.Summary = XrSummary3
         Me.zSo_luong.Text = "Số lượng"
         Me.zSo_luong.Weight = 0.69037960862915574R
@@ -456,7 +456,7 @@ Partial Class rptLANNERIA_ThongKeSinhVienChuaTotNghiep
         '
         Me.zKhoa.Dpi = 100.0!
         Me.zKhoa.Name = "zKhoa"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zKhoa.Summary = XrSummary4
         Me.zKhoa.Text = "Ghi chú"
         Me.zKhoa.Weight = 0.70696655523487022R
