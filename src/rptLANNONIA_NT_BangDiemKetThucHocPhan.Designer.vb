@@ -145,7 +145,7 @@ Partial Class rptLANNONIA_NT_BangDiemKetThucHocPhan
         Me.XrTableCell36.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "sumRecordNumber()")})
         Me.XrTableCell36.Multiline = True
         Me.XrTableCell36.Name = "XrTableCell36"
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell36.Summary = XrSummary1
         Me.XrTableCell36.Text = "XrTableCell18"
         Me.XrTableCell36.Weight = 0.7427361834008146R
