@@ -830,14 +830,14 @@ Partial Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
         Me.ZSo_sv.Borders = CType((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
         Me.ZSo_sv.Name = "ZSo_sv"
         Me.ZSo_sv.StylePriority.UseBorders = False
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZSo_sv.Summary = XrSummary7
         Me.ZSo_sv.Weight = 0.48462814378776264R
         '
         'ZSo_XS
         '
         Me.ZSo_XS.Name = "ZSo_XS"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZSo_XS.Summary = XrSummary8
         Me.ZSo_XS.Text = "So_XS"
         Me.ZSo_XS.Weight = 0.3434779003351644R
@@ -854,7 +854,7 @@ Partial Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
         'ZSo_Gioi
         '
         Me.ZSo_Gioi.Name = "ZSo_Gioi"
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZSo_Gioi.Summary = XrSummary10
         Me.ZSo_Gioi.Text = "So_Gioi"
         Me.ZSo_Gioi.Weight = 0.4021989483109709R
@@ -871,7 +871,7 @@ Partial Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
         'ZSo_Kha
         '
         Me.ZSo_Kha.Name = "ZSo_Kha"
-        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZSo_Kha.Summary = XrSummary12
         Me.ZSo_Kha.Text = "So_Kha"
         Me.ZSo_Kha.Weight = 0.3515348778080284R
@@ -888,7 +888,7 @@ Partial Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
         'ZSo_TB
         '
         Me.ZSo_TB.Name = "ZSo_TB"
-        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZSo_TB.Summary = XrSummary14
         Me.ZSo_TB.Text = "So_TB"
         Me.ZSo_TB.Weight = 0.3233906286933557R
@@ -905,7 +905,7 @@ Partial Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
         'ZSo_Yeu
         '
         Me.ZSo_Yeu.Name = "ZSo_Yeu"
-        XrSummary16.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary16.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZSo_Yeu.Summary = XrSummary16
         Me.ZSo_Yeu.Text = "So_Yeu"
         Me.ZSo_Yeu.Weight = 0.32338800926267774R
@@ -924,7 +924,7 @@ Partial Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
         'ZSo_HT
         '
         Me.ZSo_HT.Name = "ZSo_HT"
-        XrSummary18.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary18.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZSo_HT.Summary = XrSummary18
         Me.ZSo_HT.Text = "ZSo_HT"
         Me.ZSo_HT.Weight = 0.29693985915856663R
@@ -938,7 +938,7 @@ Partial Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
         'ZSo_CB
         '
         Me.ZSo_CB.Name = "ZSo_CB"
-        XrSummary19.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary19.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZSo_CB.Summary = XrSummary19
         Me.ZSo_CB.Text = "ZSo_CB"
         Me.ZSo_CB.Weight = 0.39100703850609564R
@@ -952,7 +952,7 @@ Partial Class rptMark_ThongKeXetLenLop_TheoKhoaHoc_Lop
         'ZSo_TH
         '
         Me.ZSo_TH.Name = "ZSo_TH"
-        XrSummary20.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary20.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZSo_TH.Summary = XrSummary20
         Me.ZSo_TH.Text = "ZSo_TH"
         Me.ZSo_TH.Weight = 0.4260563890120896R
