@@ -23,9 +23,13 @@ Public Class rptNORDANOR_DanhSachCanhBao
         Muc_canh_bao.DataBindings.Add("Text", Me.DataSource, "Muc_canh_bao")
     End Sub
 
+    Private Sub rptNORDANOR_DanhSachCanhBao_BeforePrint(sender As Object, e As Printing.PrintEventArgs) Handles Me.BeforePrint
+        mSTTGroup = 0
+    End Sub
+
     Private Sub XepHang_Nam_DaoTao_BeforePrint(sender As Object, e As Printing.PrintEventArgs) Handles XepHang_Nam_DaoTao.BeforePrint
-        ' The counter belongs to the instance and is not reset, so rendering again continues the
-        ' numbering.
+        ' The counter belongs to the instance and is reset before each rendering, so every output
+        ' numbers its groups from 1.
         mSTTGroup += 1
         ' Prefixes the bound value with the group number, e.g. the second group with value 3
         ' prints "2. Sinh viên năm thứ 3".
