@@ -17,8 +17,8 @@ Public Class rptOBSADEX_BangTotNghiep
         Ngay.Text = System.DateTime.Now.Day
         Thang.Text = IIf(System.DateTime.Now.Month <= 2, System.DateTime.Now.Month.ToString("D2"), System.DateTime.Now.Month)
         Nam.Text = System.DateTime.Now.Year
-        ' The month name follows the current culture.
-        Ngay_en.Text = System.DateTime.Now.ToString("dd MMMM yyyy")
+        ' The month name is always in English.
+        Ngay_en.Text = System.DateTime.Now.ToString("dd MMMM yyyy", System.Globalization.CultureInfo.InvariantCulture)
         ' Only the first row's decision date is used, so every certificate in the run carries that
         ' date. When that value is not a valid date, today's date set above stays in place.
         If dt.Rows.Count > 0 AndAlso IsDate(dt.Rows(0)("Ngay_QD")) Then
@@ -28,7 +28,7 @@ Public Class rptOBSADEX_BangTotNghiep
             ' March gives "3" and December gives "12".
             Thang.Text = IIf(d.Month <= 2, d.Month.ToString("D2"), d.Month)
             Nam.Text = d.Year
-            Ngay_en.Text = d.ToString("dd MMMM yyyy")
+            Ngay_en.Text = d.ToString("dd MMMM yyyy", System.Globalization.CultureInfo.InvariantCulture)
         End If
         Tieu_de_nguoi_ki4.Text = ReportModel.Tieu_de_nguoi_ki4(EnumNConst.ChucNang.XetTotNghiep)
         Tieu_de_chuc_danh4.Text = ReportModel.Tieu_de_chuc_danh4(EnumNConst.ChucNang.XetTotNghiep)
