@@ -59,6 +59,8 @@ Public Class rptOBSADEX_ChungChiBoiDuong
         If IsDate(GetCurrentColumnValue("Ngay_sinh")) Then
             Dim theDATE1 As Date = CType(GetCurrentColumnValue("Ngay_sinh"), Date)
             Ngay_sinh.Text = theDATE1.ToString("dd") & "/" & theDATE1.Month.ToString(IIf(theDATE1.Month <= 2, "D2", "")) & "/" & theDATE1.ToString("yyyy")
+        Else
+            Ngay_sinh.Text = ""
         End If
     End Sub
 End Class
