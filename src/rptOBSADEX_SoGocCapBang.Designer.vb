@@ -117,7 +117,7 @@ Partial Class rptOBSADEX_SoGocCapBang
         Me.XrTableCell15.Dpi = 100.0!
         Me.XrTableCell15.Name = "XrTableCell15"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell15.Summary = XrSummary1
         Me.XrTableCell15.Weight = 0.3658392432747048R
         '
