@@ -24,11 +24,11 @@ Public Class rptPELRINO_BangDiemHocKy_NEW
                 WHERE a.id_sv = '" & ID_sv.Trim.Replace("'", "''") & "'")
         ' With no matching student, the header labels stay empty.
         If dtSV.Rows.Count > 0 Then
-            Ho_ten.Text = dtSV.Rows(0)("Ho_ten")
-            Ma_sv.Text = dtSV.Rows(0)("Ma_sv")
-            Ngay_sinh.Text = dtSV.Rows(0)("Ngay_sinh")
-            Khoa.Text = dtSV.Rows(0)("Nien_khoa")
-            Nganh.Text = dtSV.Rows(0)("Ten_nganh")
+            Ho_ten.Text = dtSV.Rows(0)("Ho_ten").ToString()
+            Ma_sv.Text = dtSV.Rows(0)("Ma_sv").ToString()
+            Ngay_sinh.Text = dtSV.Rows(0)("Ngay_sinh").ToString()
+            Khoa.Text = dtSV.Rows(0)("Nien_khoa").ToString()
+            Nganh.Text = dtSV.Rows(0)("Ten_nganh").ToString()
         End If
         ' Day and month print without a leading zero.
         Noi_ky.Text = ReportModel.Tieu_de_noi_ki + ", ngày " & Date.Now.Day.ToString & " tháng " & Date.Now.Month.ToString & " năm " & Date.Now.Year.ToString
@@ -54,6 +54,9 @@ Public Class rptPELRINO_BangDiemHocKy_NEW
         GhiChu.DataBindings.Add("Text", DataSource, "")
     End Sub
     Private count As Integer = 0
+    Private Sub Report_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        count = 0
+    End Sub
     ''' <summary>
     ''' The row number comes from this counter, so rows read 1, 2, 3 in print order.
     ''' </summary>

@@ -62,6 +62,13 @@ Public Class DatabaseTests
         Assert.EndsWith("Họ và tên sinh viên:  | Nguyễn Văn An | Mã SV:  | SV001 | Ngày sinh: | 05/03/2001 | Khóa:  | 2020-2024 | Ngành: | Kế toán", lines(0))
         Assert.Contains("1 | M1 | Toán | 3 | 8.5 | A | 4 | ", lines)
         Assert.Contains("2 | M2 | Lý | 2 | 6 | C | 2 | ", lines)
+        ' Printed again, as preview then print, the rows are numbered from 1 again.
+        Assert.Contains("1 | M1 | Toán | 3 | 8.5 | A | 4 | ", Print(report))
+        ' A student with no class or birth date recorded prints with those fields blank.
+        Exec("INSERT INTO GALRARO_HoSoSinhVien VALUES (2, 'SV002', 'Trần Bình', NULL)")
+        Dim noClass As New rptPELRINO_BangDiemHocKy_NEW(marks, "2", "BẢNG ĐIỂM HỌC KỲ")
+        noClass.Binding("5", "5", "7.5", "7.5", "3.2", "Khá")
+        Assert.EndsWith("Họ và tên sinh viên:  | Trần Bình | Mã SV:  | SV002 | Ngày sinh: |  | Khóa:  |  | Ngành: | ", Print(noClass)(0))
     End Sub
 
     <Fact>
