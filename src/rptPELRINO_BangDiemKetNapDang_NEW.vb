@@ -26,12 +26,12 @@ Public Class rptPELRINO_BangDiemKetNapDang_NEW
         If tbSinhVien.Rows.Count > 0 Then
             Ho_ten.Text = CStr(tbSinhVien.Rows(0)("Ho_ten"))
             Ma_sv.Text = CStr(tbSinhVien.Rows(0)("Ma_sv"))
-            Lop.Text = CStr(tbSinhVien.Rows(0)("Ten_lop"))
-            Chuyen_nganh.Text = CStr(tbSinhVien.Rows(0)("Chuyen_nganh"))
-            Nganh.Text = CStr(tbSinhVien.Rows(0)("Ten_nganh"))
-            Ten_khoa.Text = CStr(tbSinhVien.Rows(0)("Ten_khoa"))
-            Khoa_hoc.Text = CStr(tbSinhVien.Rows(0)("Nien_khoa"))
-            Ten_he.Text = CStr(tbSinhVien.Rows(0)("Ten_he"))
+            Lop.Text = tbSinhVien.Rows(0)("Ten_lop").ToString()
+            Chuyen_nganh.Text = tbSinhVien.Rows(0)("Chuyen_nganh").ToString()
+            Nganh.Text = tbSinhVien.Rows(0)("Ten_nganh").ToString()
+            Ten_khoa.Text = tbSinhVien.Rows(0)("Ten_khoa").ToString()
+            Khoa_hoc.Text = tbSinhVien.Rows(0)("Nien_khoa").ToString()
+            Ten_he.Text = tbSinhVien.Rows(0)("Ten_he").ToString()
         End If
 
         ' DataSource must be set before Binding(), which binds every cell to it; each row of dt

@@ -79,6 +79,9 @@ Public Class DatabaseTests
         Dim lines = Print(New rptPELRINO_BangDiemKetNapDang_NEW(years, "1"))
         Assert.EndsWith("Họ và tên:  | Nguyễn Văn An | Mã SV: | SV001 | Lớp: | K65A | Chuyên ngành: | Kế toán doanh nghiệp | Ngành: | Kế toán | Khoa: | Kinh tế | Khóa học: | 2020-2024 | Hệ đào tạo: | Chính quy", lines(0))
         Assert.Contains("2022-2023 | 3.1 | Khá | 80 | Tốt | 3.4 | Giỏi | 85 | Tốt | 3.25 | Khá | 82.5 | Tốt | ", lines)
+        ' A student with no class prints with the class, major, faculty and system blank.
+        Exec("INSERT INTO GALRARO_HoSoSinhVien VALUES (2, 'SV002', 'Trần Bình', NULL)")
+        Assert.EndsWith("Họ và tên:  | Trần Bình | Mã SV: | SV002 | Lớp: |  | Chuyên ngành: |  | Ngành: |  | Khoa: |  | Khóa học: |  | Hệ đào tạo: | ", Print(New rptPELRINO_BangDiemKetNapDang_NEW(years, "2"))(0))
     End Sub
 
     <Fact>
