@@ -151,7 +151,7 @@ Partial Class rptPELRINO_DanhSachDatChungChiTiengAnh
         Me.XrTableCell39.Dpi = 100.0!
         Me.XrTableCell39.Name = "XrTableCell39"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell39.Summary = XrSummary1
         Me.XrTableCell39.Weight = 0.30884893497181942R
         '
