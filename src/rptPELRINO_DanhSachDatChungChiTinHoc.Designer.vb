@@ -139,7 +139,7 @@ Partial Class rptPELRINO_DanhSachDatChungChiTinHoc
         Me.XrTableCell39.Dpi = 100.0!
         Me.XrTableCell39.Name = "XrTableCell39"
         XrSummary5.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell39.Summary = XrSummary5
         Me.XrTableCell39.Weight = 0.44752452554164712R
         '
