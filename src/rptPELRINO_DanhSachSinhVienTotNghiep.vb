@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 Namespace TorvoLor
 Public Class rptPELRINO_DanhSachSinhVienTotNghiep
     ''' <summary>
-    ''' Counts start at zero and are only ever incremented, never reset.
+    ''' Counts are reset to zero each time the report document is generated.
     ''' </summary>
     Dim mXuat_sac As Integer
     Dim mGioi As Integer
@@ -39,6 +39,14 @@ Public Class rptPELRINO_DanhSachSinhVienTotNghiep
         Me.Chuyen_nganh.DataBindings.Add("Text", Me.DataSource, "Chuyen_nganh")
     End Sub
 
+    Private Sub rptPELRINO_DanhSachSinhVienTotNghiep_BeforePrint(sender As Object, e As PrintEventArgs) Handles MyBase.BeforePrint
+        mXuat_sac = 0
+        mGioi = 0
+        mKha = 0
+        mTrung_binh = 0
+        mTong_sv = 0
+    End Sub
+
     Private Sub XrLabel5_BeforePrint(sender As Object, e As PrintEventArgs) Handles lblTong_sv.BeforePrint
         ' mTong_sv is complete here only because the footer prints after all Detail rows.
         lblTong_sv.Text = "Danh sách này có " & mTong_sv & " sinh viên, trong đó:"
@@ -64,21 +72,21 @@ Public Class rptPELRINO_DanhSachSinhVienTotNghiep
 
     Private Sub TLXuat_sac_BeforePrint(sender As Object, e As PrintEventArgs) Handles TLXuat_sac.BeforePrint
         ' / gives a Double, so 3 of 7 students is 300 / 7 = 42.857…, shown as "42.86%". With no
-        ' rows mTong_sv is 0; this does not throw but yields NaN.
-        TLXuat_sac.Text = Math.Round((mXuat_sac * 100) / mTong_sv, 2, MidpointRounding.AwayFromZero) & "%"
+        ' rows mTong_sv is 0 and the percentage is shown as 0.
+        TLXuat_sac.Text = Math.Round(If(mTong_sv = 0, 0, (mXuat_sac * 100) / mTong_sv), 2, MidpointRounding.AwayFromZero) & "%"
     End Sub
 
     Private Sub TLGioi_BeforePrint(sender As Object, e As PrintEventArgs) Handles TLGioi.BeforePrint
-        TLGioi.Text = Math.Round((mGioi * 100) / mTong_sv, 2, MidpointRounding.AwayFromZero) & "%"
+        TLGioi.Text = Math.Round(If(mTong_sv = 0, 0, (mGioi * 100) / mTong_sv), 2, MidpointRounding.AwayFromZero) & "%"
     End Sub
 
     Private Sub TLKha_BeforePrint(sender As Object, e As PrintEventArgs) Handles TLKha.BeforePrint
-        TLKha.Text = Math.Round((mKha * 100) / mTong_sv, 2, MidpointRounding.AwayFromZero) & "%"
+        TLKha.Text = Math.Round(If(mTong_sv = 0, 0, (mKha * 100) / mTong_sv), 2, MidpointRounding.AwayFromZero) & "%"
 
     End Sub
 
     Private Sub TLTrung_binh_BeforePrint(sender As Object, e As PrintEventArgs) Handles TLTrung_binh.BeforePrint
-        TLTrung_binh.Text = Math.Round((mTrung_binh * 100) / mTong_sv, 2, MidpointRounding.AwayFromZero) & "%"
+        TLTrung_binh.Text = Math.Round(If(mTong_sv = 0, 0, (mTrung_binh * 100) / mTong_sv), 2, MidpointRounding.AwayFromZero) & "%"
 
     End Sub
 
