@@ -153,7 +153,7 @@ Partial Class rptPELRINO_PhuLucVanBang_ThacSi_ENG
         Me.XrTableCell7.Dpi = 100.0!
         Me.XrTableCell7.Name = "XrTableCell7"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell7.Summary = XrSummary1
         Me.XrTableCell7.Weight = 0.33997163086351387R
         '
