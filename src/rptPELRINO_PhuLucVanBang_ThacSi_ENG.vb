@@ -5,7 +5,7 @@ Public Class rptPELRINO_PhuLucVanBang_ThacSi_ENG
     Public Sub New(ByVal dt As DataTable)
         InitializeComponent()
         ' The signing date is the print date, which replaces the designer text.
-        Ngay_ky.Text = "Riverdale, " & System.DateTime.Now.ToString("MMMM dd, yyyy")
+        Ngay_ky.Text = "Riverdale, " & System.DateTime.Now.ToString("MMMM dd, yyyy", System.Globalization.CultureInfo.InvariantCulture)
         ' DataSource must be set before Binding, because every binding there reads Me.DataSource.
         Me.DataSource = dt
         Binding()
