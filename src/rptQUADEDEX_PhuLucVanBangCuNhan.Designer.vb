@@ -192,7 +192,7 @@ Partial Class rptQUADEDEX_PhuLucVanBangCuNhan
         Me.XrTableCell7.Dpi = 100.0!
         Me.XrTableCell7.Name = "XrTableCell7"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell7.Summary = XrSummary1
         Me.XrTableCell7.Text = "TT"
         Me.XrTableCell7.Weight = 0.36367709571933926R
