@@ -120,7 +120,7 @@ Partial Class rptQUADEDEX_SoGocCapVanBangCuNhan
         Me.XrTableCell15.Dpi = 100.0!
         Me.XrTableCell15.Name = "XrTableCell15"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell15.Summary = XrSummary1
         Me.XrTableCell15.Weight = 0.27486834438707175R
         '
