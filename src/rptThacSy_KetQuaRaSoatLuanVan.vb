@@ -26,7 +26,7 @@ Public Class rptThacSy_KetQuaRaSoatLuanVan
 
     Private Sub Ket_luan_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Ket_luan.BeforePrint
         Dim val As String
-        val = Report.GetCurrentColumnValue("Ket_luan")
+        val = Convert.ToString(Report.GetCurrentColumnValue("Ket_luan"))
 
         ' Only a value whose text is "True" prints "Đạt"; False, empty or any other value prints
         ' "Không đạt".

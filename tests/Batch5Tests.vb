@@ -405,8 +405,9 @@ Public Class Batch5Tests
 
     <Fact>
     Public Sub ConclusionAndDecisionBranches()
-        ' Only a true Ket_luan passes; a Ngay_QD that is not a date keeps the blank decision line.
+        ' Only a true Ket_luan passes, a missing one fails; a Ngay_QD that is not a date keeps the blank decision line.
         Assert.Contains(Print(New rptThacSy_KetQuaRaSoatLuanVan(RaSoatRow(False))), Function(l) l.Contains("| Không đạt |"))
+        Assert.Contains(Print(New rptThacSy_KetQuaRaSoatLuanVan(RaSoatRow(Nothing))), Function(l) l.Contains("| Không đạt |"))
         Assert.Contains(QuadedexSoGoc("chưa có"), Function(l) l.Contains("Quyết định công nhận tốt nghiệp số    ngày    tháng    năm "))
     End Sub
 End Class
