@@ -30,12 +30,12 @@ Public Class rptThongKeHocBong_DanhSach_MauTruong
         TBCHT.DataBindings.Add("Text", DataSource, "TBCHT")
         TBCRL.DataBindings.Add("Text", DataSource, "TBCRL")
         Ten_xep_loai.DataBindings.Add("Text", DataSource, "Ten_xep_loai")
-        HB_HT.DataBindings.Add("Text", DataSource, "HB_HT", "n0")
+        HB_HT.DataBindings.Add("Text", DataSource, "HB_HT", "{0:n0}")
         So_tai_khoan.DataBindings.Add("Text", DataSource, "So_tai_khoan")
         Chi_nhanh.DataBindings.Add("Text", DataSource, "Chi_nhanh")
         ' Tong_tien and Sotien_chu are read from the table, not summed here, so the caller must
         ' supply the total and its words.
-        zHB_HT.DataBindings.Add("Text", DataSource, "Tong_tien", "n0")
+        zHB_HT.DataBindings.Add("Text", DataSource, "Tong_tien", "{0:n0}")
         Sotien_chu.DataBindings.Add("Text", DataSource, "Sotien_chu")
         ' The designer gives this cell a Count summary, so it prints the number of rows.
         Tong_sv.DataBindings.Add("Text", DataSource, "Tong_sv")
