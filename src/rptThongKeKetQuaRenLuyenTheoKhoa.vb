@@ -7,8 +7,8 @@ Namespace TorvoLor
 ''' </summary>
 Public Class rptThongKeKetQuaRenLuyenTheoKhoa
     ''' <summary>
-    ''' Running grade totals, filled by the detail cells' BeforePrint handlers. They are only ever
-    ''' added to, so they cover every row printed by this instance.
+    ''' Running grade totals, filled by the detail cells' BeforePrint handlers. They are cleared when
+    ''' the report starts building a document, so they cover the rows of the current pass.
     ''' </summary>
     Dim Tong_xuat_sac As Integer
     Dim Tong_tot As Integer
@@ -139,6 +139,15 @@ Public Class rptThongKeKetQuaRenLuyenTheoKhoa
     Private Sub zTL_kem_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles zTL_kem.BeforePrint
         Dim a As Double = (Tong_kem * 100) / mTong_sv
         zTL_kem.Text = Math.Round(a, 2) & "%"
+    End Sub
+
+    Private Sub Report_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        Tong_xuat_sac = 0
+        Tong_tot = 0
+        Tong_kha = 0
+        Tong_trung_binh = 0
+        Tong_yeu = 0
+        Tong_kem = 0
     End Sub
 
     Private Sub Xuat_sac_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Xuat_sac.BeforePrint
