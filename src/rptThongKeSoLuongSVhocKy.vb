@@ -56,9 +56,9 @@ Public Class rptThongKeSoLuongSVhocKy
     Private Sub Draw_TieuDeKhoaHoc(ByVal lbTieu_de_khoa_hoc As XRTableCell)
         Dim wth As Decimal = lbTieu_de_khoa_hoc.WidthF
 
-        ' If dtKhoaHoc has no rows, this Decimal division throws DivideByZeroException. For
+        ' The division is skipped when dtKhoaHoc has no rows, since no cells are added then. For
         ' example, a 330-wide cell with 3 years gives each added cell a width of 110.
-        wth = wth / (dtKhoaHoc.Rows.Count)
+        If dtKhoaHoc.Rows.Count > 0 Then wth = wth / (dtKhoaHoc.Rows.Count)
 
         For i As Integer = 0 To dtKhoaHoc.Rows.Count - 1
             If i = dtKhoaHoc.Rows.Count - 1 Then
@@ -88,7 +88,7 @@ Public Class rptThongKeSoLuongSVhocKy
 
         Dim dem As Integer = dtKhoaHoc.Rows.Count
 
-        wth = wth / (dem)
+        If dem > 0 Then wth = wth / (dem)
 
         For i As Integer = 0 To dtKhoaHoc.Rows.Count - 1
 
@@ -119,7 +119,7 @@ Public Class rptThongKeSoLuongSVhocKy
 
         Dim dem As Integer = dtKhoaHoc.Rows.Count
 
-        wth = wth / (dem)
+        If dem > 0 Then wth = wth / (dem)
 
         For i As Integer = 0 To dtKhoaHoc.Rows.Count - 1
 

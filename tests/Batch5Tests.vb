@@ -342,6 +342,8 @@ Public Class Batch5Tests
         Assert.Contains(lines, Function(l) l.Contains("| 2021 | 2022 |"))
         Assert.Contains("1 | Y | CQ | 7720101 | Y khoa | 60 | 40 | 3 | 100 | 50 | 30 | 20 | 150 | ", lines)
         Assert.Contains(SoLuongFooter & " | Bình Minh, " & NgayKi() & " | Người lập", lines)
+        ' A term with no intake years still builds, without year columns.
+        Assert.Contains(Print(New rptThongKeSoLuongSVhocKy(SoLuongRows(), "T1", Table({"Khoa_hoc"}))), Function(l) l.StartsWith("1 | Y | CQ | 7720101 | Y khoa | "))
     End Sub
 
     <Fact>
