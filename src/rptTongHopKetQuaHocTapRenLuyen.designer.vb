@@ -122,7 +122,7 @@ Partial Class rptTongHopKetQuaHocTapRenLuyen
         Me.XrTableCell11.Dpi = 100.0!
         Me.XrTableCell11.Name = "XrTableCell11"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell11.Summary = XrSummary1
         Me.XrTableCell11.Weight = 0.3437804625818921R
         '
@@ -462,7 +462,7 @@ Partial Class rptTongHopKetQuaHocTapRenLuyen
         '
         Me.ZTong_sv.Dpi = 100.0!
         Me.ZTong_sv.Name = "ZTong_sv"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZTong_sv.Summary = XrSummary4
         Me.ZTong_sv.Weight = 1.0342801427552701R
         '
@@ -470,7 +470,7 @@ Partial Class rptTongHopKetQuaHocTapRenLuyen
         '
         Me.ZTong_xuat_sac.Dpi = 100.0!
         Me.ZTong_xuat_sac.Name = "ZTong_xuat_sac"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZTong_xuat_sac.Summary = XrSummary5
         Me.ZTong_xuat_sac.Weight = 0.8368266582175357R
         '
@@ -478,7 +478,7 @@ Partial Class rptTongHopKetQuaHocTapRenLuyen
         '
         Me.ZTong_gioi.Dpi = 100.0!
         Me.ZTong_gioi.Name = "ZTong_gioi"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZTong_gioi.Summary = XrSummary6
         Me.ZTong_gioi.Weight = 0.8368266582175353R
         '
@@ -486,7 +486,7 @@ Partial Class rptTongHopKetQuaHocTapRenLuyen
         '
         Me.ZTong_kha.Dpi = 100.0!
         Me.ZTong_kha.Name = "ZTong_kha"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZTong_kha.Summary = XrSummary7
         Me.ZTong_kha.Weight = 0.8368266582175357R
         '
@@ -494,7 +494,7 @@ Partial Class rptTongHopKetQuaHocTapRenLuyen
         '
         Me.ZTong_tb_kha.Dpi = 100.0!
         Me.ZTong_tb_kha.Name = "ZTong_tb_kha"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZTong_tb_kha.Summary = XrSummary8
         Me.ZTong_tb_kha.Weight = 0.8368266582175357R
         '
@@ -502,7 +502,7 @@ Partial Class rptTongHopKetQuaHocTapRenLuyen
         '
         Me.ZTong_trung_binh.Dpi = 100.0!
         Me.ZTong_trung_binh.Name = "ZTong_trung_binh"
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZTong_trung_binh.Summary = XrSummary9
         Me.ZTong_trung_binh.Weight = 0.8368266582175348R
         '
@@ -510,7 +510,7 @@ Partial Class rptTongHopKetQuaHocTapRenLuyen
         '
         Me.ZTong_yeu.Dpi = 100.0!
         Me.ZTong_yeu.Name = "ZTong_yeu"
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZTong_yeu.Summary = XrSummary10
         Me.ZTong_yeu.Weight = 0.8368266582175361R
         '
@@ -518,7 +518,7 @@ Partial Class rptTongHopKetQuaHocTapRenLuyen
         '
         Me.ZTong_kem.Dpi = 100.0!
         Me.ZTong_kem.Name = "ZTong_kem"
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZTong_kem.Summary = XrSummary11
         Me.ZTong_kem.Weight = 0.836826945160495R
         '
