@@ -94,6 +94,8 @@ Public Class Batch6Tests
         Dim lines = Print(New rptZALTERIA_BangTotNghiep(dt, Table({"Ngay_in"}, {#5/6/2023#})))
         Assert.True(Has(lines, "Mr. Nguyen Van An", "Ông Nguyễn Văn An", "KẾ TOÁN", "ACCOUNTING", "Major: Auditing", "ngày 06 tháng 05 năm 2023"))
         Assert.True(Has(lines, "Ms. Tran Thi Binh", "Bà Trần Thị Bình", "Chuyên ngành: Kiểm toán"))
+        ' The English signing date is the same print date.
+        Assert.True(Has(lines, ", " & #5/6/2023#.ToString("MMMM d, yyyy")))
     End Sub
 
     <Fact>
