@@ -136,7 +136,7 @@ Partial Class rptZALTERIA_DanhSachSinhVien_CanhBao_TheoKhoaHoc
         Me.XrTableCell19.Multiline = True
         Me.XrTableCell19.Name = "XrTableCell19"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell19.Summary = XrSummary1
         Me.XrTableCell19.Text = "TT"
         Me.XrTableCell19.Weight = 0.44677742469848314R
