@@ -23,8 +23,8 @@ Public Class rptZALTERIA_DanhSachSinhVien_CanhBao_TheoKhoaHoc
         If dtSettingBaoCao.Rows.Count > 0 Then
             ' Detail band and its table get the same height so the rows stay flush with the band.
             If dtSettingBaoCao.Rows(0)("Chieu_cao_dong") > 0 Then
-                Me.XrTable2.HeightF = dtSettingBaoCao.Rows(0)("Chieu_cao_dong_diem_PLVB")
-                Me.Detail.HeightF = dtSettingBaoCao.Rows(0)("Chieu_cao_dong_diem_PLVB")
+                Me.XrTable2.HeightF = dtSettingBaoCao.Rows(0)("Chieu_cao_dong")
+                Me.Detail.HeightF = dtSettingBaoCao.Rows(0)("Chieu_cao_dong")
             End If
             ' A non-empty title in the settings replaces the Tieu_de argument.
             If dtSettingBaoCao.Rows(0)("Tieu_de").ToString() <> "" Then

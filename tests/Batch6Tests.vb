@@ -109,6 +109,9 @@ Public Class Batch6Tests
         Assert.Contains("| Kém | 2/1 | Cảnh báo 1 |", detail(1))
         Assert.StartsWith("3 | SV1 |", detail(2))
         Assert.Contains("| Yếu | 3/2 | Cảnh báo 1 |", detail(2))
+        ' A saved row height with no score-row height sets the rows' height.
+        Dim report As New rptZALTERIA_DanhSachSinhVien_CanhBao_TheoKhoaHoc(Warnings(), "DANH SÁCH CẢNH BÁO", Settings({25, Nothing, "", "", "", "", "", "", "", Nothing}))
+        Assert.Equal(25.0F, report.Bands.OfType(Of DevExpress.XtraReports.UI.DetailBand)().Single().HeightF)
     End Sub
 
     <Fact>
