@@ -32,8 +32,8 @@ Public Class rptZALTERIA_DanhSachSinhVien_CanhBao_TheoLop
         If dtSettingBaoCao.Rows.Count > 0 Then
             ' The table and the detail band get the same height so each row keeps one height.
             If dtSettingBaoCao.Rows(0)("Chieu_cao_dong") > 0 Then
-                XrTable2.HeightF = dtSettingBaoCao.Rows(0)("Chieu_cao_dong_diem_PLVB")
-                Detail.HeightF = dtSettingBaoCao.Rows(0)("Chieu_cao_dong_diem_PLVB")
+                XrTable2.HeightF = dtSettingBaoCao.Rows(0)("Chieu_cao_dong")
+                Detail.HeightF = dtSettingBaoCao.Rows(0)("Chieu_cao_dong")
 
 
             End If

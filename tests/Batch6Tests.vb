@@ -124,6 +124,9 @@ Public Class Batch6Tests
         Assert.Contains(String.Join(" | ", "HIỆU TRƯỞNG", ReportModel.Tieu_de_chuc_danh2, "NGƯỜI LẬP", ReportModel.Tieu_de_nguoi_ki2, "", "Lê Lập"), lines)
         Assert.DoesNotContain(lines, Function(l) l.Contains("Bỏ qua"))
         Assert.Equal(30.0F, report.Bands.OfType(Of DevExpress.XtraReports.UI.DetailBand)().Single().HeightF)
+        ' A saved row height with no score-row height sets the rows' height.
+        report = New rptZALTERIA_DanhSachSinhVien_CanhBao_TheoLop(Warnings(), "TIÊU ĐỀ", Settings({25, Nothing, "", "", "", "", "", "", "", Nothing}))
+        Assert.Equal(25.0F, report.Bands.OfType(Of DevExpress.XtraReports.UI.DetailBand)().Single().HeightF)
     End Sub
 
     <Fact>
