@@ -1038,7 +1038,7 @@ Partial Class rptZALTERIA_PhuLucVanBangThacSi
         Me.XrLabel1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.XrLabel1.SizeF = New System.Drawing.SizeF(734.13!, 23.0!)
         Me.XrLabel1.StylePriority.UseFont = False
-        Me.XrLabel1.Text = "• Cách quy đổi điểm hệ chữ thành điểm hệ 4: A+ = 4; A = 3,7; B = 3,5; B = 3.0; C+ " &
+        Me.XrLabel1.Text = "• Cách quy đổi điểm hệ chữ thành điểm hệ 4: A+ = 4; A = 3,7; B+ = 3,5; B = 3.0; C+ " &
     "= 2,5; C = 2,0; D+ = 1,5; D = 1,0; F = 0."
         '
         'ReportFooter

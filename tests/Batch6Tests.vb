@@ -154,6 +154,7 @@ Public Class Batch6Tests
         Assert.Contains(lines, Function(l) l.StartsWith(String.Format("2 | Môn B | 3 | {0:n1} | B | {1:n1} |", 7.66, 3.0)))
         Assert.True(Has(lines, "(Kèm theo bằng tốt nghiệp Thạc sĩ số hiệu NT1; số vào sổ: G1)"))
         Assert.True(Has(lines, "Tốt nghiệp theo Quyết định số: 123/QĐ ngày 01 tháng 06 năm 2023", String.Format("{0:n2}", 7.712), "Luận văn A | KẾT QUẢ LUẬN VĂN: | 8.3"))
+        Assert.True(Has(lines, "A = 3,7; B+ = 3,5; B = 3.0;"))
     End Sub
 
     <Fact>
