@@ -9,7 +9,7 @@ Namespace TorvoLor
 ''' </summary>
 Public Class rpt_ALTELOR_MARK_BangDiemTongHopMonHoc_0LTTH
     ''' <summary>
-    ''' Row number shown in the TT cell. It only counts up and nothing in this class resets it.
+    ''' Row number shown in the TT cell. It is reset to 0 each time the report starts printing.
     ''' </summary>
     Dim count As Integer = 0
     Private dvTP, dvTPT As DataView
@@ -209,6 +209,9 @@ Public Class rpt_ALTELOR_MARK_BangDiemTongHopMonHoc_0LTTH
         Ghi_chu.DataBindings.Add("Text", DataSource, "Ghi_chu")
 
 
+    End Sub
+    Private Sub Report_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles MyBase.BeforePrint
+        count = 0
     End Sub
     Private Sub Detail_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
         ' BeforePrint runs once for each detail row, so rows are numbered from 1 in print order.

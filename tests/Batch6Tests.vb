@@ -171,6 +171,8 @@ Public Class Batch6Tests
         Assert.Contains(lines, Function(l) l.EndsWith("| LÃNH ĐẠO  BỘ MÔN | cd3"))
         Assert.Contains(String.Format("1 | L1 | SV1 | An |   | {0:n1} | {1:n1} |  | {2:n1} | {3:n1} | ", 9.0, 7.46, 6.0, 6.85), lines)
         Assert.Contains(String.Format("2 | L1 | SV2 | Bình |   |  | {0:n1} |  | {1:n1} | {2:n1} | Nợ", 5.0, 4.0, 4.2), lines)
+        ' Printed again, as after a preview, the rows are numbered from 1 again.
+        Assert.Contains(String.Format("2 | L1 | SV2 | Bình |   |  | {0:n1} |  | {1:n1} | {2:n1} | Nợ", 5.0, 4.0, 4.2), Print(report))
     End Sub
 
     <Fact>
