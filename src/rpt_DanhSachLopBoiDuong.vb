@@ -42,8 +42,12 @@ Public Class rpt_DanhSachLopBoiDuong
         Ghi_chu.DataBindings.Add("Text", DataSource, "Ghi_chu")
     End Sub
 
+    Private Sub rpt_DanhSachLopBoiDuong_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        countRow = 0
+    End Sub
+
     ''' <summary>
-    ''' Row number follows print order; countRow starts at 0 only when the instance is built.
+    ''' Row number follows print order; countRow returns to 0 each time the report is rendered.
     ''' </summary>
     Private Sub STT_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles STT.BeforePrint
         countRow += 1

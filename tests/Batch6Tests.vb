@@ -186,6 +186,8 @@ Public Class Batch6Tests
         Assert.True(Has(lines, "LỚP BỒI DƯỠNG K1 | TỪ 01/03/2023 - 30/04/2023 | (Kèm theo Quyết định số 9/QĐ) |"))
         Assert.Contains("1 | An | 05/09/1980 | HN | Nam | Kinh | Sở GD | ", lines)
         Assert.Contains("2 | Bình |  | HP | Nữ | Tày | Trường X | x", lines)
+        ' Printed again, as after a preview, the rows are numbered from 1 again.
+        Assert.Contains("2 | Bình |  | HP | Nữ | Tày | Trường X | x", Print(report))
     End Sub
 
     <Fact>
