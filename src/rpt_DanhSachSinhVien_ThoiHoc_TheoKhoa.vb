@@ -50,7 +50,6 @@ Public Class rpt_DanhSachSinhVien_ThoiHoc_TheoKhoa
 
         XepHang_Nam_DaoTao.DataBindings.Add("Text", Me.DataSource, "XepHang_Nam_DaoTao")
         Xep_hang_toan_khoa.DataBindings.Add("Text", Me.DataSource, "Xep_hang_toan_khoa")
-        Xep_hang_toan_khoa.DataBindings.Add("Text", Me.DataSource, "Xep_hang_toan_khoa")
         So_lan_canh_bao_lien_tiep.DataBindings.Add("Text", Me.DataSource, "Muc_canh_bao_ky_truoc")
 
 
