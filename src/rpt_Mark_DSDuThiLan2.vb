@@ -31,9 +31,12 @@ Public Class rpt_Mark_DSDuThiLan2
         Ho_ten.DataBindings.Add("Text", Me.DataSource, "Ho_ten")
         Ngay_sinh.DataBindings.Add("Text", Me.DataSource, "Ngay_sinh", "{0:dd/MM/yyyy}")
     End Sub
+    Private Sub Report_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        count = 0
+    End Sub
     Private Sub Detail_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
-        ' Row number counts Detail prints; count is reset only in the constructor, so it starts at
-        ' 1 on the first render.
+        ' Row number counts Detail prints; count is reset when each render of the report starts, so it
+        ' starts at 1 on every render.
         count = count + 1
         TT.Text = count
     End Sub

@@ -268,6 +268,8 @@ Public Class Batch6Tests
         Dim lines = Print(report)
         Assert.True(Has(lines, "Lý", "HỌC KỲ 2", "DANH SÁCH THÍ SINH DỰ THI LẦN 2"))
         Assert.Contains("2 | SV2 | Bình |  |  |  |  |  | ", lines)
+        ' Printed again, as after a preview, the rows are numbered from 1 again.
+        Assert.Contains("2 | SV2 | Bình |  |  |  |  |  | ", Print(report))
     End Sub
 
     <Fact>
