@@ -40,5 +40,9 @@ Public Class rpt_Mark_DSKhongDuDKDT
         TT.Text = CStr(count)
         tong.Text = count.ToString
     End Sub
+
+    Private Sub Report_BeforePrint(sender As Object, e As PrintEventArgs) Handles Me.BeforePrint
+        count = 0
+    End Sub
 End Class
 End Namespace

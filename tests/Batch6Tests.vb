@@ -281,6 +281,10 @@ Public Class Batch6Tests
         Assert.DoesNotContain(lines, Function(l) l.Contains("MATH1"))
         Assert.Contains("2 | SV2 | Bình |  | Nợ học phí | ", lines)
         Assert.Contains(lines, Function(l) l.StartsWith("Tổng số thí sinh :  | 2 | "))
+        ' Printed again, as after a preview, the rows and the total start from 1 again.
+        lines = Print(report)
+        Assert.Contains("2 | SV2 | Bình |  | Nợ học phí | ", lines)
+        Assert.Contains(lines, Function(l) l.StartsWith("Tổng số thí sinh :  | 2 | "))
     End Sub
 
     <Fact>
