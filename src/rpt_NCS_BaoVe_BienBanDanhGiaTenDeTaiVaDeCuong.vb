@@ -32,7 +32,7 @@ Public Class rpt_NCS_BaoVe_BienBanDanhGiaTenDeTaiVaDeCuong
         ' ---Databinding for table
         Binding(dt)
         rtHoiDongDanhGia.Html = hoiDongDanhGia
-        rtDienBien1.Html = "1. Chủ tịch Hội đồng đọc Quyết định thành lập Hội đồng đánh giá luận văn của Hiệu trưởng" & ReportModel.Tieu_de_ten_truong & " và công bố chương trình làm việc. "
+        rtDienBien1.Html = "1. Chủ tịch Hội đồng đọc Quyết định thành lập Hội đồng đánh giá luận văn của Hiệu trưởng " & ReportModel.Tieu_de_ten_truong & " và công bố chương trình làm việc. "
         rtDienBien4.Html = "4. Học viên " & ho_ten_sv & " trình bày luận văn thạc sĩ trong thời gian 15 phút"
 
         lblFooter.Text = "CỦA " & ReportModel.Tieu_de_ten_truong
@@ -84,8 +84,8 @@ Public Class rpt_NCS_BaoVe_BienBanDanhGiaTenDeTaiVaDeCuong
     ''' The member rows are numbered 1, 2, 3 in print order.
     ''' </summary>
     Private Sub Detail_BeforePrint(sender As Object, e As PrintEventArgs) Handles Detail.BeforePrint
-        ' count is a field of this instance and is never reset.
-        count = count + 1
+        ' count follows the current data row, so each new document starts again at 1.
+        count = Me.CurrentRowIndex + 1
         STT.Text = count
     End Sub
 

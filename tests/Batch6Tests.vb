@@ -289,8 +289,11 @@ Public Class Batch6Tests
 
     <Fact>
     Public Sub NcsBienBanDanhGia_ListsChairAndReviewers()
-        Dim lines = Print(New rpt_NCS_BaoVe_BienBanDanhGiaTenDeTaiVaDeCuong(Committee(), "Lê Học", "Đề tài X", "Kinh tế", "8310110", "TS. Hướng", "<b>Hội đồng</b> gồm 5 người"))
+        Dim report As New rpt_NCS_BaoVe_BienBanDanhGiaTenDeTaiVaDeCuong(Committee(), "Lê Học", "Đề tài X", "Kinh tế", "8310110", "TS. Hướng", "<b>Hội đồng</b> gồm 5 người")
+        Dim lines = Print(report)
         Assert.Equal({"1 | GS. Ánh | ĐH X | Chủ tịch", "2 | TS. Bảo | ĐH Y | Phản biện 1", "3 | TS. Cúc | Viện Z | Phản biện 2"}, lines.Where(Function(l) l Like "# | *").ToArray())
+        ' Printed again, as after a preview, the members are numbered from 1 again.
+        Assert.Equal(lines.Where(Function(l) l Like "# | *"), Print(report).Where(Function(l) l Like "# | *"))
         Assert.True(Has(lines, "Lê Học", "Đề tài X", "TS. Hướng", "Hội đồng gồm 5 người"))
         Assert.True(Has(lines, "Buổi bảo vệ luận văn thạc sĩ chuyên ngành Kinh tế của học viên Lê Học kết thúc", "4. Học viên Lê Học trình bày luận văn thạc sĩ"))
     End Sub
