@@ -42,10 +42,14 @@ Public Class rpt_NORDANOR_TyLeSinhVienTotNghiepCacNam
         Me.TLTot_nghiep_dung_han.Text = Me.TLTot_nghiep_dung_han.Text & "%"
     End Sub
 
+    Private Sub Report_BeforePrint(sender As Object, e As PrintEventArgs) Handles Me.BeforePrint
+        _stt = 0
+    End Sub
+
     Private Sub GroupHeader1_BeforePrint(sender As Object, e As PrintEventArgs) Handles GroupHeader1.BeforePrint
         ' Counts majors as group headers print, so the first major is numbered I, the third III.
-        ' Nothing resets this counter, so rendering the same instance again continues from the
-        ' last number.
+        ' The counter is reset each time the report starts building, so rendering the same
+        ' instance again starts from I.
         _stt += 1
         Me.sttNganh.Text = ReportModel.ToRoman(_stt) & ".NGÀNH:"
     End Sub

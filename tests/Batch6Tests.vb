@@ -345,11 +345,14 @@ Public Class Batch6Tests
                        {"Kế toán", "2015-2019", 100, 2, 80, 80.0, 5, 2, 1, 0, 90, 4.1},
                        {"Luật", "2015-2019", 20, 0, 10, 50.0, 5, 0, 0, 0, 15, 4.5},
                        {"Kế toán", "2016-2020", 50, 0, 40, 85.5, 3, 0, 0, 0, 43, 4.0})
-        Dim lines = Print(New rpt_NORDANOR_TyLeSinhVienTotNghiepCacNam(dt, "CÁC NĂM 2019-2020"))
+        Dim report As New rpt_NORDANOR_TyLeSinhVienTotNghiepCacNam(dt, "CÁC NĂM 2019-2020")
+        Dim lines = Print(report)
         Assert.True(Has(lines, "I.NGÀNH: | Kế toán"))
         Assert.True(Has(lines, "II.NGÀNH: | Luật"))
         Assert.Contains(String.Format("2 | 2016-2020 | 50 | 0 | 40 | {0}% | 3 | 0 | 0 | 0 | 43 | {1}", 85.5, 4.0), lines)
         Assert.Contains(lines, Function(l) l.StartsWith("3 | 2015-2019 | 20 |"))
+        ' Printed again, as after a preview, the majors are numbered from I again.
+        Assert.True(Has(Print(report), "II.NGÀNH: | Luật"))
     End Sub
 
     <Fact>
