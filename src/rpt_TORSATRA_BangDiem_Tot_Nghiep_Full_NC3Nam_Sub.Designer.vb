@@ -76,7 +76,7 @@ Partial Class rpt_TORSATRA_BangDiem_Tot_Nghiep_Full_NC3Nam_Sub
     Me.So_thu_tu.Font = New System.Drawing.Font("Times New Roman", 12.0!)
     Me.So_thu_tu.Name = "So_thu_tu"
     Me.So_thu_tu.StylePriority.UseFont = False
-    XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+    XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
     XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
     Me.So_thu_tu.Summary = XrSummary1
     Me.So_thu_tu.Weight = 0.1567049634408686R

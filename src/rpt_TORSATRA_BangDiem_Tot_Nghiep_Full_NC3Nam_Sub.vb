@@ -12,8 +12,8 @@ Public Class rpt_TORSATRA_BangDiem_Tot_Nghiep_Full_NC3Nam_Sub
   ''' Reads DataSource when called, so the report's DataSource must be set before this runs.
   ''' </summary>
   Public Sub binding()
-    ' The designer gives this cell a report-wide running sum, so it prints the total of STT so
-    ' far.
+    ' The designer gives this cell a report-wide record number, so it prints the row number, not
+    ' STT.
     So_thu_tu.DataBindings.Add("Text", DataSource, "STT")
     Ten_mon.DataBindings.Add("Text", DataSource, "Ten_mon")
     ' Shows one decimal, e.g. 3 prints as 3.0 with the current culture's separator.

@@ -376,6 +376,11 @@ Public Class Batch6Tests
         report.binding()
         Dim lines = Print(report)
         Assert.Equal({String.Format("1 | Toán | {0:n1} | 8 | B+ |  |  | 7 | B |  |  |  |  |  | ", 3), String.Format("2 | Lý | {0:n1} |  |  | 6 | C |  |  |  |  | 9 | A |  | ", 2)}, lines)
+        ' Rows numbered 1, 2, 3 in STT print 1, 2, 3, not their running sum.
+        report = New rpt_TORSATRA_BangDiem_Tot_Nghiep_Full_NC3Nam_Sub()
+        report.DataSource = Table({"STT", "Ten_mon"}, {1, "Toán"}, {2, "Lý"}, {3, "Hóa"})
+        report.binding()
+        Assert.StartsWith("3 | Hóa |", Print(report)(2))
     End Sub
 
     <Fact>
