@@ -641,7 +641,7 @@ Partial Class rpt_ThongKePhanLoaiTotNghiep
         Me.yTong_so.StylePriority.UseFont = False
         Me.yTong_so.StylePriority.UseForeColor = False
         Me.yTong_so.StylePriority.UseTextAlignment = False
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.yTong_so.Summary = XrSummary2
         Me.yTong_so.Text = "XrTableCell14"
         Me.yTong_so.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
@@ -656,7 +656,7 @@ Partial Class rpt_ThongKePhanLoaiTotNghiep
         Me.yNam.StylePriority.UseFont = False
         Me.yNam.StylePriority.UseForeColor = False
         Me.yNam.StylePriority.UseTextAlignment = False
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.yNam.Summary = XrSummary3
         Me.yNam.Text = "Nam"
         Me.yNam.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
@@ -671,7 +671,7 @@ Partial Class rpt_ThongKePhanLoaiTotNghiep
         Me.yNu.StylePriority.UseFont = False
         Me.yNu.StylePriority.UseForeColor = False
         Me.yNu.StylePriority.UseTextAlignment = False
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.yNu.Summary = XrSummary4
         Me.yNu.Text = "Nữ"
         Me.yNu.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
@@ -686,7 +686,7 @@ Partial Class rpt_ThongKePhanLoaiTotNghiep
         Me.yDan_toc.StylePriority.UseFont = False
         Me.yDan_toc.StylePriority.UseForeColor = False
         Me.yDan_toc.StylePriority.UseTextAlignment = False
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.yDan_toc.Summary = XrSummary5
         Me.yDan_toc.Text = "Dân tộc"
         Me.yDan_toc.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
@@ -704,7 +704,7 @@ Partial Class rpt_ThongKePhanLoaiTotNghiep
         Me.yTB.StylePriority.UseFont = False
         Me.yTB.StylePriority.UseForeColor = False
         Me.yTB.StylePriority.UseTextAlignment = False
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.yTB.Summary = XrSummary6
         Me.yTB.Text = "TB"
         Me.yTB.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
@@ -722,7 +722,7 @@ Partial Class rpt_ThongKePhanLoaiTotNghiep
         Me.yKha.StylePriority.UseFont = False
         Me.yKha.StylePriority.UseForeColor = False
         Me.yKha.StylePriority.UseTextAlignment = False
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.yKha.Summary = XrSummary7
         Me.yKha.Text = "Khá"
         Me.yKha.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
@@ -740,7 +740,7 @@ Partial Class rpt_ThongKePhanLoaiTotNghiep
         Me.yGioi.StylePriority.UseFont = False
         Me.yGioi.StylePriority.UseForeColor = False
         Me.yGioi.StylePriority.UseTextAlignment = False
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.yGioi.Summary = XrSummary8
         Me.yGioi.Text = "Giỏi"
         Me.yGioi.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
@@ -758,7 +758,7 @@ Partial Class rpt_ThongKePhanLoaiTotNghiep
         Me.yXuat_sac.StylePriority.UseFont = False
         Me.yXuat_sac.StylePriority.UseForeColor = False
         Me.yXuat_sac.StylePriority.UseTextAlignment = False
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.yXuat_sac.Summary = XrSummary9
         Me.yXuat_sac.Text = "Xuất sắc"
         Me.yXuat_sac.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
