@@ -179,6 +179,13 @@ Namespace DevExpress.XtraReports.UI
             Return CurrentRow()
         End Function
 
+        ''' <summary>The index of the row being printed; -1 where there is none.</summary>
+        Public ReadOnly Property CurrentRowIndex As Integer
+            Get
+                Return _current
+            End Get
+        End Property
+
         Public Sub CreateDocument()
             _lines = New List(Of String)
             PrintInto(_lines)
@@ -215,6 +222,10 @@ Namespace DevExpress.XtraReports.UI
             Dim footers = Bands.OfType(Of GroupFooterBand)().ToList()
             Dim detail = Bands.OfType(Of DetailBand)().FirstOrDefault()
             _current = If(_rows.Count > 0, 0, -1)
+            ' As in XtraReports, the report's own BeforePrint runs before its document is built.
+            Dim start As New DevExpress.XtraPrinting.Drawing.Printing.PrintEventArgs()
+            OnBeforePrint(start)
+            If start.Cancel Then Return
             PrintBands(Of TopMarginBand)(lines)
             PrintBands(Of ReportHeaderBand)(lines)
             PrintBands(Of PageHeaderBand)(lines)
