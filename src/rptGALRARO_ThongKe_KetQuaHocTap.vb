@@ -39,9 +39,9 @@ Public Class rptGALRARO_ThongKe_KetQuaHocTap
         Me.TongSV_Gioi.DataBindings.Add("Text", Me.DataSource, "TongSV_Gioi")
         Me.TongSV_Kha.DataBindings.Add("Text", Me.DataSource, "TongSV_Kha")
         Me.TongSV_TBK.DataBindings.Add("Text", Me.DataSource, "TongSV_TBK")
-        Me.TongSV_TB.DataBindings.Add("Text", Me.DataSource, "Tong_nam")
+        Me.TongSV_TB.DataBindings.Add("Text", Me.DataSource, "TongSV_TB")
         Me.TongSV_Yeu.DataBindings.Add("Text", Me.DataSource, "TongSV_Yeu")
-        Me.TongSV_Kem.DataBindings.Add("Text", Me.DataSource, "Tong_nu")
+        Me.TongSV_Kem.DataBindings.Add("Text", Me.DataSource, "TongSV_Kem")
 
         ' These footer cells carry report-wide summaries, so binding the same fields here prints
         ' each column's total over all rows.
@@ -50,9 +50,9 @@ Public Class rptGALRARO_ThongKe_KetQuaHocTap
         Me.Tong_TongSV_Gioi.DataBindings.Add("Text", Me.DataSource, "TongSV_Gioi")
         Me.Tong_TongSV_Kha.DataBindings.Add("Text", Me.DataSource, "TongSV_Kha")
         Me.Tong_TongSV_TBK.DataBindings.Add("Text", Me.DataSource, "TongSV_TBK")
-        Me.Tong_TongSV_TB.DataBindings.Add("Text", Me.DataSource, "Tong_nam")
+        Me.Tong_TongSV_TB.DataBindings.Add("Text", Me.DataSource, "TongSV_TB")
         Me.Tong_TongSV_Yeu.DataBindings.Add("Text", Me.DataSource, "TongSV_Yeu")
-        Me.Tong_TongSV_Kem.DataBindings.Add("Text", Me.DataSource, "Tong_nu")
+        Me.Tong_TongSV_Kem.DataBindings.Add("Text", Me.DataSource, "TongSV_Kem")
 
     End Sub
 End Class

@@ -259,7 +259,7 @@ Public Class Batch2Tests
     <Fact>
     Public Sub ThongKeKetQuaHocTap_TotalsEachRank()
         Dim lines = Bound(Stat(Function(a, b, c, d, e, f, g, h) New rptGALRARO_ThongKe_KetQuaHocTap(a, b, c, d, e, f, g, h)),
-                          Table({"Ten_nganh", "TongSV_nganh", "TongSV_XS", "TongSV_Gioi", "Tong_nam", "Tong_nu"}, {"CNTT", 100, 5, 20, 30, 1}, {"KT", 50, 2, 10, 20, Nothing}))
+                          Table({"Ten_nganh", "TongSV_nganh", "TongSV_XS", "TongSV_Gioi", "TongSV_TB", "TongSV_Kem"}, {"CNTT", 100, 5, 20, 30, 1}, {"KT", 50, 2, 10, 20, Nothing}))
         Assert.True(Has(lines, "Tổng cộng | 150 | 7 | 30 | 0 | 0 | 50 | 0 | 1"))
     End Sub
 
