@@ -124,7 +124,7 @@ Partial Class rptGALRARO_ThongKe_KetQuaRenLuyen
         '
         Me.XrTableCell12.Name = "XrTableCell12"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell12.Summary = XrSummary1
         Me.XrTableCell12.Weight = 0.37401155651779217R
         '
