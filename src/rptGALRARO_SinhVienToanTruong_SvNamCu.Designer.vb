@@ -185,7 +185,7 @@ Partial Class rptGALRARO_SinhVienToanTruong_SvNamCu
         Me.STT.Name = "STT"
         Me.STT.StylePriority.UseBackColor = False
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.STT.Summary = XrSummary1
         Me.STT.Text = "STT"
         Me.STT.Weight = 0.21912456970227396R
