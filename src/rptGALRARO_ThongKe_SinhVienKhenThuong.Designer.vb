@@ -154,7 +154,7 @@ Partial Class rptGALRARO_ThongKe_SinhVienKhenThuong
         '
         Me.XrTableCell18.Name = "XrTableCell18"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell18.Summary = XrSummary1
         Me.XrTableCell18.Text = " "
         Me.XrTableCell18.Weight = 0.3683331680297851R
@@ -692,7 +692,7 @@ Partial Class rptGALRARO_ThongKe_SinhVienKhenThuong
         'Tong_TongSV_Nganh
         '
         Me.Tong_TongSV_Nganh.Name = "Tong_TongSV_Nganh"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_Nganh.Summary = XrSummary3
         Me.Tong_TongSV_Nganh.Text = " "
         Me.Tong_TongSV_Nganh.Weight = 0.49916650844343835R
@@ -702,7 +702,7 @@ Partial Class rptGALRARO_ThongKe_SinhVienKhenThuong
         Me.Tong_TongSV_KhenThuong.Borders = CType((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
         Me.Tong_TongSV_KhenThuong.Name = "Tong_TongSV_KhenThuong"
         Me.Tong_TongSV_KhenThuong.StylePriority.UseBorders = False
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_KhenThuong.Summary = XrSummary4
         Me.Tong_TongSV_KhenThuong.Text = " "
         Me.Tong_TongSV_KhenThuong.Weight = 0.6158010432355125R
@@ -710,14 +710,14 @@ Partial Class rptGALRARO_ThongKe_SinhVienKhenThuong
         'Tong_TongSV_Nam
         '
         Me.Tong_TongSV_Nam.Name = "Tong_TongSV_Nam"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_Nam.Summary = XrSummary5
         Me.Tong_TongSV_Nam.Weight = 0.49999997282570185R
         '
         'Tong_TongSV_Nu
         '
         Me.Tong_TongSV_Nu.Name = "Tong_TongSV_Nu"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_Nu.Summary = XrSummary6
         Me.Tong_TongSV_Nu.Text = " "
         Me.Tong_TongSV_Nu.Weight = 0.47190762778043255R
@@ -727,21 +727,21 @@ Partial Class rptGALRARO_ThongKe_SinhVienKhenThuong
         Me.Tong_TongSV_DanToc.Borders = CType((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
         Me.Tong_TongSV_DanToc.Name = "Tong_TongSV_DanToc"
         Me.Tong_TongSV_DanToc.StylePriority.UseBorders = False
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_DanToc.Summary = XrSummary7
         Me.Tong_TongSV_DanToc.Weight = 0.4427077954145837R
         '
         'Tong_TongSV_CTruong
         '
         Me.Tong_TongSV_CTruong.Name = "Tong_TongSV_CTruong"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_CTruong.Summary = XrSummary8
         Me.Tong_TongSV_CTruong.Weight = 0.6276479790313296R
         '
         'Tong_TongSV_CBo
         '
         Me.Tong_TongSV_CBo.Name = "Tong_TongSV_CBo"
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_CBo.Summary = XrSummary9
         Me.Tong_TongSV_CBo.Text = " "
         Me.Tong_TongSV_CBo.Weight = 0.49061765014936043R
@@ -749,7 +749,7 @@ Partial Class rptGALRARO_ThongKe_SinhVienKhenThuong
         'Tong_TongSV_CQuanHuyen
         '
         Me.Tong_TongSV_CQuanHuyen.Name = "Tong_TongSV_CQuanHuyen"
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_CQuanHuyen.Summary = XrSummary10
         Me.Tong_TongSV_CQuanHuyen.Text = " "
         Me.Tong_TongSV_CQuanHuyen.Weight = 0.5474371249124875R
@@ -757,14 +757,14 @@ Partial Class rptGALRARO_ThongKe_SinhVienKhenThuong
         'Tong_TongSV_CThanhPho
         '
         Me.Tong_TongSV_CThanhPho.Name = "Tong_TongSV_CThanhPho"
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_CThanhPho.Summary = XrSummary11
         Me.Tong_TongSV_CThanhPho.Weight = 0.40767394001331686R
         '
         'Tong_TongSV_CQuocGia
         '
         Me.Tong_TongSV_CQuocGia.Name = "Tong_TongSV_CQuocGia"
-        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_CQuocGia.Summary = XrSummary12
         Me.Tong_TongSV_CQuocGia.Text = " "
         Me.Tong_TongSV_CQuocGia.Weight = 0.533967269821625R
@@ -772,7 +772,7 @@ Partial Class rptGALRARO_ThongKe_SinhVienKhenThuong
         'Tong_TongSV_CQuocGiaTCNN
         '
         Me.Tong_TongSV_CQuocGiaTCNN.Name = "Tong_TongSV_CQuocGiaTCNN"
-        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.Tong_TongSV_CQuocGiaTCNN.Summary = XrSummary13
         Me.Tong_TongSV_CQuocGiaTCNN.Text = " "
         Me.Tong_TongSV_CQuocGiaTCNN.Weight = 0.5405730896471768R
