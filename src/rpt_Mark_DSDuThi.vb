@@ -33,8 +33,12 @@ Public Class rpt_Mark_DSDuThi
 
     End Sub
 
+    Private Sub Report_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        count = 0
+    End Sub
+
     ''' <summary>
-    ''' Row number counts Detail prints since construction, and count is reset only in New.
+    ''' Row number counts Detail prints; count is reset when each render of the report starts.
     ''' </summary>
     Private Sub Detail_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
         count = count + 1
