@@ -11,7 +11,7 @@ Public Class rptPELRINO_BangTotNghiep
         'Ngay thang trong bang
         Me.Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_ngay_ki()
         Me.Tieu_de_nguoi_ki4.Text = ReportModel.Tieu_de_nguoi_ki4
-        ' The English line always uses today's date, not Ngay_in, with the place name stripped of
+        ' The English line uses today's date unless Ngay_in is set below, with the place name stripped of
         ' diacritics.
         Me.Tieu_de_ngay_ki_en.Text = ReportModel.ChuyenSangKhongDau(ReportModel.Tieu_de_noi_ki) & ", " & Now.Date.ToString("MMMM d, yyyy")
         'ngay in ky bang bao cao
@@ -21,6 +21,7 @@ Public Class rptPELRINO_BangTotNghiep
                 ' Runs only when the first row's Ngay_in is a valid date, e.g. 5 March 2024 gives
                 ' "ngày 05 tháng 03 năm 2024". Otherwise the default title from ReportModel stays.
                 Me.Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_noi_ki & ", ngày " & CDate(dtBaoCao.Rows(0)("Ngay_in")).ToString("dd") & " tháng " & CDate(dtBaoCao.Rows(0)("Ngay_in")).ToString("MM") & " năm " & CDate(dtBaoCao.Rows(0)("Ngay_in")).ToString("yyyy")
+                Me.Tieu_de_ngay_ki_en.Text = ReportModel.ChuyenSangKhongDau(ReportModel.Tieu_de_noi_ki) & ", " & CDate(dtBaoCao.Rows(0)("Ngay_in")).ToString("MMMM d, yyyy", System.Globalization.CultureInfo.InvariantCulture)
             End If
         End If
     End Sub
