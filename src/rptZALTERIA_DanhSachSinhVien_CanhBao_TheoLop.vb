@@ -95,7 +95,6 @@ Public Class rptZALTERIA_DanhSachSinhVien_CanhBao_TheoLop
 
 
         Me.Ket_qua_hoc_tap.DataBindings.Add("Text", Me.DataSource, "Ket_qua_hoc_ky")
-        Me.Xep_hang_toan_khoa.DataBindings.Add("Text", Me.DataSource, "Xep_hang_toan_khoa")
 
         Me.So_lan_canh_bao_khong_lien_tiep.DataBindings.Add("Text", Me.DataSource, "Lan_canh_bao_khong_lien_tiep")
         Me.So_TC_No.DataBindings.Add("Text", Me.DataSource, "So_TC_No")
