@@ -40,7 +40,6 @@ Public Class rpt_DanhSachSinhVien_CanhBao_TheoKhoaHoc
         TBCTL.DataBindings.Add("Text", DataSource, "TBCTL")
         XepHang_Nam_DaoTao.DataBindings.Add("Text", DataSource, "XepHang_Nam_DaoTao")
         Xep_hang_toan_khoa.DataBindings.Add("Text", DataSource, "Xep_hang_toan_khoa")
-        Xep_hang_toan_khoa.DataBindings.Add("Text", DataSource, "Xep_hang_toan_khoa")
         So_lan_canh_bao_lien_tiep.DataBindings.Add("Text", DataSource, "Muc_canh_bao_ky_truoc")
         Ket_qua_hoc_tap.DataBindings.Add("Text", DataSource, "Ket_qua_hoc_ky")
     End Sub
