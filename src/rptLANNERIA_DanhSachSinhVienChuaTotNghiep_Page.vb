@@ -102,7 +102,7 @@ Public Class rptLANNERIA_DanhSachSinhVienChuaTotNghiep_Page
         mTong_sv += 1
     End Sub
 
-    Private Sub GroupHeader1_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs)
+    Private Sub rptLANNERIA_DanhSachSinhVienChuaTotNghiep_Page_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
         mThieu_tin_chi = 0
         mThieu_chung_chi_quoc_phong = 0
         mThieu_chung_chi_the_chat = 0
