@@ -68,7 +68,7 @@ Public Class rptLANNERIA_DanhSachSinhVienTotNghiep_Page
         mTong_sv += 1
     End Sub
 
-    Private Sub GroupHeader1_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs)
+    Private Sub rptLANNERIA_DanhSachSinhVienTotNghiep_Page_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
         mXuat_sac = 0
         mGioi = 0
         mKha = 0
