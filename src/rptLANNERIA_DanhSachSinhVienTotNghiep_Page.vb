@@ -98,7 +98,7 @@ Public Class rptLANNERIA_DanhSachSinhVienTotNghiep_Page
         ' Reads the row current when the page header prints, so every student is expected to share
         ' the round, date and intake year.
         Dim mNgay_xet As String = Convert.ToString(Report.GetCurrentColumnValue("Ngay_xet"))
-        Dim mLan_xet As String = Report.GetCurrentColumnValue("Lan_xet")
+        Dim mLan_xet As String = Convert.ToString(Report.GetCurrentColumnValue("Lan_xet"))
         Dim mNam_nhap_hoc As String = Report.GetCurrentColumnValue("Nam_nhap_hoc").ToString()
         ' An empty review date keeps the designer's title text. A non-empty one must parse as a
         ' date, or CDate throws.
