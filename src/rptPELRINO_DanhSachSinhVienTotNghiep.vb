@@ -55,8 +55,8 @@ Public Class rptPELRINO_DanhSachSinhVienTotNghiep
     Private Sub Detail_BeforePrint(sender As Object, e As PrintEventArgs) Handles Detail.BeforePrint
         ' Footer cells read these counts, so every row must pass here before the ReportFooter
         ' prints. IDs outside 1–4 add only to mTong_sv, so the four classes can sum to less than
-        ' the total. A DBNull ID_xep_loai makes CInt throw.
-        Select Case CInt(Me.Report.GetCurrentColumnValue("ID_xep_loai"))
+        ' the total. A DBNull ID_xep_loai adds only to mTong_sv.
+        Select Case CInt(If(IsDBNull(Me.Report.GetCurrentColumnValue("ID_xep_loai")), 0, Me.Report.GetCurrentColumnValue("ID_xep_loai")))
             Case 1
                 mXuat_sac += 1
             Case 2
