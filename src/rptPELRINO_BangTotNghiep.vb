@@ -13,7 +13,7 @@ Public Class rptPELRINO_BangTotNghiep
         Me.Tieu_de_nguoi_ki4.Text = ReportModel.Tieu_de_nguoi_ki4
         ' The English line uses today's date unless Ngay_in is set below, with the place name stripped of
         ' diacritics.
-        Me.Tieu_de_ngay_ki_en.Text = ReportModel.ChuyenSangKhongDau(ReportModel.Tieu_de_noi_ki) & ", " & Now.Date.ToString("MMMM d, yyyy")
+        Me.Tieu_de_ngay_ki_en.Text = ReportModel.ChuyenSangKhongDau(ReportModel.Tieu_de_noi_ki) & ", " & Now.Date.ToString("MMMM d, yyyy", System.Globalization.CultureInfo.InvariantCulture)
         'ngay in ky bang bao cao
         If dtBaoCao.Rows.Count > 0 Then
             If IsDate(dtBaoCao.Rows(0)("Ngay_in")) Then
