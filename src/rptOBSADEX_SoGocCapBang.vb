@@ -55,6 +55,8 @@ Public Class rptOBSADEX_SoGocCapBang
         If IsDate(Report.GetCurrentColumnValue("Ngay_sinh")) Then
             Dim Ngay_sinh_temp As Date = Report.GetCurrentColumnValue("Ngay_sinh")
             Ngay_sinh.Text = Ngay_sinh_temp.ToString("dd") & "/" & Ngay_sinh_temp.Month.ToString(IIf(Ngay_sinh_temp.Month <= 2, "D2", "")) & "/" & Ngay_sinh_temp.ToString("yyyy")
+        Else
+            Ngay_sinh.Text = ""
         End If
     End Sub
 
