@@ -61,6 +61,8 @@ Public Class rptOBSADEX_ChungChiNghiepVu
         If IsDate(Report.GetCurrentColumnValue("Ngay_sinh")) Then
             Dim Ngay_sinh As Date = CDate(Report.GetCurrentColumnValue("Ngay_sinh"))
             Me.Ngay_sinh.Text = (Ngay_sinh.ToString("dd") & "/" & Ngay_sinh.Month.ToString(IIf(Ngay_sinh.Month <= 2, "D2", "")) & "/" & Ngay_sinh.ToString("yyyy"))
+        Else
+            Me.Ngay_sinh.Text = ""
         End If
     End Sub
 #End Region
