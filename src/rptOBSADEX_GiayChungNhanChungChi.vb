@@ -50,6 +50,8 @@ Public Class rptOBSADEX_GiayChungNhanChungChi
             ' Month is joined with literal slashes, so the output ignores the culture's date
             ' separator, e.g. 3 Dec 1998 prints "03/12/1998".
             Me.Ngay_sinh.Text = Ngay_sinh_.tostring("dd") & "/" & Ngay_sinh_.Month.ToString("D2") & "/" & Ngay_sinh_.ToString("yyyy")
+        else
+            Me.Ngay_sinh.Text = ""
         end if
 
     End Sub
