@@ -36,10 +36,12 @@ Public Class rptOBSADEX_GiayChungNhanTotNghiepTamThoi
     End Sub
 
     Private Sub Ngay_sinh_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Ngay_sinh.BeforePrint
-        ' A missing or non-date value leaves the label's existing text.
+        ' A missing or non-date value blanks the label.
         If IsDate(Me.Report.GetCurrentColumnValue("Ngay_sinh")) Then
             Dim dtmp_Ngay_sinh As Date = CDate(Me.Report.GetCurrentColumnValue("Ngay_sinh"))
             Ngay_sinh.Text = dtmp_Ngay_sinh.ToString("dd") & "/" & dtmp_Ngay_sinh.Month.ToString(IIf(dtmp_Ngay_sinh.Month <= 2, "D2", "")) & "/" & dtmp_Ngay_sinh.ToString("yyyy")
+        Else
+            Ngay_sinh.Text = ""
         End If
     End Sub
 
