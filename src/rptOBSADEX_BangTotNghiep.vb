@@ -75,13 +75,15 @@ Public Class rptOBSADEX_BangTotNghiep
         Ho_ten_En.Text = ReportModel.ChuyenSangKhongDau(Ho_ten_En.Text)
     End Sub
     Private Sub Ngay_sinh_BeforePrint(sender As Object, e As PrintEventArgs) Handles Ngay_sinh.BeforePrint
-        ' When the value is not a date, the label keeps the text it already holds.
+        ' When the value is not a date, the label is left blank.
         If (IsDate(Report.GetCurrentColumnValue("Ngay_sinh"))) Then
             Dim dt As Date = CDate(Report.GetCurrentColumnValue("Ngay_sinh"))
             ' Day and year are always two and four digits. The month follows the same padding rule
             ' as the decision date, so 5 Feb 1990 prints "05/02/1990" and 5 Mar 1990 prints
             ' "05/3/1990".
             Ngay_sinh.Text = dt.ToString("dd") & "/" & dt.Month.ToString(IIf(dt.Month <= 2, "D2", "")) & "/" & dt.ToString("yyyy")
+        Else
+            Ngay_sinh.Text = ""
         End If
     End Sub
 End Class
