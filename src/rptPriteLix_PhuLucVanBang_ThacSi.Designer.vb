@@ -164,7 +164,7 @@ Partial Class rptPriteLix_PhuLucVanBang_ThacSi
         Me.XrTableCell21.Dpi = 100.0!
         Me.XrTableCell21.Name = "XrTableCell21"
         XrSummary4.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell21.Summary = XrSummary4
         Me.XrTableCell21.Weight = 0.26912573517345995R
         '
