@@ -113,7 +113,7 @@ Partial Class rptSoGocCapBangThacSi
         Me.XrTableCell15.Dpi = 100.0!
         Me.XrTableCell15.Name = "XrTableCell15"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell15.Summary = XrSummary1
         Me.XrTableCell15.Weight = 0.3259701703607619R
         '
