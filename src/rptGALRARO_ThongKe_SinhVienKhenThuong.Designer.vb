@@ -674,7 +674,7 @@ Partial Class rptGALRARO_ThongKe_SinhVienKhenThuong
         '
         Me.XrTableCell6.Name = "XrTableCell6"
         XrSummary2.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell6.Summary = XrSummary2
         Me.XrTableCell6.Text = " "
         Me.XrTableCell6.Weight = 0.3683331680297851R
