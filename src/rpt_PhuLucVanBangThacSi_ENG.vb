@@ -8,7 +8,7 @@ Public Class rpt_PhuLucVanBangThacSi_ENG
         ' This call is required by the designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
-        Tieu_de_noi_ky.Text = ChuyenSangKhongDau(ReportModel.Tieu_de_noi_ki) & "," & Date.Now.ToString("MMMM") & " " & Date.Now.ToString("dd") & ", " & Date.Now.Year
+        Tieu_de_noi_ky.Text = ChuyenSangKhongDau(ReportModel.Tieu_de_noi_ki) & "," & Date.Now.ToString("MMMM", System.Globalization.CultureInfo.InvariantCulture) & " " & Date.Now.ToString("dd") & ", " & Date.Now.Year
 
         'Thông tin chung
         Ho_ten.Text = dtMain.Rows(0)("Ho_ten_EN").ToString
