@@ -54,12 +54,12 @@ Public Class rptThongKeSoLuongSVhocKy_bk1
     End Sub
 
     ''' <summary>
-    ''' Needs at least one intake row. The designer cell's width is split evenly: 300 wide over 3
-    ''' years gives 100 per year.
+    ''' The designer cell's width is split evenly: 300 wide over 3 years gives 100 per year; with
+    ''' no intake row the split is skipped, since no cells are added then.
     ''' </summary>
     Private Sub Draw_TieuDeKhoaHoc(lbTieu_de_khoa_hoc As DevExpress.XtraReports.UI.XRTableCell)
         Dim inter_w As Decimal = lbTieu_de_khoa_hoc.WidthF
-        inter_w = inter_w / dtKhoaHoc.Rows.Count
+        If dtKhoaHoc.Rows.Count > 0 Then inter_w = inter_w / dtKhoaHoc.Rows.Count
         For i As Integer = 0 To dtKhoaHoc.Rows.Count - 1
             ' The last year reuses the designer cell. Each earlier year gets a new cell inserted
             ' at that cell's current Index, which lands just before it, so the years keep the row
@@ -78,7 +78,7 @@ Public Class rptThongKeSoLuongSVhocKy_bk1
     Private Sub Draw_Bin(Ten_Cot As DevExpress.XtraReports.UI.XRTableCell)
         Dim inter_w As Decimal = Ten_Cot.WidthF
         Dim num_cot As Integer = dtKhoaHoc.Rows.Count
-        inter_w = inter_w / num_cot
+        If num_cot > 0 Then inter_w = inter_w / num_cot
         For i As Integer = 0 To dtKhoaHoc.Rows.Count - 1
             If i = num_cot - 1 Then
                 ' The name "KH_" plus the year must match a column in the report's DataTable. The
@@ -97,7 +97,7 @@ Public Class rptThongKeSoLuongSVhocKy_bk1
     Private Sub Draw_Footer(Ten_Cot As DevExpress.XtraReports.UI.XRTableCell)
         Dim inter_w As Decimal = Ten_Cot.WidthF
         Dim num_cot As Integer = dtKhoaHoc.Rows.Count
-        inter_w = inter_w / num_cot
+        If num_cot > 0 Then inter_w = inter_w / num_cot
         For i As Integer = 0 To dtKhoaHoc.Rows.Count - 1
             If i = dtKhoaHoc.Rows.Count - 1 Then
                 Ten_Cot.Name = "KH_" & dtKhoaHoc.Rows(i)("Khoa_hoc").ToString
