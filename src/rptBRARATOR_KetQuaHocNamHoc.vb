@@ -115,16 +115,16 @@ Public Class rptBRARATOR_KetQuaHocNamHoc
         Next
 
         ' Only exact Xep_loai matches are counted, so the four rates need not sum to 100. Rates
-        ' are taken over all rows: 3 of 40 gives 7.5%. An empty dt gives a not-a-number rate.
+        ' are taken over all rows: 3 of 40 gives 7.5%. An empty dt gives a rate of 0.
         SLGioi.Text = dt.Select("Xep_loai = 'Giỏi'").Length
-        TLGioi.Text = Math.Round(CDbl(SLGioi.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero) & "%"
+        TLGioi.Text = If(dt.Rows.Count = 0, 0.0, Math.Round(CDbl(SLGioi.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero)) & "%"
 
         GoodCountCell.Text = dt.Select("Xep_loai = 'Khá'").Length
-        GoodRateCell.Text = Math.Round(CDbl(GoodCountCell.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero) & "%"
+        GoodRateCell.Text = If(dt.Rows.Count = 0, 0.0, Math.Round(CDbl(GoodCountCell.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero)) & "%"
         SLTrung_binh.Text = dt.Select("Xep_loai = 'Trung bình'").Length
-        TLTrung_binh.Text = Math.Round(CDbl(SLTrung_binh.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero) & "%"
+        TLTrung_binh.Text = If(dt.Rows.Count = 0, 0.0, Math.Round(CDbl(SLTrung_binh.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero)) & "%"
         WeakCountCell.Text = dt.Select("Xep_loai = 'Yếu'").Length
-        WeakRateCell.Text = Math.Round(CDbl(WeakCountCell.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero) & "%"
+        WeakRateCell.Text = If(dt.Rows.Count = 0, 0.0, Math.Round(CDbl(WeakCountCell.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero)) & "%"
 
         StudentIdCell.DataBindings.Add("Text", DataSource, "Ma_sv")
         FullNameCell.DataBindings.Add("Text", DataSource, "Ho_ten")
