@@ -104,15 +104,15 @@ Public Class rptBRARATOR_KetQuaHocToanKhoa
         ' The filter text must match the stored Xep_loai values exactly. Rows with any other value
         ' fall in no count, so the rates may not add up to 100%.
         SLGioi.Text = dt.Select("Xep_loai = 'Giỏi'").Length
-        ' Rates are taken over all rows in dt, so 7 of 30 gives 23.33%. With an empty dt this is
-        ' 0/0 in Double, so the rate comes out as NaN rather than 0.
-        TLGioi.Text = Math.Round(CDbl(SLGioi.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero) & "%"
+        ' Rates are taken over all rows in dt, so 7 of 30 gives 23.33%. With an empty dt the rate
+        ' shows 0.
+        TLGioi.Text = If(dt.Rows.Count = 0, 0.0, Math.Round(CDbl(SLGioi.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero)) & "%"
         KhaCountCell.Text = dt.Select("Xep_loai = 'Khá'").Length
-        KhaRateCell.Text = Math.Round(CDbl(KhaCountCell.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero) & "%"
+        KhaRateCell.Text = If(dt.Rows.Count = 0, 0.0, Math.Round(CDbl(KhaCountCell.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero)) & "%"
         SLTrung_binh.Text = dt.Select("Xep_loai = 'Trung bình'").Length
-        TLTrung_binh.Text = Math.Round(CDbl(SLTrung_binh.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero) & "%"
+        TLTrung_binh.Text = If(dt.Rows.Count = 0, 0.0, Math.Round(CDbl(SLTrung_binh.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero)) & "%"
         YeuCountCell.Text = dt.Select("Xep_loai = 'Yếu'").Length
-        YeuRateCell.Text = Math.Round(CDbl(YeuCountCell.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero) & "%"
+        YeuRateCell.Text = If(dt.Rows.Count = 0, 0.0, Math.Round(CDbl(YeuCountCell.Text) * 100 / dt.Rows.Count, 2, MidpointRounding.AwayFromZero)) & "%"
 
         StudentIdCell.DataBindings.Add("Text", DataSource, "Ma_sv")
         FullNameCell.DataBindings.Add("Text", DataSource, "Ho_ten")
