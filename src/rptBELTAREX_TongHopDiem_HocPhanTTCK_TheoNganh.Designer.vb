@@ -205,7 +205,7 @@ Partial Class rptBELTAREX_TongHopDiem_HocPhanTTCK_TheoNganh
         Me.XrTableCell68.Dpi = 100.0!
         Me.XrTableCell68.Name = "XrTableCell68"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell68.Summary = XrSummary1
         Me.XrTableCell68.Text = "XrTableCell21"
         Me.XrTableCell68.Weight = 0.12674825508277737R
