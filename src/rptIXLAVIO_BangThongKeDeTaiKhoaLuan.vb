@@ -118,12 +118,12 @@ Public Class rptIXLAVIO_BangThongKeDeTaiKhoaLuan
     End Sub
 
     ''' <summary>
-    ''' Footer totals restart on every page.
+    ''' Footer totals sum the whole report.
     ''' </summary>
     Public Sub SetFunction(label As XRLabel)
         Dim summary As New XRSummary()
         summary.Func = DevExpress.XtraReports.UI.SummaryFunc.Sum
-        summary.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        summary.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         label.Summary = summary
     End Sub
 
