@@ -161,7 +161,7 @@ Partial Class rptIXLAVIO_ThongKeSoLieuTuyenSinhChinhQuy
         Me.XrTableCell29.Dpi = 100.0!
         Me.XrTableCell29.Name = "XrTableCell29"
         XrSummary1.Func = CType(19, DevExpress.XtraReports.UI.SummaryFunc)
-        XrSummary1.Running = CType(2, DevExpress.XtraReports.UI.SummaryRunning)
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell29.Summary = XrSummary1
         Me.XrTableCell29.Weight = 0.49706009313911426R
         '
