@@ -12,12 +12,12 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_ENG
         InitializeComponent()
 
         ' Defaults to today's date. A parseable Ngay_in in the first row of dtBaoCao overrides it.
-        Tieu_de_ngay_ki.Text = "Riverside, " + DateTime.Now.ToString("dd MMMM yyyy")
+        Tieu_de_ngay_ki.Text = "Riverside, " + DateTime.Now.ToString("dd MMMM yyyy", System.Globalization.CultureInfo.InvariantCulture)
         txtTieu_de.Text = Tieu_de
         If dtBaoCao.Rows.Count > 0 Then
             If IsDate(dtBaoCao.Rows(0)("Ngay_in").ToString()) Then
                 Dim Ngay_in As Date = CDate(dtBaoCao.Rows(0)("Ngay_in").ToString())
-                Tieu_de_ngay_ki.Text = "Riverside, " & Ngay_in.ToString("dd MMMM yyyy")
+                Tieu_de_ngay_ki.Text = "Riverside, " & Ngay_in.ToString("dd MMMM yyyy", System.Globalization.CultureInfo.InvariantCulture)
             End If
             ' The row height is stored only when the value is non-empty and positive. Otherwise
             ' mHeightRowDiem stays Nothing, and CDbl later passes 0 to the transcript subreport.
