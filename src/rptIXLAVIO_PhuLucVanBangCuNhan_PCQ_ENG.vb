@@ -8,13 +8,13 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_PCQ_ENG
     Public Sub New(ByVal dt As System.Data.DataTable, dtSub As System.Data.DataTable, dtChungChi As DataTable, dtBaoCao As DataTable, Tieu_de As String)
         InitializeComponent()
         ' Today's date is the default. A parseable Ngay_in replaces it.
-        Tieu_de_ngay_ki.Text = "Northfield, " + Date.Now.ToString("dd MMMM yyyy")
+        Tieu_de_ngay_ki.Text = "Northfield, " + Date.Now.ToString("dd MMMM yyyy", System.Globalization.CultureInfo.InvariantCulture)
         txtTieu_de.Text = Tieu_de
 
         If dtBaoCao.Rows.Count() > 0 Then
             If IsDate(dtBaoCao.Rows(0)("Ngay_in").ToString()) Then
                 Dim Ngay_in As DateTime = CType(dtBaoCao.Rows(0)("Ngay_in").ToString(), DateTime)
-                Tieu_de_ngay_ki.Text = "Northfield, " + Ngay_in.ToString("dd MMMM yyyy")
+                Tieu_de_ngay_ki.Text = "Northfield, " + Ngay_in.ToString("dd MMMM yyyy", System.Globalization.CultureInfo.InvariantCulture)
             End If
 
             ' The row height is kept only when it is non-empty and positive. Otherwise
