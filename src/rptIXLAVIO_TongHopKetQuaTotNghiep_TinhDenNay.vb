@@ -97,6 +97,10 @@ Public Class rptIXLAVIO_TongHopKetQuaTotNghiep_TinhDenNay
         ' Prefixes the upper-cased system name with its Roman group number.
         Ten_he.Text = ReportModel.ToRoman(sttGroup) & ". " & Ten_he.Text.ToUpper
     End Sub
+    Private Sub rptIXLAVIO_TongHopKetQuaTotNghiep_TinhDenNay_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        sttGroup = 0
+    End Sub
+
     Private Sub GroupHeader1_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
         ' Runs before the Ten_he cell prints, so the first group is numbered 1. Resetting the
         ' tallies here keeps each footer's percentages limited to its own group's rows.
@@ -110,7 +114,7 @@ Public Class rptIXLAVIO_TongHopKetQuaTotNghiep_TinhDenNay
 
     Private Sub lblTong_BeforePrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles lblTong.BeforePrint
         ' Uses the same sttGroup value as the header above it, because only the group header
-        ' changes it.
+        ' advances it.
         lblTong.Text = "Tổng (" & ReportModel.ToRoman(sttGroup) & ")"
     End Sub
 End Class
