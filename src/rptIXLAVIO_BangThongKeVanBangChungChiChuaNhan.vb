@@ -47,6 +47,10 @@ Public Class rptIXLAVIO_BangThongKeVanBangChungChiChuaNhan
     End Sub
 
     Dim count As Integer = 0
+    Private Sub rptIXLAVIO_BangThongKeVanBangChungChiChuaNhan_BeforePrint(sender As Object, e As PrintEventArgs) Handles Me.BeforePrint
+        count = 0
+    End Sub
+
     ''' <summary>
     ''' Each group header print advances the numeral, so the third group shows "III.".
     ''' </summary>
