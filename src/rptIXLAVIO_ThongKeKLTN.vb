@@ -33,8 +33,12 @@ Public Class rptIXLAVIO_ThongKeKLTN
         TK2.DataBindings.Add("Text", DataSource, "TK2")
     End Sub
 
+    Private Sub rptIXLAVIO_ThongKeKLTN_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        count = 0
+    End Sub
+
     ''' <summary>
-    ''' Replaces STT's text with a running number kept per report instance.
+    ''' Replaces STT's text with a running number that starts over with each document build.
     ''' </summary>
     Private Sub STT_BeforePrint_1(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles STT.BeforePrint
         count += 1
