@@ -51,6 +51,10 @@ Public Class rptIXLAVIO_ThongKeKetQuaTN
 
     End Sub
 
+    Private Sub rptIXLAVIO_ThongKeKetQuaTN_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        xcount = 0
+    End Sub
+
     ''' <summary>
     ''' The sums are cleared here and filled by the detail cells' BeforePrint handlers. The footer
     ''' reads them, so each group's totals cover only that group's rows.
@@ -63,7 +67,7 @@ Public Class rptIXLAVIO_ThongKeKetQuaTN
         sum_kha = 0
         sum_so_sv_cuoi_khoa = 0
         sum_so_sv_TN = 0
-        ' xcount is never reset, so groups are numbered I., II., III. across the whole report.
+        ' xcount is not reset per group, so groups are numbered I., II., III. across the whole report.
         xcount += 1
         count.Text = ReportModel.ToRoman(xcount) & "."
 
