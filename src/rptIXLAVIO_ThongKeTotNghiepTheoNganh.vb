@@ -78,6 +78,10 @@ Public Class rptIXLAVIO_ThongKeTotNghiepTheoNganh
     End Sub
 
 
+    Private Sub rptIXLAVIO_ThongKeTotNghiepTheoNganh_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        count = 0
+    End Sub
+
     Private Sub GroupHeader1_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
         count += 1
         STT.Text = ReportModel.ToRoman(count) + "."
