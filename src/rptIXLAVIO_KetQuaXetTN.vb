@@ -55,6 +55,10 @@ Public Class rptIXLAVIO_KetQuaXetTN
         Ty_le.DataBindings.Add("Text", DataSource, "TyLe")
     End Sub
 
+    Private Sub rptIXLAVIO_KetQuaXetTN_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        count1 = 0
+    End Sub
+
     Private Sub GroupHeader2_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles GroupHeader2.BeforePrint
         count1 += 1
         Me.STT1.Text = ReportModel.ToRoman(count1) + "."
