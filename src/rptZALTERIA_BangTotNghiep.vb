@@ -10,12 +10,12 @@ Public Class rptZALTERIA_BangTotNghiep
 
         Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_ngay_ki()
         Tieu_de_nguoi_ki4.Text = ReportModel.Tieu_de_nguoi_ki4
-        Tieu_de_ngay_ki_en.Text = ChuyenSangKhongDau(ReportModel.Tieu_de_noi_ki) & ", " & Now.Date.ToString("MMMM d, yyyy")
+        Tieu_de_ngay_ki_en.Text = ChuyenSangKhongDau(ReportModel.Tieu_de_noi_ki) & ", " & Now.Date.ToString("MMMM d, yyyy", System.Globalization.CultureInfo.InvariantCulture)
         If dtBaoCao.Rows.Count > 0 AndAlso IsDate(dtBaoCao.Rows(0).Item("Ngay_in")) Then
             ' The Vietnamese and English signing dates are replaced by Ngay_in from the first dtBaoCao row when
             ' that is a date.
             Tieu_de_ngay_ki.Text = ReportModel.Tieu_de_noi_ki & ", ngày " & CDate(dtBaoCao.Rows(0).Item("Ngay_in")).ToString("dd") & " tháng " & CDate(dtBaoCao.Rows(0).Item("Ngay_in")).ToString("MM") & " năm " & CDate(dtBaoCao.Rows(0).Item("Ngay_in")).ToString("yyyy")
-            Tieu_de_ngay_ki_en.Text = ChuyenSangKhongDau(ReportModel.Tieu_de_noi_ki) & ", " & CDate(dtBaoCao.Rows(0).Item("Ngay_in")).ToString("MMMM d, yyyy")
+            Tieu_de_ngay_ki_en.Text = ChuyenSangKhongDau(ReportModel.Tieu_de_noi_ki) & ", " & CDate(dtBaoCao.Rows(0).Item("Ngay_in")).ToString("MMMM d, yyyy", System.Globalization.CultureInfo.InvariantCulture)
         End If
     End Sub
 
