@@ -1,7 +1,7 @@
 Namespace TorvoLor
 Public Class rptBELTAREX_DanhSachSinhVienXetTotNghiep_Page
     ''' <summary>
-    ''' These counters start at zero for each instance, and only Detail_BeforePrint adds to them.
+    ''' These counters start again at zero each time the document is built, and only Detail_BeforePrint adds to them.
     ''' </summary>
     Dim mXuat_sac, mGioi, mKha, mTrung_binh, mTong_sv, mTong_sv_dat, mThieuGDTC, mThieuGDQP, mThieuTinHoc, mThieuNN1, mThieuNN2, mThieu_tin_chi As Integer
     Public Sub New(dt As DataTable)
@@ -68,7 +68,7 @@ Public Class rptBELTAREX_DanhSachSinhVienXetTotNghiep_Page
     ''' adds to no rank.
     ''' </summary>
     Private Sub Detail_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint
-        Dim v As Integer = Report.GetCurrentColumnValue("ID_xep_loai")
+        Dim v As Integer = If(IsDBNull(Report.GetCurrentColumnValue("ID_xep_loai")), 0, Report.GetCurrentColumnValue("ID_xep_loai"))
         Select Case v
             Case 1
                 mXuat_sac += 1
@@ -98,7 +98,7 @@ Public Class rptBELTAREX_DanhSachSinhVienXetTotNghiep_Page
         End If
     End Sub
 
-    Private Sub GroupHeader1_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub rptBELTAREX_DanhSachSinhVienXetTotNghiep_Page_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
         mXuat_sac = 0
         mGioi = 0
         mKha = 0
@@ -110,6 +110,7 @@ Public Class rptBELTAREX_DanhSachSinhVienXetTotNghiep_Page
         mThieuTinHoc = 0
         mThieuNN1 = 0
         mThieuNN2 = 0
+        mThieu_tin_chi = 0
     End Sub
 
     Private Sub TLXuat_sac_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles TLXuat_sac.BeforePrint
