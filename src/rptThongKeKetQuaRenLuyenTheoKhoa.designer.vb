@@ -153,7 +153,7 @@ Partial Class rptThongKeKetQuaRenLuyenTheoKhoa
         Me.XrTableCell35.Dpi = 100.0!
         Me.XrTableCell35.Name = "XrTableCell35"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell35.Summary = XrSummary1
         Me.XrTableCell35.Text = "XrTableCell10"
         Me.XrTableCell35.Weight = 0.39814808161970558R
@@ -571,7 +571,7 @@ Partial Class rptThongKeKetQuaRenLuyenTheoKhoa
         '
         Me.zTong_sv.Dpi = 100.0!
         Me.zTong_sv.Name = "zTong_sv"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zTong_sv.Summary = XrSummary2
         Me.zTong_sv.Text = "SV"
         Me.zTong_sv.Weight = 1.0015773980559508R
@@ -580,7 +580,7 @@ Partial Class rptThongKeKetQuaRenLuyenTheoKhoa
         '
         Me.ZXuat_sac.Dpi = 100.0!
         Me.ZXuat_sac.Name = "ZXuat_sac"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ZXuat_sac.Summary = XrSummary3
         Me.ZXuat_sac.Text = "SV"
         Me.ZXuat_sac.Weight = 0.4984226019440492R
@@ -596,7 +596,7 @@ Partial Class rptThongKeKetQuaRenLuyenTheoKhoa
         '
         Me.zTot.Dpi = 100.0!
         Me.zTot.Name = "zTot"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zTot.Summary = XrSummary4
         Me.zTot.Text = "zTot"
         Me.zTot.Weight = 0.5R
@@ -612,7 +612,7 @@ Partial Class rptThongKeKetQuaRenLuyenTheoKhoa
         '
         Me.zKha.Dpi = 100.0!
         Me.zKha.Name = "zKha"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zKha.Summary = XrSummary5
         Me.zKha.Text = "SV"
         Me.zKha.Weight = 0.5R
@@ -628,7 +628,7 @@ Partial Class rptThongKeKetQuaRenLuyenTheoKhoa
         '
         Me.zTrung_binh.Dpi = 100.0!
         Me.zTrung_binh.Name = "zTrung_binh"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zTrung_binh.Summary = XrSummary6
         Me.zTrung_binh.Text = "SV"
         Me.zTrung_binh.Weight = 0.5R
@@ -644,7 +644,7 @@ Partial Class rptThongKeKetQuaRenLuyenTheoKhoa
         '
         Me.zYeu.Dpi = 100.0!
         Me.zYeu.Name = "zYeu"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zYeu.Summary = XrSummary7
         Me.zYeu.Text = "SV"
         Me.zYeu.Weight = 0.5R
@@ -660,7 +660,7 @@ Partial Class rptThongKeKetQuaRenLuyenTheoKhoa
         '
         Me.zKem.Dpi = 100.0!
         Me.zKem.Name = "zKem"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.zKem.Summary = XrSummary8
         Me.zKem.Text = "SV"
         Me.zKem.Weight = 0.5R
