@@ -105,7 +105,7 @@ Partial Class rptLANNERIA_ThongKeSinhVienChuaTotNghiep
         Me.XrTableCell7.Dpi = 100.0!
         Me.XrTableCell7.Name = "XrTableCell7"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell7.Summary = XrSummary1
         Me.XrTableCell7.Text = "TT"
         Me.XrTableCell7.Weight = 0.33099874189732972R
