@@ -122,7 +122,7 @@ Partial Class rptIXLAVIO_BangThongKeDeTaiKhoaLuan
         Me.XrTableCell21.Dpi = 100.0!
         Me.XrTableCell21.Name = "XrTableCell21"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell21.Summary = XrSummary1
         Me.XrTableCell21.Weight = 0.1224962844647921R
         '
