@@ -187,7 +187,7 @@ Partial Class rptThongKeTinhHinhViecLam
         Me.XrTableCell7.Dpi = 100.0!
         Me.XrTableCell7.Name = "XrTableCell7"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell7.Summary = XrSummary1
         Me.XrTableCell7.Text = "STT"
         Me.XrTableCell7.Weight = 0.32726446084172756R
