@@ -157,7 +157,7 @@ Partial Class rptBangDiemCaNhan_ThacSy
         Me.XrTableCell24.Dpi = 100.0!
         Me.XrTableCell24.Name = "XrTableCell24"
         XrSummary4.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell24.Summary = XrSummary4
         Me.XrTableCell24.Weight = 0.27635618715861104R
         '
