@@ -263,7 +263,7 @@ Partial Class rptNORDANOR_DanhSachCanhBao
         Me.XrTableCell11.Dpi = 100.0!
         Me.XrTableCell11.Name = "XrTableCell11"
         XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
-        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell11.Summary = XrSummary1
         Me.XrTableCell11.Text = "TT"
         Me.XrTableCell11.Weight = 0.28291551316668084R
