@@ -109,7 +109,7 @@ Partial Class rptOBSADEX_BangDiemTongHopToanKhoa
         Me.XrTableCell15.Dpi = 100.0!
         Me.XrTableCell15.Name = "XrTableCell15"
         XrSummary1.Func = CType(19, DevExpress.XtraReports.UI.SummaryFunc)
-        XrSummary1.Running = CType(2, DevExpress.XtraReports.UI.SummaryRunning)
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrTableCell15.Summary = XrSummary1
         Me.XrTableCell15.Text = "STT"
         Me.XrTableCell15.Weight = 0.32002966562572255R
