@@ -81,15 +81,15 @@ Public Class rptIXLAVIO_BangDiemTotNghiep
     End Sub
 
     Private Sub XrSubreport2_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles XrSubreport2.BeforePrint
-        Dim quychechung = Me.Report.GetCurrentColumnValue("ThongTu_QuyChe").ToString
+        Dim quychechung = Convert.ToString(Me.Report.GetCurrentColumnValue("ThongTu_QuyChe"))
         Dim rpt As New TorvoLor.rptIXLAVIO_PhuLucVanBangCuNhan_Sub_ChungChi(mdtChungChi, False)
         XrSubreport2.ReportSource = rpt
     End Sub
 
 
     Private Sub ReportHeader_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles ReportHeader.BeforePrint
-        Dim ten_nganh = Me.Report.GetCurrentColumnValue("Ten_nganh").ToString
-        Dim chuyennganh = Me.Report.GetCurrentColumnValue("Chuyen_nganh").ToString
+        Dim ten_nganh = Convert.ToString(Me.Report.GetCurrentColumnValue("Ten_nganh"))
+        Dim chuyennganh = Convert.ToString(Me.Report.GetCurrentColumnValue("Chuyen_nganh"))
         ' When the specialisation equals the major name, its caption, colon and value are hidden.
         If ten_nganh = chuyennganh Then
             lblChuyen_nganh.Visible = False
@@ -103,7 +103,7 @@ Public Class rptIXLAVIO_BangDiemTotNghiep
     End Sub
 
     Private Sub XrLabel24_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles XrLabel24.BeforePrint
-        Dim quychechung = Me.Report.GetCurrentColumnValue("ThongTu_QuyChe").ToString
+        Dim quychechung = Convert.ToString(Me.Report.GetCurrentColumnValue("ThongTu_QuyChe"))
         If quychechung = "08" Then
             XrLabel24.Text = "ĐIỂM TRUNG BÌNH TÍCH LŨY TOÀN KHOÁ:"
         End If
@@ -119,9 +119,9 @@ Public Class rptIXLAVIO_BangDiemTotNghiep
     End Sub
 
     Private Sub Nien_khoa_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Nien_khoa.BeforePrint
-        ' Needs at least 9 characters or Substring throws; characters 0-3 and 5-8 are kept, so
-        ' "2016-2022" becomes "2016 - 2022".
-        Nien_khoa.Text = Nien_khoa.Text.Substring(0, 4) + " - " + Nien_khoa.Text.Substring(5, 4)
+        ' Non-empty text needs at least 9 characters or Substring throws; characters 0-3 and 5-8
+        ' are kept, so "2016-2022" becomes "2016 - 2022". An empty value (no row) stays empty.
+        If Nien_khoa.Text <> "" Then Nien_khoa.Text = Nien_khoa.Text.Substring(0, 4) + " - " + Nien_khoa.Text.Substring(5, 4)
     End Sub
 
     Private Sub Noi_sinh_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Noi_sinh.BeforePrint
