@@ -80,13 +80,13 @@ Public Class rptIXLAVIO_BangDiemTotNghiep_PCQ
         XrSubreport1.ReportSource = rpt
     End Sub
     Private Sub XrSubreport2_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles XrSubreport2.BeforePrint
-        Dim vThongTu_QuyChe As String = GetCurrentColumnValue("ThongTu_QuyChe").ToString
+        Dim vThongTu_QuyChe As String = Convert.ToString(GetCurrentColumnValue("ThongTu_QuyChe"))
         Dim rpt As New rptIXLAVIO_PhuLucVanBangCuNhan_Sub_ChungChi(mdtChungChi, False)
         XrSubreport2.ReportSource = rpt
     End Sub
     Private Sub ReportHeader_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles ReportHeader.BeforePrint
-        Dim Ten_nganh As String = GetCurrentColumnValue("Ten_nganh").ToString
-        Dim Chuyen_nganh As String = GetCurrentColumnValue("Chuyen_nganh").ToString
+        Dim Ten_nganh As String = Convert.ToString(GetCurrentColumnValue("Ten_nganh"))
+        Dim Chuyen_nganh As String = Convert.ToString(GetCurrentColumnValue("Chuyen_nganh"))
         ' The specialisation row is hidden when it repeats the major's name.
         If Ten_nganh = Chuyen_nganh Then
             lblChuyen_nganh.Visible = False
@@ -99,7 +99,7 @@ Public Class rptIXLAVIO_BangDiemTotNghiep_PCQ
         End If
     End Sub
     Private Sub XrLabel24_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles XrLabel24.BeforePrint
-        Dim vThongTu_QuyChe As String = GetCurrentColumnValue("ThongTu_QuyChe").ToString
+        Dim vThongTu_QuyChe As String = Convert.ToString(GetCurrentColumnValue("ThongTu_QuyChe"))
         If vThongTu_QuyChe = "08" Then
             XrLabel24.Text = "ĐIỂM TRUNG BÌNH TÍCH LŨY TOÀN KHOÁ:"
         End If
@@ -116,8 +116,8 @@ Public Class rptIXLAVIO_BangDiemTotNghiep_PCQ
 
     Private Sub Nien_khoa_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Nien_khoa.BeforePrint
         ' This expects at least nine characters, such as "2016-2022", which becomes "2016 - 2022".
-        ' A shorter value throws.
-        Nien_khoa.Text = Nien_khoa.Text.Substring(0, 4) & " - " & Nien_khoa.Text.Substring(5, 4)
+        ' An empty value (no row) stays empty; a shorter one throws.
+        If Nien_khoa.Text <> "" Then Nien_khoa.Text = Nien_khoa.Text.Substring(0, 4) & " - " & Nien_khoa.Text.Substring(5, 4)
 
     End Sub
 
