@@ -80,8 +80,8 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan
     End Sub
 
     Private Sub Tieu_de_chuyen_nganh_BeforePrint(sender As Object, e As PrintEventArgs) Handles Tieu_de_chuyen_nganh.BeforePrint
-        Dim sTen_nganh As String = Me.Report.GetCurrentColumnValue("Ten_nganh").ToString
-        Dim Chuyen_nganh As String = Me.Report.GetCurrentColumnValue("Chuyen_nganh").ToString
+        Dim sTen_nganh As String = Convert.ToString(Me.Report.GetCurrentColumnValue("Ten_nganh"))
+        Dim Chuyen_nganh As String = Convert.ToString(Me.Report.GetCurrentColumnValue("Chuyen_nganh"))
 
         If sTen_nganh = Chuyen_nganh Then
             Me.Tieu_de_chuyen_nganh.Text = "NGÀNH " & sTen_nganh.ToUpper
@@ -91,8 +91,10 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan
     End Sub
 
     Private Sub Thoi_gian_dao_tao_BeforePrint(sender As Object, e As PrintEventArgs) Handles Thoi_gian_dao_tao.BeforePrint
-        ' The bound text must convert to a number. Whole years are padded to two digits (4 prints
-        ' "04 năm"), while fractional values print as bound (4.5 prints "4.5 năm").
+        ' An empty value (no row) stays empty; any other must convert to a number. Whole years are
+        ' padded to two digits (4 prints "04 năm"), while fractional values print as bound (4.5
+        ' prints "4.5 năm").
+        If Thoi_gian_dao_tao.Text = "" Then Exit Sub
         If CDbl(Thoi_gian_dao_tao.Text) = Math.Floor(CDbl(Thoi_gian_dao_tao.Text)) Then
             Thoi_gian_dao_tao.Text = CInt(Thoi_gian_dao_tao.Text).ToString("D2") & " năm"
         Else
@@ -116,7 +118,7 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan
     End Sub
 
     Private Sub XrSubreport2_BeforePrint(sender As Object, e As PrintEventArgs) Handles XrSubreport2.BeforePrint
-        Dim ThongTu_QuyChe As String = Me.Report.GetCurrentColumnValue("ThongTu_QuyChe").ToString
+        Dim ThongTu_QuyChe As String = Convert.ToString(Me.Report.GetCurrentColumnValue("ThongTu_QuyChe"))
         Dim rpt As New rptIXLAVIO_PhuLucVanBangCuNhan_Sub_ChungChi(mdtChungChi, False)
         XrSubreport2.ReportSource = rpt
     End Sub
@@ -127,8 +129,8 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan
     ''' the shorter title.
     ''' </summary>
     Private Sub ReportHeader_BeforePrint(sender As Object, e As PrintEventArgs) Handles ReportHeader.BeforePrint
-        Dim sTen_nganh As String = Me.Report.GetCurrentColumnValue("Ten_nganh").ToString
-        Dim Chuyen_nganh As String = Me.Report.GetCurrentColumnValue("Chuyen_nganh").ToString
+        Dim sTen_nganh As String = Convert.ToString(Me.Report.GetCurrentColumnValue("Ten_nganh"))
+        Dim Chuyen_nganh As String = Convert.ToString(Me.Report.GetCurrentColumnValue("Chuyen_nganh"))
         If sTen_nganh = Chuyen_nganh Then
             lblChuyen_nganh.Visible = False
             lblChuyen_nganh2.Visible = False
@@ -141,7 +143,7 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan
     End Sub
 
     Private Sub XrLabel24_BeforePrint(sender As Object, e As PrintEventArgs) Handles XrLabel24.BeforePrint
-        Dim ThongTu_QuyChe As String = Me.Report.GetCurrentColumnValue("ThongTu_QuyChe").ToString
+        Dim ThongTu_QuyChe As String = Convert.ToString(Me.Report.GetCurrentColumnValue("ThongTu_QuyChe"))
         ' Under regulation "08" only the wording of this label changes.
         If ThongTu_QuyChe = "08" Then
             Me.XrLabel24.Text = "ĐIỂM TRUNG BÌNH TÍCH LŨY TOÀN KHOÁ:"
@@ -160,8 +162,8 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan
 
     Private Sub Nien_khoa_BeforePrint(sender As Object, e As PrintEventArgs) Handles Nien_khoa.BeforePrint
         ' Nien_khoa must be at least 9 characters, with years at positions 0-3 and 5-8;
-        ' "2016-2022" becomes "2016 - 2022", and shorter text makes Substring throw.
-        Me.Nien_khoa.Text = Me.Nien_khoa.Text.Substring(0, 4) & " - " & Me.Nien_khoa.Text.Substring(5, 4)
+        ' "2016-2022" becomes "2016 - 2022"; an empty value (no row) stays empty, shorter text throws.
+        If Me.Nien_khoa.Text <> "" Then Me.Nien_khoa.Text = Me.Nien_khoa.Text.Substring(0, 4) & " - " & Me.Nien_khoa.Text.Substring(5, 4)
     End Sub
 
     Private Sub ReportFooter_BeforePrint(sender As Object, e As PrintEventArgs) Handles ReportFooter.BeforePrint
