@@ -64,11 +64,11 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_ENG
     End Sub
 
     Private Sub Tieu_de_chuyen_nganh_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Tieu_de_chuyen_nganh.BeforePrint
-        Dim NganhDaoTao As String = Me.Report.GetCurrentColumnValue("Ten_nganh").ToString()
-        Dim ChuyenNganh As String = Me.Report.GetCurrentColumnValue("Chuyen_nganh").ToString
+        Dim NganhDaoTao As String = Convert.ToString(Me.Report.GetCurrentColumnValue("Ten_nganh"))
+        Dim ChuyenNganh As String = Convert.ToString(Me.Report.GetCurrentColumnValue("Chuyen_nganh"))
 
         If NganhDaoTao = ChuyenNganh Then
-            Tieu_de_chuyen_nganh.Text = ("MAJOR IN " & Report.GetCurrentColumnValue("Ten_nganh_en").ToString().ToUpper())
+            Tieu_de_chuyen_nganh.Text = ("MAJOR IN " & Convert.ToString(Report.GetCurrentColumnValue("Ten_nganh_en")).ToUpper())
         Else
             Tieu_de_chuyen_nganh.Text = ("MAJOR IN " & Report.GetCurrentColumnValue("Ten_nganh_en").ToString().ToUpper()) + ", SPECIALIZED IN " + Report.GetCurrentColumnValue("Chuyen_nganh_en").ToString().ToUpper()
         End If
@@ -76,7 +76,8 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_ENG
 
     Private Sub Thoi_gian_dao_tao_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Thoi_gian_dao_tao.BeforePrint
         ' Whole numbers are zero-padded, so "4" prints "04 years", while "4.5" prints "4.5 years".
-        ' Text that isn't numeric throws here.
+        ' An empty value (no row) stays empty; other text that isn't numeric throws here.
+        If Thoi_gian_dao_tao.Text = "" Then Exit Sub
         If Thoi_gian_dao_tao.Text = Math.Floor(CDbl(Thoi_gian_dao_tao.Text)) Then
             Thoi_gian_dao_tao.Text = CInt(Thoi_gian_dao_tao.Text).ToString("D2") + " years"
         Else
@@ -97,7 +98,7 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_ENG
         XrSubreport1.ReportSource = rpt
     End Sub
     Private Sub XrSubreport2_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles XrSubreport2.BeforePrint
-        Dim ThongTu_QuyChe As String = Me.Report.GetCurrentColumnValue("ThongTu_QuyChe").ToString()
+        Dim ThongTu_QuyChe As String = Convert.ToString(Me.Report.GetCurrentColumnValue("ThongTu_QuyChe"))
         Dim rpt As New rptIXLAVIO_PhuLucVanBangCuNhan_Sub_ChungChi(mdtChungChi, True)
         XrSubreport2.ReportSource = rpt
     End Sub
@@ -133,8 +134,8 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_ENG
 
     Private Sub Nien_khoa_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Nien_khoa.BeforePrint
         ' Expects at least nine characters with the two years at positions 0 and 5, e.g.
-        ' "2016-2022" becomes "2016 - 2022". Shorter text throws.
-        Nien_khoa.Text = Nien_khoa.Text.Substring(0, 4) & " - " & Nien_khoa.Text.Substring(5, 4)
+        ' "2016-2022" becomes "2016 - 2022". An empty value (no row) stays empty; shorter text throws.
+        If Nien_khoa.Text <> "" Then Nien_khoa.Text = Nien_khoa.Text.Substring(0, 4) & " - " & Nien_khoa.Text.Substring(5, 4)
     End Sub
 
     Private Sub ReportFooter_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles ReportFooter.BeforePrint
