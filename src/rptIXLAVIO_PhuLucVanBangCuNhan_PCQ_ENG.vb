@@ -66,10 +66,10 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_PCQ_ENG
 
     End Sub
     Private Sub Tieu_de_chuyen_nganh_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Tieu_de_chuyen_nganh.BeforePrint
-        Dim tenNganh As String = Me.Report.GetCurrentColumnValue("Ten_nganh").ToString()
-        Dim chuyenNganh As String = Me.Report.GetCurrentColumnValue("Chuyen_nganh").ToString()
+        Dim tenNganh As String = Convert.ToString(Me.Report.GetCurrentColumnValue("Ten_nganh"))
+        Dim chuyenNganh As String = Convert.ToString(Me.Report.GetCurrentColumnValue("Chuyen_nganh"))
         If tenNganh = chuyenNganh Then
-            Tieu_de_chuyen_nganh.Text = "MAJOR IN " + Me.Report.GetCurrentColumnValue("Ten_nganh_en").ToString().ToUpper()
+            Tieu_de_chuyen_nganh.Text = "MAJOR IN " + Convert.ToString(Me.Report.GetCurrentColumnValue("Ten_nganh_en")).ToUpper()
         Else
             Tieu_de_chuyen_nganh.Text = "MAJOR IN " + Me.Report.GetCurrentColumnValue("Ten_nganh_en").ToString().ToUpper() + ", SPECIALIZED IN " + Me.Report.GetCurrentColumnValue("Chuyen_nganh_en").ToString().ToUpper()
         End If
@@ -77,7 +77,9 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_PCQ_ENG
 
     Private Sub Thoi_gian_dao_tao_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Thoi_gian_dao_tao.BeforePrint
         ' A whole number is padded to two digits, so "6" prints as "06 years". A fractional value
-        ' such as "5.5" is kept as it is. Non-numeric text makes CDbl throw.
+        ' such as "5.5" is kept as it is. An empty value (no row) stays empty; other non-numeric
+        ' text makes CDbl throw.
+        If Thoi_gian_dao_tao.Text = "" Then Exit Sub
         If CDbl(Thoi_gian_dao_tao.Text) = Math.Floor(CDbl(Thoi_gian_dao_tao.Text)) Then
             Thoi_gian_dao_tao.Text = CInt(Thoi_gian_dao_tao.Text).ToString("D2") + " years"
         Else
@@ -99,7 +101,7 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_PCQ_ENG
     End Sub
 
     Private Sub XrSubreport2_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles XrSubreport2.BeforePrint
-        Dim ThongTu_QuyChe As String = Me.Report.GetCurrentColumnValue("ThongTu_QuyChe").ToString()
+        Dim ThongTu_QuyChe As String = Convert.ToString(Me.Report.GetCurrentColumnValue("ThongTu_QuyChe"))
 
         Dim ReportMon As New rptIXLAVIO_PhuLucVanBangCuNhan_Sub_ChungChi(mdtChungChi, True)
         XrSubreport2.ReportSource = ReportMon
@@ -136,8 +138,8 @@ Public Class rptIXLAVIO_PhuLucVanBangCuNhan_PCQ_ENG
 
     Private Sub Nien_khoa_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Nien_khoa.BeforePrint
         ' Nien_khoa must have at least nine characters. Characters 0-3 and 5-8 are joined, so
-        ' "2016-2022" becomes "2016 - 2022". Shorter text throws.
-        Nien_khoa.Text = Nien_khoa.Text.Substring(0, 4) & " - " & Nien_khoa.Text.Substring(5, 4)
+        ' "2016-2022" becomes "2016 - 2022". An empty value (no row) stays empty; shorter text throws.
+        If Nien_khoa.Text <> "" Then Nien_khoa.Text = Nien_khoa.Text.Substring(0, 4) & " - " & Nien_khoa.Text.Substring(5, 4)
     End Sub
 
     Private Sub ReportFooter_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles ReportFooter.BeforePrint
