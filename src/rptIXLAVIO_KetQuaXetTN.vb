@@ -135,16 +135,15 @@ Public Class rptIXLAVIO_KetQuaXetTN
         Xs_group.Text = sum_xs.ToString
         TB_group.Text = sum_tb.ToString
         So_luong_sv_k_du_dk_group.Text = sum_so_sv_k_du_dk.ToString
-        ' The division is floating point, so when the group has no graduates the text shows NaN or
-        ' Infinity rather than throwing.
-        Ty_le_xs_group.Text = Math.Round((sum_xs * 100) / sum_so_sv_TN, 2).ToString
-        Ty_le_gioi_group.Text = Math.Round((sum_gioi * 100) / sum_so_sv_TN, 2).ToString
-        Ty_le_tb_group.Text = Math.Round((sum_tb * 100) / sum_so_sv_TN, 2).ToString
+        ' The division is floating point; a group with no graduates shows 0 for each grade share.
+        Ty_le_xs_group.Text = If(sum_so_sv_TN = 0, 0, Math.Round((sum_xs * 100) / sum_so_sv_TN, 2)).ToString
+        Ty_le_gioi_group.Text = If(sum_so_sv_TN = 0, 0, Math.Round((sum_gioi * 100) / sum_so_sv_TN, 2)).ToString
+        Ty_le_tb_group.Text = If(sum_so_sv_TN = 0, 0, Math.Round((sum_tb * 100) / sum_so_sv_TN, 2)).ToString
         ' The four grade percentages are taken over graduates, not final-year students, and Khá is
-        ' whatever is left of 100 after the other three are rounded, so the four always add to
-        ' exactly 100. For example, 1 XS, 2 Giỏi and 3 TB out of 7 graduates give 14.29, 28.57 and
+        ' whatever is left of 100 after the other three are rounded, so with graduates the four add
+        ' to exactly 100. For example, 1 XS, 2 Giỏi and 3 TB out of 7 graduates give 14.29, 28.57 and
         ' 42.86, which leaves 14.28 for Khá.
-        Ty_le_kha_group.Text = (100 - Math.Round((sum_xs * 100) / sum_so_sv_TN, 2) - Math.Round((sum_gioi * 100) / sum_so_sv_TN, 2) - Math.Round((sum_tb * 100) / sum_so_sv_TN, 2)).ToString
+        Ty_le_kha_group.Text = If(sum_so_sv_TN = 0, 0, 100 - Math.Round((sum_xs * 100) / sum_so_sv_TN, 2) - Math.Round((sum_gioi * 100) / sum_so_sv_TN, 2) - Math.Round((sum_tb * 100) / sum_so_sv_TN, 2)).ToString
         Ty_le_group.Text = Math.Round((sum_so_sv_k_du_dk * 100) / sum_so_sv_cuoi_khoa, 2).ToString
     End Sub
 End Class
