@@ -131,13 +131,13 @@ Public Class rptIXLAVIO_ThongKeKetQuaTN
         Tong_group.Text = sum_so_sv_TN.ToString
         ' Integer "/" yields a Double here, so there is no truncation: 7 * 100 / 30 rounds to
         ' 23.33.
-        TyleXS_gr.Text = Math.Round((sum_xs * 100) / sum_so_sv_TN, 2).ToString
-        TyLeGioi_gr.Text = Math.Round((sum_gioi * 100) / sum_so_sv_TN, 2).ToString
-        TyLeTB_gr.Text = Math.Round((sum_tb * 100) / sum_so_sv_TN, 2).ToString
-        ' The "Khá" share is 100 minus the other three rounded shares, so the four always add to
-        ' exactly 100. Example: 1 excellent, 1 very good and 0 average out of 3 graduates give
-        ' 33.33, 33.33 and 0, so Khá shows 33.34.
-        TyLeKha_gr.Text = (100 - Math.Round((sum_xs * 100) / sum_so_sv_TN, 2) - Math.Round((sum_gioi * 100) / sum_so_sv_TN, 2) - Math.Round((sum_tb * 100) / sum_so_sv_TN, 2)).ToString
+        TyleXS_gr.Text = If(sum_so_sv_TN = 0, 0, Math.Round((sum_xs * 100) / sum_so_sv_TN, 2)).ToString
+        TyLeGioi_gr.Text = If(sum_so_sv_TN = 0, 0, Math.Round((sum_gioi * 100) / sum_so_sv_TN, 2)).ToString
+        TyLeTB_gr.Text = If(sum_so_sv_TN = 0, 0, Math.Round((sum_tb * 100) / sum_so_sv_TN, 2)).ToString
+        ' The "Khá" share is 100 minus the other three rounded shares, so with graduates the four add
+        ' to exactly 100; with none, all four show 0. Example: 1 excellent, 1 very good and 0 average
+        ' out of 3 graduates give 33.33, 33.33 and 0, so Khá shows 33.34.
+        TyLeKha_gr.Text = If(sum_so_sv_TN = 0, 0, 100 - Math.Round((sum_xs * 100) / sum_so_sv_TN, 2) - Math.Round((sum_gioi * 100) / sum_so_sv_TN, 2) - Math.Round((sum_tb * 100) / sum_so_sv_TN, 2)).ToString
     End Sub
 
     Private Sub TiLe_gr_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles TiLe_gr.BeforePrint
