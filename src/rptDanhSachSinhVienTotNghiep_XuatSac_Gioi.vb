@@ -49,6 +49,9 @@ Public Class rptDanhSachSinhVienTotNghiep_XuatSac_Gioi
     End Sub
     Dim STT_Khoa As Integer = 0
     Dim STT_Lop As Integer = 0
+    Private Sub rptDanhSachSinhVienTotNghiep_XuatSac_Gioi_BeforePrint(sender As Object, e As PrintEventArgs) Handles Me.BeforePrint
+        STT_Khoa = 0
+    End Sub
     Private Sub XrTableCell21_BeforePrint(sender As Object, e As PrintEventArgs) Handles XrTableCell21.BeforePrint
         ' Expects the numeric text set in XrTable4_BeforePrint; CInt fails on non-numeric text.
         ' Example: 3 becomes the Roman form plus ". ".

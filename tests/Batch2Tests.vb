@@ -161,6 +161,10 @@ Public Class Batch2Tests
         Assert.Equal({"1.  | Lớp L1 KTPM (2019-2023)", "2.  | Lớp L2 HTTT (2019-2023)", "1.  | Lớp L3 KT (2019-2023)"}, classes)
         Assert.Contains("II.  | Khoa B", lines)
         Assert.True(Has(lines, "Ẩn đinh danh sách trên có 3 sinh viên."))
+        ' Printing the same report again, as preview then print does, numbers the faculties from I again.
+        Dim report As New rptDanhSachSinhVienTotNghiep_XuatSac_Gioi(dt, "DANH SÁCH")
+        Print(report)
+        Assert.Contains("II.  | Khoa B", Print(report))
     End Sub
 
     <Fact>
