@@ -24,6 +24,10 @@ Public Class rptDanhSachSinhVienVayVonNganHang
         Tinh_trang_vay.Text = "Có"
     End Sub
 
+    Private Sub rptDanhSachSinhVienVayVonNganHang_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        numOrder = 0
+    End Sub
+
     ''' <summary>
     ''' numOrder counts up from 0 across the report, so the first detail row prints 1.
     ''' </summary>

@@ -169,11 +169,14 @@ Public Class Batch2Tests
 
     <Fact>
     Public Sub VayVonNganHang_NumbersRowsAndMarksEachLoan()
-        Dim lines = Bound(New rptDanhSachSinhVienVayVonNganHang(), Table({"Ho_ten", "Ngay_vay", "Ma_sv", "CMND", "So_tien", "Ten_ngan_hang", "Dia_chi_tt", "Thoi_han_vay"},
+        Dim report As New rptDanhSachSinhVienVayVonNganHang()
+        Dim lines = Bound(report, Table({"Ho_ten", "Ngay_vay", "Ma_sv", "CMND", "So_tien", "Ten_ngan_hang", "Dia_chi_tt", "Thoi_han_vay"},
                                                                          {"An", #1/2/2022#, "SV1", "0123", 5000000, "VBSP", "HN", "48"},
                                                                          {"Bình", Nothing, "SV2", "0456", 3000000, "VBSP", "HP", "24"}))
         Assert.Contains("1 | SV1 | An | 0123 | 5000000 | VBSP | 02/01/2022 | HN | 48 | Có", lines)
         Assert.Contains("2 | SV2 | Bình | 0456 | 3000000 | VBSP |  | HP | 24 | Có", lines)
+        ' Printed again, as after a preview, the rows are numbered from 1 again.
+        Assert.Contains("2 | SV2 | Bình | 0456 | 3000000 | VBSP |  | HP | 24 | Có", Print(report))
     End Sub
 
     <Fact>
