@@ -32,6 +32,10 @@ Public Class rptBangTongHopThongKe_XetLenLop_BuocThoiHoc
 
     End Sub
 
+    Private Sub rptBangTongHopThongKe_XetLenLop_BuocThoiHoc_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        mTong_sv_theo_khoa = 0
+    End Sub
+
     ''' <summary>
     ''' Each row repeats its cohort's total, so it is added only when the cohort changes. A cohort
     ''' of 300 students over three majors adds 300, not 900.

@@ -127,6 +127,8 @@ Public Class Batch2Tests
         Assert.True(Has(lines, "Tổng | 10 | 450 | 450"))
         Assert.Contains("1 | SV1 | An | 05/03/2001 | L1", lines)
         Assert.Contains("2 | SV2 | Bình |  | L2", lines)
+        ' Printed again, as after a preview, each cohort is added once.
+        Assert.True(Has(Print(report), "Tổng | 10 | 450 | 450"))
     End Sub
 
     <Fact>
