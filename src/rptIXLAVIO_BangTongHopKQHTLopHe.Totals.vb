@@ -56,6 +56,17 @@ Partial Public Class rptIXLAVIO_BangTongHopKQHTLopHe
         End If
     End Sub
 
+    Private Sub rptIXLAVIO_BangTongHopKQHTLopHe_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        Tong3 = 0
+        Tong3Xuat_sac = 0
+        Tong3Gioi = 0
+        Tong3Kha = 0
+        Tong3Trung_binh = 0
+        Tong3Yeu = 0
+        Tong3Kem = 0
+        sttGroup3 = 0
+    End Sub
+
     Private Sub GroupHeader1_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
         Tong1 = 0
         Tong1Xuat_sac = 0
@@ -83,8 +94,8 @@ Partial Public Class rptIXLAVIO_BangTongHopKQHTLopHe
         Tong2Trung_binh = 0
         Tong2Yeu = 0
         Tong2Kem = 0
-        ' The counter is never reset in this class, so the Roman numeral on each subtotal label
-        ' keeps counting through the whole report: the third GroupHeader3 is labelled III.
+        ' The counter is reset only when each document starts, so the Roman numeral on each subtotal
+        ' label keeps counting through the whole report: the third GroupHeader3 is labelled III.
         sttGroup3 += 1
 
     End Sub
