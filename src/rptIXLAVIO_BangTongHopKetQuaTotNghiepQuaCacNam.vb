@@ -278,6 +278,10 @@ Public Class rptIXLAVIO_BangTongHopKetQuaTotNghiepQuaCacNam
 
     End Sub
 
+    Private Sub rptIXLAVIO_BangTongHopKetQuaTotNghiepQuaCacNam_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        sttGroup = 0
+    End Sub
+
     ''' <summary>
     ''' Counts programme groups in print order, for the Roman numeral shown in Ten_he.
     ''' </summary>
