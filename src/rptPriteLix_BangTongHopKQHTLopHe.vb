@@ -92,7 +92,7 @@ Partial Public Class rptPriteLix_BangTongHopKQHTLopHe
     Private Sub So_luong_BeforePrint(sender As System.Object, e As System.Drawing.Printing.PrintEventArgs) Handles So_luong.BeforePrint
         ' Counts are summed from the printed text, so a blank or non-numeric cell adds nothing to
         ' any level. All three levels are fed here: Tong1 is cleared per major, Tong2 per
-        ' GroupHeader3 group, and Tong3 is never cleared in this class, so it becomes the grand
+        ' GroupHeader3 group, and Tong3 only when each document starts, so it becomes the grand
         ' total.
         If IsNumeric(So_luong.Text) Then
             Tong1 += CInt(So_luong.Text)
@@ -150,6 +150,18 @@ Partial Public Class rptPriteLix_BangTongHopKQHTLopHe
         End If
     End Sub
 
+    Private Sub rptPriteLix_BangTongHopKQHTLopHe_BeforePrint(sender As System.Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        Tong3 = 0
+        Tong3Xuat_sac = 0
+        Tong3Gioi = 0
+        Tong3Kha = 0
+        Tong3Trung_binh_kha = 0
+        Tong3Trung_binh = 0
+        Tong3Yeu = 0
+        Tong3Kem = 0
+        sttGroup3 = 0
+    End Sub
+
     ''' <summary>
     ''' This clears the per-major subtotals so each Chuyen_nganh_khoa_hoc footer only sums the
     ''' detail rows printed since this header.
@@ -183,8 +195,8 @@ Partial Public Class rptPriteLix_BangTongHopKQHTLopHe
         Tong2Trung_binh = 0
         Tong2Yeu = 0
         Tong2Kem = 0
-        ' This counter is never reset here, so the Roman numbering runs on across the whole report
-        ' rather than restarting inside any outer group.
+        ' This counter is not reset here, only when each document starts, so the Roman numbering
+        ' runs on across the whole report rather than restarting inside any outer group.
         sttGroup3 += 1
     End Sub
     Private Sub T1So_luong_BeforePrint(sender As System.Object, e As System.Drawing.Printing.PrintEventArgs) Handles T1So_luong.BeforePrint
@@ -281,7 +293,7 @@ Partial Public Class rptPriteLix_BangTongHopKQHTLopHe
         End If
     End Sub
     Private Sub T3TLXuat_sac_BeforePrint(sender As System.Object, e As System.Drawing.Printing.PrintEventArgs) Handles T3TLXuat_sac.BeforePrint
-        ' Same rule over the whole report, since Tong3 is never cleared.
+        ' Same rule over the whole report, since Tong3 is cleared only when each document starts.
         If Tong3 > 0 Then
             T3TLXuat_sac.Text = CStr(Math.Round((Tong3Xuat_sac * 100) / Tong3, 1)) + "%"
         Else

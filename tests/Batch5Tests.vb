@@ -132,6 +132,12 @@ Public Class Batch5Tests
         ' Major "Y đa khoa": 50 students, 5 excellent = 10%; programme: 60 students, 5 excellent.
         Assert.Contains("Y đa khoa | 50 | 5 | 10% | 10 | 20% | 20 | 40% | 10 | 20% | 5 | 10% | 0 | 0% | 0 | 0% | ", lines)
         Assert.Contains(lines, Function(l) l.StartsWith("Tổng (I) | 60 | 5 | " & Math.Round(500 / 60, 1) & "% | 11 | "))
+        ' Printing the same report again, as preview then print does, numbers from I again and counts each class once.
+        Dim report As New rptPriteLix_BangTongHopKQHTLopHe(LopHeRows(), "TIÊU ĐỀ", "2023")
+        Print(report)
+        Dim again = Print(report)
+        Assert.Contains(again, Function(l) l.StartsWith("Tổng (I) | 60 | 5 | "))
+        Assert.Contains(again, Function(l) l.StartsWith("TỔNG CỘNG | 60 | 5 | "))
     End Sub
 
     <Fact>
