@@ -6,7 +6,8 @@ Namespace TorvoLor
 ''' </summary>
 Public Class rptThacSy_BangKeChiHoiDong
     ''' <summary>
-    ''' This running number is never reset, so it carries on across field groups.
+    ''' This running number is reset only when each document starts, so it carries on across field
+    ''' groups.
     ''' </summary>
     Private STT As Integer = 0
     Private Ma_cb As String = ""
@@ -69,6 +70,11 @@ Public Class rptThacSy_BangKeChiHoiDong
         So_tien_thue.DataBindings.Add("Tag", Me.DataSource, "Ma_cb")
         'Bind So_tien_nhan
         So_tien_nhan.DataBindings.Add("Tag", Me.DataSource, "Ma_cb")
+    End Sub
+
+    Private Sub rptThacSy_BangKeChiHoiDong_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        STT = 0
+        Ma_cb = ""
     End Sub
 
     Private Sub Detail_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Detail.BeforePrint

@@ -240,6 +240,10 @@ Public Class Batch5Tests
         Assert.StartsWith(" |  |  |  |  |  |  | Chủ tịch |", lines(first + 1))
         Assert.EndsWith("| HV2", lines(first + 1))
         Assert.StartsWith("2 | Lê A | TS | Khoa Y | MST2 |", lines(first + 2))
+        ' Printing the same report again, as preview then print does, numbers the members from 1 again.
+        Dim report As New rptThacSy_BangKeChiHoiDong(dt, "BẢNG KÊ")
+        Print(report)
+        Assert.Contains(Print(report), Function(l) l.StartsWith("1 | Lê A | TS | Khoa Y | MST1 |"))
     End Sub
 
     <Fact>
