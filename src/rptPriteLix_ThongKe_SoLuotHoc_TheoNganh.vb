@@ -2,7 +2,8 @@ Namespace TorvoLor
 Public Class rptPriteLix_ThongKe_SoLuotHoc_TheoNganh
     Dim Group_Tong_sv As Integer = 0, Group_So_mon_hoc As Integer = 0, Group_So_luot_hoc As Integer = 0, Group_So_luot_thi_lai As Integer = 0, Group_Ty_le_thi_lai As Double = 0, Group_So_luot_hoc_lai As Integer = 0, Group_Ty_le_hoc_lai As Double = 0
     ''' <summary>
-    ''' These grand totals are never reset. They sum every detail row in the report.
+    ''' These grand totals are reset only when each document starts. They sum every detail row in
+    ''' the report.
     ''' </summary>
     Dim Tong_Tong_sv As Integer = 0, Tong_So_mon_hoc As Integer = 0, Tong_So_luot_hoc As Integer = 0, Tong_So_luot_thi_lai As Integer = 0, Tong_Ty_le_thi_lai As Double = 0, Tong_So_luot_hoc_lai As Integer = 0, Tong_Ty_le_hoc_lai As Double = 0
     Public Sub New(ByVal dt As DataTable, ByVal Tieu_de_HKNH As String, ByVal Khoa_hoc As Integer)
@@ -29,6 +30,14 @@ Public Class rptPriteLix_ThongKe_SoLuotHoc_TheoNganh
         Ty_le_thi_lai.DataBindings.Add("Text", Me.DataSource, "Ty_le_thi_lai")
         So_luot_hoc_lai.DataBindings.Add("Text", Me.DataSource, "So_luot_hoc_lai")
         Ty_le_hoc_lai.DataBindings.Add("Text", Me.DataSource, "Ty_le_hoc_lai")
+    End Sub
+
+    Private Sub rptPriteLix_ThongKe_SoLuotHoc_TheoNganh_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        Tong_Tong_sv = 0
+        Tong_So_mon_hoc = 0
+        Tong_So_luot_hoc = 0
+        Tong_So_luot_thi_lai = 0
+        Tong_So_luot_hoc_lai = 0
     End Sub
 
     ''' <summary>

@@ -177,6 +177,10 @@ Public Class Batch5Tests
         Dim lines = Print(New rptPriteLix_ThongKe_SoLuotHoc_TheoNganh(SoLuotRows(), "HK1 2023", 0))
         Assert.Contains(" | TỔNG |  | 150 | 15 | 500 | 50 | 10 | 10 | 2", lines)
         Assert.Contains(" | TỔNG CỘNG |  | 190 | 19 | 500 | 50 | 10 | 10 | 2", lines)
+        ' Printing the same report again, as preview then print does, sums the rows once.
+        Dim report As New rptPriteLix_ThongKe_SoLuotHoc_TheoNganh(SoLuotRows(), "HK1 2023", 0)
+        Print(report)
+        Assert.Contains(" | TỔNG CỘNG |  | 190 | 19 | 500 | 50 | 10 | 10 | 2", Print(report))
     End Sub
 
     <Fact>
