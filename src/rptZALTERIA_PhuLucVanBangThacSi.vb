@@ -67,6 +67,10 @@ Public Class rptZALTERIA_PhuLucVanBangThacSi
         TBCHT.DataBindings.Add("Text", Me.DataSource, "TBCHT", "{0:n2}")
     End Sub
 
+    Private Sub rptZALTERIA_PhuLucVanBangThacSi_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        STTGroup = 0
+    End Sub
+
     Private Sub GroupHeader1_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
         STTGroup += 1
         ' Groups number in print order: I, II, III.

@@ -155,6 +155,10 @@ Public Class Batch6Tests
         Assert.True(Has(lines, "(Kèm theo bằng tốt nghiệp Thạc sĩ số hiệu NT1; số vào sổ: G1)"))
         Assert.True(Has(lines, "Tốt nghiệp theo Quyết định số: 123/QĐ ngày 01 tháng 06 năm 2023", String.Format("{0:n2}", 7.712), "Luận văn A | KẾT QUẢ LUẬN VĂN: | 8.3"))
         Assert.True(Has(lines, "A = 3,7; B+ = 3,5; B = 3.0;"))
+        ' Printing the same report again, as preview then print does, numbers the groups from I again.
+        Dim report As New rptZALTERIA_PhuLucVanBangThacSi(dt)
+        Print(report)
+        Assert.Contains(Print(report), Function(l) l.StartsWith("I | Chung |"))
     End Sub
 
     <Fact>
