@@ -39,6 +39,11 @@ Public Class rptBELTAREX_BangDiemQuaTrinh_TheoKy_Sub
         Hoc_ky_nam_hoc.Text = "HỌC KỲ " & Report.GetCurrentColumnValue("Hoc_ky") & " NĂM HỌC " & Report.GetCurrentColumnValue("Nam_hoc")
     End Sub
 
+    Private Sub rptBELTAREX_BangDiemQuaTrinh_TheoKy_Sub_BeforePrint(sender As Object, e As PrintEventArgs) Handles Me.BeforePrint
+        So_tin_chi_tl = 0
+        Tong_diem_tl = 0
+    End Sub
+
     Private Sub Detail_BeforePrint(sender As Object, e As PrintEventArgs) Handles Detail.BeforePrint
         ' Rows with non-numeric credits are skipped entirely; otherwise Diem_so must convert with
         ' CDbl.
