@@ -134,7 +134,7 @@ Partial Public Class rptPriteLix_BangTongHopKQHTLopHe
     End Sub
 
     Private Sub XrTableCell40_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles XrTableCell40.BeforePrint
-        ' The Roman numeral comes from sttGroup3, which this class never changes.
+        ' The Roman numeral comes from sttGroup3, which GroupHeader3_BeforePrint advances.
         XrTableCell40.Text = "Tổng (" + ReportModel.ToRoman(sttGroup3) + ")"
     End Sub
 
