@@ -92,15 +92,17 @@ Public Class rptKetQuaHocTap
         TBCHK4.Text = (Math.Round((Tong_diem4 / Tong_so_hoc_trinh) + 0.00001, 2))
         TBCTL10.Text = (Math.Round((Tong_diem_tl10 / Tong_so_hoc_trinh_tl), 2))
         TBCTL4.Text = (Math.Round((Tong_diem_tl4 / Tong_so_hoc_trinh_tl), 2))
-        ' Every total, including the _tl ones, is cleared here, so each figure covers only the
-        ' group just printed.
+        ' The term totals are cleared here; the _tl ones run on and are cleared before each document.
         Tong_diem10 = 0
-        Tong_diem_tl10 = 0
-        Tong_diem_tl4 = 0
         Tong_so_hoc_trinh = 0
-        Tong_so_hoc_trinh_tl = 0
         Tong_diem4 = 0
 
+    End Sub
+
+    Private Sub rptKetQuaHocTap_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        Tong_diem_tl10 = 0
+        Tong_diem_tl4 = 0
+        Tong_so_hoc_trinh_tl = 0
     End Sub
 End Class
 End Namespace
