@@ -79,6 +79,12 @@ Public Class rptPELRINO_BangTotNghiep
 
     End Sub
 
+    Private Sub Ngay_sinh_en_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Ngay_sinh_en.BeforePrint
+        If IsDate(Me.Report.GetCurrentColumnValue("Ngay_sinh")) Then
+            Me.Ngay_sinh_en.Text = CDate(Me.Report.GetCurrentColumnValue("Ngay_sinh")).ToString("MMMM d, yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        End If
+    End Sub
+
 
 End Class
 End Namespace
