@@ -86,5 +86,10 @@ Public Class rptOBSADEX_BangTotNghiep
             Ngay_sinh.Text = ""
         End If
     End Sub
+    Private Sub Ngay_sinh_en_BeforePrint(sender As Object, e As PrintEventArgs) Handles Ngay_sinh_en.BeforePrint
+        If (IsDate(Report.GetCurrentColumnValue("Ngay_sinh"))) Then
+            Ngay_sinh_en.Text = CDate(Report.GetCurrentColumnValue("Ngay_sinh")).ToString("dd MMMM yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        End If
+    End Sub
 End Class
 End Namespace
