@@ -71,5 +71,11 @@ Public Class rptZALTERIA_BangTotNghiep
     Private Sub Ten_nganh_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Ten_nganh.BeforePrint
         Ten_nganh.Text = Ten_nganh.Text.ToUpper
     End Sub
+
+    Private Sub Ngay_sinh_en_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles Ngay_sinh_en.BeforePrint
+        If IsDate(Me.Report.GetCurrentColumnValue("Ngay_sinh")) Then
+            Ngay_sinh_en.Text = CDate(Me.Report.GetCurrentColumnValue("Ngay_sinh")).ToString("MMMM d, yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        End If
+    End Sub
 End Class
 End Namespace

@@ -96,6 +96,15 @@ Public Class Batch6Tests
         Assert.True(Has(lines, "Ms. Tran Thi Binh", "Bà Trần Thị Bình", "Chuyên ngành: Kiểm toán"))
         ' The English signing date is the same print date.
         Assert.True(Has(lines, ", " & #5/6/2023#.ToString("MMMM d, yyyy")))
+        ' The English birth date is in English whatever the machine's language.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("vi-VN")
+        Try
+            Dim vi = Print(New rptZALTERIA_BangTotNghiep(dt, Table({"Ngay_in"}, {#5/6/2023#})))
+            Assert.True(Has(vi, "| December 2, 2000 |"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
