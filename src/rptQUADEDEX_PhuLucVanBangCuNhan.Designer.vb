@@ -1108,7 +1108,7 @@ Partial Class rptQUADEDEX_PhuLucVanBangCuNhan
         Me.XrTableCell27.Font = New System.Drawing.Font("Times New Roman", 13.0!)
         Me.XrTableCell27.Name = "XrTableCell27"
         Me.XrTableCell27.StylePriority.UseFont = False
-        Me.XrTableCell27.Text = "C+"
+        Me.XrTableCell27.Text = "B"
         Me.XrTableCell27.Weight = 1.0R
         '
         'XrTableRow8
@@ -1151,7 +1151,7 @@ Partial Class rptQUADEDEX_PhuLucVanBangCuNhan
         Me.XrTableCell31.Font = New System.Drawing.Font("Times New Roman", 13.0!)
         Me.XrTableCell31.Name = "XrTableCell31"
         Me.XrTableCell31.StylePriority.UseFont = False
-        Me.XrTableCell31.Text = "C"
+        Me.XrTableCell31.Text = "C+"
         Me.XrTableCell31.Weight = 1.0R
         '
         'XrTableRow9
@@ -1194,7 +1194,7 @@ Partial Class rptQUADEDEX_PhuLucVanBangCuNhan
         Me.XrTableCell35.Font = New System.Drawing.Font("Times New Roman", 13.0!)
         Me.XrTableCell35.Name = "XrTableCell35"
         Me.XrTableCell35.StylePriority.UseFont = False
-        Me.XrTableCell35.Text = "D+"
+        Me.XrTableCell35.Text = "C"
         Me.XrTableCell35.Weight = 1.0R
         '
         'XrTableRow10
@@ -1237,7 +1237,7 @@ Partial Class rptQUADEDEX_PhuLucVanBangCuNhan
         Me.XrTableCell39.Font = New System.Drawing.Font("Times New Roman", 13.0!)
         Me.XrTableCell39.Name = "XrTableCell39"
         Me.XrTableCell39.StylePriority.UseFont = False
-        Me.XrTableCell39.Text = "D"
+        Me.XrTableCell39.Text = "D+"
         Me.XrTableCell39.Weight = 1.0R
         '
         'XrTableRow11

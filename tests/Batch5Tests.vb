@@ -202,6 +202,7 @@ Public Class Batch5Tests
         Assert.Contains(lines, Function(l) l.Contains("| GDTC | 3- Ngày nhập học: | 01/09/2019 | 4- Ngôn ngữ đào tạo: | Tiếng Việt | 5- Thời gian đào tạo: | 4 năm |") AndAlso l.Contains("| 7- Hình thức đào tạo: | Chính quy |") AndAlso l.Contains("| B1 |"))
         Assert.Contains(lines, Function(l) l.StartsWith("1 | Toán | 3 | ") AndAlso l.EndsWith(" | B"))
         Assert.Contains("2 | Lý | 2 |  |  | ", lines)
+        Assert.Contains(lines, Function(l) l.Contains("| Trung bình | 5 - 5.4 | 1.5 | D+ |") AndAlso l.Contains("| Khá | 7 - 7.9 | 3 | B |"))
     End Sub
 
     <Fact>
