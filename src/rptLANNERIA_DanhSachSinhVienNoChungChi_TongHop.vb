@@ -62,7 +62,7 @@ Public Class rptLANNERIA_DanhSachSinhVienNoChungChi_TongHop
     Private Sub Tieu_de_2_BeforePrint(sender As Object, e As PrintEventArgs) Handles Tieu_de_2.BeforePrint
         ' The heading keeps its placeholder text when Ngay_xet is empty. Otherwise Ngay_xet must
         ' parse as a date. For example, 15/09/2021 gives "09/2021".
-        Dim Ngay_xet As String = Report.GetCurrentColumnValue("Ngay_xet")
+        Dim Ngay_xet As String = Convert.ToString(Report.GetCurrentColumnValue("Ngay_xet"))
         If Ngay_xet <> "" Then
             Tieu_de_2.Text = "Danh sách sinh viên khóa tuyển sinh " & Report.GetCurrentColumnValue("Khoa_hoc") & " chưa hoàn thành các chuẩn đầu ra và chứng chỉ GDTC + GDQP+NN+TIN đợt xét tốt nghiệp " & CDate(Ngay_xet).ToString("MM") & "/" & CDate(Ngay_xet).ToString("yyyy")
         End If
