@@ -221,7 +221,7 @@ Public Module ReportModel
             Dim sRes As String = letter
             For j As Integer = 0 To MangKyTu1.Length - 1
                 ' The first group containing the character decides the replacement.
-                If (MangKyTu1(j).IndexOf(letter) >= 0) Then
+                If (MangKyTu1(j).IndexOf(letter, StringComparison.Ordinal) >= 0) Then
                     sRes = MangKyTu2(j)
                     Exit For
                 End If
