@@ -97,14 +97,8 @@ Public Class Batch6Tests
         ' The English signing date is the same print date.
         Assert.True(Has(lines, ", " & #5/6/2023#.ToString("MMMM d, yyyy")))
         ' The English birth date is in English whatever the machine's language.
-        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("vi-VN")
-        Try
-            Dim vi = Print(New rptZALTERIA_BangTotNghiep(dt, Table({"Ngay_in"}, {#5/6/2023#})))
-            Assert.True(Has(vi, "| December 2, 2000 |"))
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Try
+        Dim vi = PrintIn("vi-VN", Function() New rptZALTERIA_BangTotNghiep(dt, Table({"Ngay_in"}, {#5/6/2023#})))
+        Assert.True(Has(vi, "| December 2, 2000 |"))
     End Sub
 
     <Fact>

@@ -28,4 +28,15 @@ Public Module Printing
             Return Encoding.UTF8.GetString(ms.ToArray()).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
         End Using
     End Function
+
+    ''' <summary>Builds and prints the report on a machine whose language is the culture named.</summary>
+    Public Function PrintIn(culture As String, build As Func(Of XtraReport)) As String()
+        Dim saved = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(culture)
+        Try
+            Return Print(build())
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = saved
+        End Try
+    End Function
 End Module
